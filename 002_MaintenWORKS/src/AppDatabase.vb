@@ -1,0 +1,237 @@
+Imports System.Data.SqlServerCe
+Imports System.Windows.Forms
+
+Public Module AppDatabase
+
+    Public NodeX As Long
+    Public NodeY As Long
+    Public StrSQL As String
+    Public Cnn As SqlCeConnection
+    Public CnMain As SqlCeConnection
+    Public dsGenerico As DataSet
+    Public PercorsoSdf As String
+    Public RegResult As DialogResult
+    Public InserimentoMacchina As Boolean = False
+    Public PlantNum As Integer = 0
+    Public TempoAttesaSplash As Integer = 2000
+    Public x As Boolean = False
+    Public FlagMPrevAddMod As Boolean = False
+    Public FlagLastStateMod As Boolean = False
+
+    Public MANUTENZIONEConnectionString As String = ""
+
+    ''' <summary>
+    ''' Walks back from the end of the assembly path to the last backslash and returns the
+    ''' folder without it, so callers append "\Data\..." themselves. The path must contain a
+    ''' backslash.
+    ''' </summary>
+    Public Function GetAppPath() As String
+        Dim CorrectPath As String
+        Dim charPath As Integer
+        Dim CurPath As String
+        CurPath = System.Reflection.Assembly.GetExecutingAssembly.Location
+        charPath = CurPath.Length - 1
+        While Not (CurPath.Substring(charPath, 1) = "\")
+            charPath -= 1
+        End While
+        CorrectPath = CurPath.Substring(0, charPath)
+        Return CorrectPath
+    End Function
+
+    Public Function New_Mac() As Integer
+        ' Numbers are kept per department, so PlantNum must hold the current department before
+        ' this is called.
+        StrSQL = "SELECT MAX(IDMAC) FROM AI_Macchine Where IDReparto = " & CType(PlantNum, String)
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        ' An empty department gives DBNull, which is not numeric, so numbering starts at 1.
+        ' Otherwise the query runs again and the maximum is incremented: highest 7 gives 8.
+        If Not IsNumeric(cmd.ExecuteScalar) Then
+            New_Mac = 1
+        Else
+            New_Mac = cmd.ExecuteScalar + 1
+        End If
+    End Function
+
+    Public Function New_For() As Integer
+        StrSQL = "SELECT MAX(ID_Fornitore) FROM AI_Fornitori"
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        New_For = cmd.ExecuteScalar + 1
+    End Function
+
+    ''' <summary>
+    ''' MAX over an empty table returns DBNull. That case starts the numbering at 1, otherwise
+    ''' the highest id plus one is returned.
+    ''' </summary>
+    Public Function New_Ric() As Integer
+        StrSQL = "SELECT max(Id_RICAMBIO) from AI_RICAMBI"
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        Dim ID_ric As Object = cmd.ExecuteScalar
+        If Not IsDBNull(ID_ric) Then
+            New_Ric = CInt(ID_ric) + 1
+        Else
+            New_Ric = 1
+        End If
+    End Function
+
+    Public Function New_Ric_Mac() As Integer
+        StrSQL = "SELECT MAX(ID_RICAMBIO) from AI_RICAMBI_MACCHINA"
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        Dim ID_ric_mac As Object = cmd.ExecuteScalar
+        If ID_ric_mac Is DBNull.Value Then
+            New_Ric_Mac = 1
+        Else
+            New_Ric_Mac = ID_ric_mac + 1
+        End If
+    End Function
+
+    Public Function New_Mov() As Integer
+        StrSQL = "SELECT MAX(ID_RECORD) from AI_MOVIMENTI"
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        New_Mov = cmd.ExecuteScalar + 1
+    End Function
+
+    Public Function New_ManMac() As Integer
+        StrSQL = "SELECT MAX(ID_RECORD) from AI_MANUTENZIONI_MACCHINA"
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        Dim ID_manMac As Object = cmd.ExecuteScalar
+        If ID_manMac Is DBNull.Value Then
+            New_ManMac = 1
+        Else
+            New_ManMac = ID_manMac + 1
+        End If
+    End Function
+
+    Public Function New_ManuTeam() As Integer
+        StrSQL = "SELECT MAX(ID_RECORD) from AI_MAN_TEAM"
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        Dim ID_manMac As Object = cmd.ExecuteScalar
+        If ID_manMac Is DBNull.Value Then
+            New_ManuTeam = 1
+        Else
+            New_ManuTeam = ID_manMac + 1
+        End If
+    End Function
+
+
+    Public Function New_SpareList() As Integer
+        StrSQL = "SELECT MAX(ID_RECORD) from AI_SPARE_LIST"
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        Dim ID_SpareList As Object = cmd.ExecuteScalar
+        If ID_SpareList Is DBNull.Value Then
+            New_SpareList = 1
+        Else
+            New_SpareList = ID_SpareList + 1
+        End If
+    End Function
+
+    ''' <summary>
+    ''' ExecuteScalar returns Nothing only when no row matches. A matching row whose description
+    ''' is NULL yields DBNull and still counts as present.
+    ''' </summary>
+    Public Function MPrevMac(ByVal MK As Integer, ByVal MT As Integer) As Boolean
+        StrSQL = "SELECT LTRIM(RTRIM(LONG_DESCRIPTION)) AS DESCRIZ FROM AI_MANUTENZIONI_MACCHINA WHERE ID_MANUTENZIONE = " & MT.ToString & " AND ID_MACCHINA = " & MK.ToString
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        Dim ReadDesc As Object = cmd.ExecuteScalar
+        If ReadDesc Is Nothing Then
+            MPrevMac = False
+        Else
+            MPrevMac = True
+        End If
+    End Function
+
+    ''' <summary>
+    ''' True whenever a spare-list row links this machine and spare, even if its description is
+    ''' NULL.
+    ''' </summary>
+    Public Function CheckMacSpare(ByVal MK As Integer, ByVal SP As Integer) As Boolean
+        StrSQL = "SELECT LTRIM(RTRIM(LONG_DESCRIPTION)) AS DESCRIZ FROM AI_SPARE_LIST WHERE ID_Macchina = " & MK.ToString & " AND ID_Spare = " & SP.ToString
+        Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
+        Dim ReadDesc As Object = cmd.ExecuteScalar
+        If ReadDesc Is Nothing Then
+            CheckMacSpare = False
+        Else
+            CheckMacSpare = True
+        End If
+    End Function
+
+    ''' <summary>
+    ''' An empty id returns "" without touching the database. An id with no maker row also
+    ''' returns "".
+    ''' </summary>
+    Public Function DescCostruttore(ByVal IDProduttore As String) As Object
+        Dim cmd As SqlCeCommand = New SqlCeCommand()
+        Dim result As Object
+        If IDProduttore = "" Then
+            DescCostruttore = ""
+        Else
+            StrSQL = "Select Descrizione from AI_Produttori where IDProduttore=@IDProduttore"
+            cmd.CommandText = StrSQL
+            cmd.Parameters.AddWithValue("@IDProduttore", IDProduttore)
+            cmd.Connection = Cnn
+            result = cmd.ExecuteScalar()
+            If result Is Nothing Then
+                DescCostruttore = ""
+            Else
+                DescCostruttore = CStr(result)
+            End If
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Unlike DescCostruttore, an empty id is still sent to the query. No matching row gives
+    ''' "".
+    ''' </summary>
+    Public Function DescCategoria(ByVal IDCategoria As String) As Object
+        Dim cmd As SqlCeCommand = New SqlCeCommand()
+        StrSQL = "Select Descrizione From AI_Categorie_Ricambi where IDCategoria  = @IDCategoria"
+        cmd.CommandText = StrSQL
+        cmd.Parameters.AddWithValue("@IDCategoria", IDCategoria)
+        cmd.Connection = Cnn
+        Dim result As Object = cmd.ExecuteScalar()
+        If result Is Nothing Then
+            DescCategoria = ""
+        Else
+            DescCategoria = CType(result, String)
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Opens the fixed Manutenzione.sdf into CnMain, which stays separate from Cnn. On failure
+    ''' it shows a message and returns False instead of throwing.
+    ''' </summary>
+    Public Function MainConnect() As Boolean
+        Dim cmd As New SqlCeCommand
+        Dim adp As New SqlCeDataAdapter
+        Dim rcv As New DialogResult
+        PercorsoSdf = GetAppPath() & "\Data\Manutenzione.sdf"
+        Dim MAInCnnString As String = "Data Source=" & PercorsoSdf & ""
+        CnMain = New SqlCeConnection(MAInCnnString)
+        Try
+            CnMain.Open()
+        Catch ex As Exception
+            MsgBox(Resources.GetValue(ResourceName.CONNECTERROR), MsgBoxStyle.Critical, Resources.GetValue(ResourceName.ERRORE))
+            Return False
+        End Try
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' DBNum picks the file, so 3 opens "\Data\Manutenzione3.sdf". Cnn is replaced, and every
+    ''' numbering and lookup function in this module then runs against that file.
+    ''' </summary>
+    Public Function Collegamento(ByVal DBNum As Integer) As Boolean
+        PercorsoSdf = GetAppPath() & "\Data\Manutenzione" & DBNum & ".sdf"
+        Dim CnnString As String = "Data Source=" & PercorsoSdf & ""
+        Cnn = New SqlCeConnection(CnnString)
+        Try
+            Cnn.Open()
+        Catch ex As Exception
+            ' The message includes the full file path so the user can see which database was
+            ' not found.
+            MsgBox(Resources.GetValue(ResourceName.CONNECTERROR) & Chr(10) & Chr(13) & Resources.GetValue(ResourceName.DBPATH) & Chr(10) & Chr(13) & "#" & PercorsoSdf, MsgBoxStyle.Exclamation, Resources.GetValue(ResourceName.ERRORE))
+            Return False
+        End Try
+        Return True
+    End Function
+
+End Module

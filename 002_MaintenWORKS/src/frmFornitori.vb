@@ -1,0 +1,140 @@
+Public Class frmFornitori
+    Public Choise As Boolean
+    Public PressedButton As Integer
+    Public Inserimento As Boolean
+    Dim FlagIns As Boolean
+    Dim FlagModUpdate As Boolean = False
+    Public SelectPos As Integer
+    Private Sub frmFornitori_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TableAdapter.Fill(Me.DataSet.Fornitori)
+        Inserimento = False
+        If Not Me.Owner Is Nothing Then
+            If Me.Owner.Name = "frmTabForn" Then
+                If SelectPos > 0 Then
+                    ' SelectPos holds a For_Id value, not a row index; Find turns it into a
+                    ' position, so the table must be filled first.
+                    Dim Aposition As Integer = Me.RecordSource.Find("For_Id", SelectPos)
+                    Me.RecordSource.Position = Aposition
+                End If
+            End If
+        End If
+    End Sub
+
+    ' Add a new record
+    Private Sub AddNewButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewButton.Click
+        Dim AChoise As Boolean = CheckSaveORQuit()
+        Inserimento = True
+        AddNewButton.Enabled = False
+        Me.RecordSource.AddNew()
+        ' AddNew already counts the new row, so with 12 suppliers this shows 13.
+        IdTextBox.Text = RecordSource.Count
+        ExitButton.Enabled = False
+        MovePreviousButton.Enabled = False
+        MoveFirstButton.Enabled = False
+    End Sub
+
+    ' Delete Record
+    Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
+        AddNewButton.Enabled = True
+        ExitButton.Enabled = True
+    End Sub
+
+	Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SalvaRiga()
+	End Sub
+
+    ' Save record
+    Public Sub SalvaRiga()
+        AddNewButton.Enabled = True
+        ' EndEdit commits the edit in the bound controls to the row; without it Update would not
+        ' see the current edit.
+        Me.RecordSource.EndEdit()
+        Dim Aret As Integer = Me.TableAdapter.Update(Me.DataSet.Fornitori)
+        FlagModUpdate = True
+    End Sub
+
+    Private Sub SaveButton_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
+        Try
+            SalvaRiga()
+            ' These run only if the save raised no exception, so a failed insert keeps navigation
+            ' locked.
+            ExitButton.Enabled = True
+            MovePreviousButton.Enabled = True
+            MoveFirstButton.Enabled = True
+        Catch ex As Exception
+            ' Contains gives a Boolean, and converting True to Integer yields -1, so the message
+            ' shows only when the error text names For_desc.
+            Dim Aapp As Integer = ex.Message.Contains("For_desc") ' Description duplicated
+            If Aapp = -1 Then
+                MsgBox(Resources.GetValue(ResourceName.MSGINSDESCSUPP), MsgBoxStyle.Critical, Resources.GetValue(ResourceName.AVVISO))
+            End If
+        End Try
+        Inserimento = True
+    End Sub
+
+    ' Move to First record
+    Private Sub MoveFirstButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveFirstButton.Click
+        Dim AChoise As Boolean = CheckSaveORQuit()
+	End Sub
+
+    ' Move previous record
+    Private Sub MovePreviousButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MovePreviousButton.Click
+        Dim AChoise As Boolean = CheckSaveORQuit()
+	End Sub
+
+    ' Move next record
+    Private Sub MoveNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveNextButton.Click
+        Dim AChoise As Boolean = CheckSaveORQuit()
+	End Sub
+
+    ' Move last record
+    Private Sub MoveLastButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveLastButton.Click
+        CheckSaveORQuit()
+	End Sub
+
+    ' Check XSave before New, Update, Delete, Move
+    Private Function CheckSaveORQuit() As Boolean
+        ' GetChanges returns Nothing when no row was added, changed or deleted, so the user is
+        ' asked nothing. True comes back only after a save; answering No leaves the changes
+        ' pending.
+        If Me.DataSet.Fornitori.GetChanges() Is Nothing Then
+            Return False
+        Else
+            Dim AAnswer As Integer = MsgBox(Resources.GetValue(ResourceName.MSGQSAVEMOD), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
+            If AAnswer = vbYes Then
+                SalvaRiga()
+                Return True
+            End If
+        End If
+    End Function
+
+    ' Exit
+    Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
+        CheckSaveORQuit()
+        ' FlagModUpdate tells the owner whether any save happened while the form was open.
+        If Me.FlagModUpdate Then
+            Me.DialogResult = System.Windows.Forms.DialogResult.Yes
+        Else
+            Me.DialogResult = System.Windows.Forms.DialogResult.No
+        End If
+    End Sub
+
+    Private Sub WebTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebTextBox.DoubleClick
+        If Not WebTextBox.Text = "" Then
+            Dim Prc As Process = Process.Start(Me.WebTextBox.Text)
+        End If
+    End Sub
+
+    ' Select with filter
+    Private Sub FilterTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterTextBox.TextChanged
+        ' Quotes are doubled so a typed ' cannot close the string literal in the filter
+        ' expression.
+        RecordSource.Filter = "For_ID Like '%" + FilterTextBox.Text.Replace("'", "''") + "%'"
+    End Sub
+
+	Private Sub RefmecEmailTextBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefmecEmailTextBox.DoubleClick
+		If Not Me.RefmecEmailTextBox.Text = "" Then
+			Process.Start(String.Format("mailto:{0}", Me.RefmecEmailTextBox.Text))
+		End If
+	End Sub
+End Class
