@@ -712,7 +712,6 @@ Partial Public Class MANUTENZIONEDataSet2
     '''<summary>
     '''Row event argument class
     '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class RicambiRowChangeEvent
         Inherits Global.System.EventArgs
         

@@ -58,7 +58,7 @@ Partial Public Class MDIParent1
             intVarResult = AppDatabase.New_Mac()
 
             AssetTree.SelectedNode = SelNode1
-            SelNode1.Nodes.Add(intVarResult, Resources.GetValue(ResourceName.ASSET) & "_" & intVarResult, 4)
+            SelNode1.Nodes.Add(CStr(intVarResult), Resources.GetValue(ResourceName.ASSET) & "_" & intVarResult, 4)
 
             SelNode1.LastNode.Tag = New Macchine(Resources.GetValue(ResourceName.ASSET) & "_" & intVarResult, intVarResult)
             SelNode1.Expand()
@@ -284,7 +284,7 @@ Partial Public Class MDIParent1
             'ricavo id stabil per aggiungere dep
             NomeStab = DSET.Tables(Resources.GetValue(ResourceName.PLANT_TN)).Rows(i)(Resources.GetValue(ResourceName.PLANT_FN_NAME)).ToString
             intStab = DSET.Tables(Resources.GetValue(ResourceName.PLANT_TN)).Rows(i)(Resources.GetValue(ResourceName.PLANT_FN_ID))
-            AssetTree.Nodes.Add(intStab, NomeStab, 0)
+            AssetTree.Nodes.Add(CStr(intStab), NomeStab, 0)
             ' Nodes(i) is the node just added only while the tree starts empty and plants are
             ' appended in row order. TreeUpdate clears the tree first for this reason.
             Me.AssetTree.Nodes(i).Tag = New Stabilimento(Resources.GetValue(ResourceName.PLANT_ROOTNODE))
@@ -308,7 +308,7 @@ Partial Public Class MDIParent1
 
                 'popolo route tv
                 tni = Me.AssetTree.Nodes(i)
-                tni.Nodes.Add(cRep, NomeRep, 1)
+                tni.Nodes.Add(CStr(cRep), NomeRep, 1)
                 ' Nodes(j) is the department just added, because departments are appended in row
                 ' order under a plant node that had no children.
                 Me.AssetTree.Nodes(i).Nodes(j).Tag = New Reparto(NomeRep, cRep)
@@ -334,7 +334,7 @@ Partial Public Class MDIParent1
                     cMac = DSET.Tables(Resources.GetValue(ResourceName.VIMACTN)).Rows(k)(Resources.GetValue(ResourceName.VIMACFN_MACID))
 
                     With Me.AssetTree.Nodes(i).Nodes(j)
-                        .Nodes.Add(cMac, NomeMac, 2)
+                        .Nodes.Add(CStr(cMac), NomeMac, 2)
 
                         'ricavare primo mac e aggiungere tag
 

@@ -35,7 +35,7 @@ Partial Class MDIParent1
     Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents NewPlant As System.Windows.Forms.ToolStripButton
     Friend WithEvents MainStrip As System.Windows.Forms.ToolStrip
-    Friend WithEvents OpenPlant As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenPlantButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator

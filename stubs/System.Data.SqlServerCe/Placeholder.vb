@@ -1,0 +1,4 @@
+Namespace System.Data.SqlServerCe
+    Friend Class Placeholder
+    End Class
+End Namespace

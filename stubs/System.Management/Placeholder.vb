@@ -1,0 +1,4 @@
+Namespace System.Management
+    Friend Class Placeholder
+    End Class
+End Namespace
