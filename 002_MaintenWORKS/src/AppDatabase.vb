@@ -21,9 +21,8 @@ Public Module AppDatabase
     Public MANUTENZIONEConnectionString As String = ""
 
     ''' <summary>
-    ''' Walks back from the end of the assembly path to the last backslash and returns the
-    ''' folder without it, so callers append "\Data\..." themselves. The path must contain a
-    ''' backslash.
+    ''' Walks back from the end of the assembly path to the last directory separator and returns
+    ''' the folder without it, so callers append "\Data\..." themselves.
     ''' </summary>
     Public Function GetAppPath() As String
         Dim CorrectPath As String
@@ -31,7 +30,7 @@ Public Module AppDatabase
         Dim CurPath As String
         CurPath = System.Reflection.Assembly.GetExecutingAssembly.Location
         charPath = CurPath.Length - 1
-        While Not (CurPath.Substring(charPath, 1) = "\")
+        While Not (CurPath.Substring(charPath, 1) = IO.Path.DirectorySeparatorChar)
             charPath -= 1
         End While
         CorrectPath = CurPath.Substring(0, charPath)
@@ -91,7 +90,7 @@ Public Module AppDatabase
     End Function
 
     Public Function New_ManMac() As Integer
-        StrSQL = "SELECT MAX(ID_RECORD) from AI_MANUTENZIONI_MACCHINA"
+        StrSQL = "SELECT MAX(IDMPREVMAC) from MPREVMAC"
         Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
         Dim ID_manMac As Object = cmd.ExecuteScalar
         If ID_manMac Is DBNull.Value Then
@@ -114,7 +113,7 @@ Public Module AppDatabase
 
 
     Public Function New_SpareList() As Integer
-        StrSQL = "SELECT MAX(ID_RECORD) from AI_SPARE_LIST"
+        StrSQL = "SELECT MAX(IDSPARELIST) from PartList"
         Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
         Dim ID_SpareList As Object = cmd.ExecuteScalar
         If ID_SpareList Is DBNull.Value Then
@@ -125,11 +124,10 @@ Public Module AppDatabase
     End Function
 
     ''' <summary>
-    ''' ExecuteScalar returns Nothing only when no row matches. A matching row whose description
-    ''' is NULL yields DBNull and still counts as present.
+    ''' ExecuteScalar returns Nothing only when no MPREVMAC row links this machine and plan.
     ''' </summary>
     Public Function MPrevMac(ByVal MK As Integer, ByVal MT As Integer) As Boolean
-        StrSQL = "SELECT LTRIM(RTRIM(LONG_DESCRIPTION)) AS DESCRIZ FROM AI_MANUTENZIONI_MACCHINA WHERE ID_MANUTENZIONE = " & MT.ToString & " AND ID_MACCHINA = " & MK.ToString
+        StrSQL = "SELECT IDMPREVMAC FROM MPREVMAC WHERE IDMPREV = " & MT.ToString & " AND IDMAC = " & MK.ToString
         Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
         Dim ReadDesc As Object = cmd.ExecuteScalar
         If ReadDesc Is Nothing Then
@@ -144,7 +142,7 @@ Public Module AppDatabase
     ''' NULL.
     ''' </summary>
     Public Function CheckMacSpare(ByVal MK As Integer, ByVal SP As Integer) As Boolean
-        StrSQL = "SELECT LTRIM(RTRIM(LONG_DESCRIPTION)) AS DESCRIZ FROM AI_SPARE_LIST WHERE ID_Macchina = " & MK.ToString & " AND ID_Spare = " & SP.ToString
+        StrSQL = "SELECT LTRIM(RTRIM(SpareComment)) AS DESCRIZ FROM PartList WHERE IdMacchina = " & MK.ToString & " AND IdList = " & SP.ToString
         Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
         Dim ReadDesc As Object = cmd.ExecuteScalar
         If ReadDesc Is Nothing Then
@@ -164,7 +162,7 @@ Public Module AppDatabase
         If IDProduttore = "" Then
             DescCostruttore = ""
         Else
-            StrSQL = "Select Descrizione from AI_Produttori where IDProduttore=@IDProduttore"
+            StrSQL = "Select For_desc from Fornitori where For_id=@IDProduttore"
             cmd.CommandText = StrSQL
             cmd.Parameters.AddWithValue("@IDProduttore", IDProduttore)
             cmd.Connection = Cnn
@@ -183,7 +181,7 @@ Public Module AppDatabase
     ''' </summary>
     Public Function DescCategoria(ByVal IDCategoria As String) As Object
         Dim cmd As SqlCeCommand = New SqlCeCommand()
-        StrSQL = "Select Descrizione From AI_Categorie_Ricambi where IDCategoria  = @IDCategoria"
+        StrSQL = "Select Cat_desc From categorie where Cat_id  = @IDCategoria"
         cmd.CommandText = StrSQL
         cmd.Parameters.AddWithValue("@IDCategoria", IDCategoria)
         cmd.Connection = Cnn
@@ -216,12 +214,14 @@ Public Module AppDatabase
     End Function
 
     ''' <summary>
-    ''' DBNum picks the file, so 3 opens "\Data\Manutenzione3.sdf". Cnn is replaced, and every
-    ''' numbering and lookup function in this module then runs against that file.
+    ''' DBNum picks the file, so 3 opens "\maint_DB_3.sdf", the file the new-plant code made. Cnn
+    ''' is replaced, and every numbering and lookup function in this module then runs against
+    ''' that file.
     ''' </summary>
     Public Function Collegamento(ByVal DBNum As Integer) As Boolean
-        PercorsoSdf = GetAppPath() & "\Data\Manutenzione" & DBNum & ".sdf"
+        PercorsoSdf = GetAppPath() & "\maint_DB_" & DBNum & ".sdf"
         Dim CnnString As String = "Data Source=" & PercorsoSdf & ""
+        MANUTENZIONEConnectionString = CnnString
         Cnn = New SqlCeConnection(CnnString)
         Try
             Cnn.Open()

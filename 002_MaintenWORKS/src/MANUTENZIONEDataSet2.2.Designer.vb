@@ -617,6 +617,10 @@ Partial Public Class MANUTENZIONEDataSet2
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New StabilimentoRow(builder)
         End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(StabilimentoRow)
+        End Function
         
     End Class
     

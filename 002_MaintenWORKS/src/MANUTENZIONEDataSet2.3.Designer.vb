@@ -14,7 +14,43 @@ Partial Public Class MANUTENZIONEDataSet2
         
         Private columncausamov_varmag As Global.System.Data.DataColumn
         
+        Public Event tbl_causmovRowChanging As tbl_causmovRowChangeEventHandler
+        
         Public Event tbl_causmovRowChanged As tbl_causmovRowChangeEventHandler
+        
+        Public Sub New()
+            Me.TableName = "tbl_causmov"
+            Me.BeginInit
+            Me.BuildSchema
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property causamov_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncausamov_id
+            End Get
+        End Property
+
+        Public ReadOnly Property causamov_descColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncausamov_desc
+            End Get
+        End Property
+
+        Public ReadOnly Property causamov_varmagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncausamov_varmag
+            End Get
+        End Property
         
         Public Event tbl_causmovRowDeleting As tbl_causmovRowChangeEventHandler
         
@@ -573,7 +609,241 @@ Partial Public Class MANUTENZIONEDataSet2
             Me.InitClass
             Me.EndInit
         End Sub
-        
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property for_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_id
+            End Get
+        End Property
+
+        Public ReadOnly Property for_descColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_desc
+            End Get
+        End Property
+
+        Public ReadOnly Property for_indirColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_indir
+            End Get
+        End Property
+
+        Public ReadOnly Property for_capColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_cap
+            End Get
+        End Property
+
+        Public ReadOnly Property for_cittàColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_città
+            End Get
+        End Property
+
+        Public ReadOnly Property for_telColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_tel
+            End Get
+        End Property
+
+        Public ReadOnly Property for_faxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_fax
+            End Get
+        End Property
+
+        Public ReadOnly Property for_emailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_email
+            End Get
+        End Property
+
+        Public ReadOnly Property for_webColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_web
+            End Get
+        End Property
+
+        Public ReadOnly Property for_pivaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_piva
+            End Get
+        End Property
+
+        Public ReadOnly Property for_cfiscColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_cfisc
+            End Get
+        End Property
+
+        Public ReadOnly Property for_reftecColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_reftec
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refmec_celColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refmec_cel
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refmec_emailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refmec_email
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refeleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refele
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refele_telColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refele_tel
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refele_emailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refele_email
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refsoftColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refsoft
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refsoft_telColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refsoft_tel
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refsoft_emailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refsoft_email
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refcomColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refcom
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refcom_telColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refcom_tel
+            End Get
+        End Property
+
+        Public ReadOnly Property for_refcom_emailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_refcom_email
+            End Get
+        End Property
+
+        Public ReadOnly Property for_provinciaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_provincia
+            End Get
+        End Property
+
+        Public ReadOnly Property for_costruttoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfor_costruttore
+            End Get
+        End Property
+
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FornitoriDataTable = CType(MyBase.Clone,FornitoriDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnfor_id = MyBase.Columns("for_id")
+            Me.columnfor_desc = MyBase.Columns("for_desc")
+            Me.columnfor_indir = MyBase.Columns("for_indir")
+            Me.columnfor_cap = MyBase.Columns("for_cap")
+            Me.columnfor_città = MyBase.Columns("for_città")
+            Me.columnfor_tel = MyBase.Columns("for_tel")
+            Me.columnfor_fax = MyBase.Columns("for_fax")
+            Me.columnfor_email = MyBase.Columns("for_email")
+            Me.columnfor_web = MyBase.Columns("for_web")
+            Me.columnfor_piva = MyBase.Columns("for_piva")
+            Me.columnfor_cfisc = MyBase.Columns("for_cfisc")
+            Me.columnfor_reftec = MyBase.Columns("for_reftec")
+            Me.columnfor_refmec_cel = MyBase.Columns("for_refmec_cel")
+            Me.columnfor_refmec_email = MyBase.Columns("for_refmec_email")
+            Me.columnfor_refele = MyBase.Columns("for_refele")
+            Me.columnfor_refele_tel = MyBase.Columns("for_refele_tel")
+            Me.columnfor_refele_email = MyBase.Columns("for_refele_email")
+            Me.columnfor_refsoft = MyBase.Columns("for_refsoft")
+            Me.columnfor_refsoft_tel = MyBase.Columns("for_refsoft_tel")
+            Me.columnfor_refsoft_email = MyBase.Columns("for_refsoft_email")
+            Me.columnfor_refcom = MyBase.Columns("for_refcom")
+            Me.columnfor_refcom_tel = MyBase.Columns("for_refcom_tel")
+            Me.columnfor_refcom_email = MyBase.Columns("for_refcom_email")
+            Me.columnfor_provincia = MyBase.Columns("for_provincia")
+            Me.columnfor_costruttore = MyBase.Columns("for_costruttore")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnfor_id = MyBase.Columns.Add("for_id", GetType(Short))
+            Me.columnfor_desc = MyBase.Columns.Add("for_desc", GetType(String))
+            Me.columnfor_indir = MyBase.Columns.Add("for_indir", GetType(String))
+            Me.columnfor_cap = MyBase.Columns.Add("for_cap", GetType(String))
+            Me.columnfor_città = MyBase.Columns.Add("for_città", GetType(String))
+            Me.columnfor_tel = MyBase.Columns.Add("for_tel", GetType(String))
+            Me.columnfor_fax = MyBase.Columns.Add("for_fax", GetType(String))
+            Me.columnfor_email = MyBase.Columns.Add("for_email", GetType(String))
+            Me.columnfor_web = MyBase.Columns.Add("for_web", GetType(String))
+            Me.columnfor_piva = MyBase.Columns.Add("for_piva", GetType(String))
+            Me.columnfor_cfisc = MyBase.Columns.Add("for_cfisc", GetType(String))
+            Me.columnfor_reftec = MyBase.Columns.Add("for_reftec", GetType(String))
+            Me.columnfor_refmec_cel = MyBase.Columns.Add("for_refmec_cel", GetType(String))
+            Me.columnfor_refmec_email = MyBase.Columns.Add("for_refmec_email", GetType(String))
+            Me.columnfor_refele = MyBase.Columns.Add("for_refele", GetType(String))
+            Me.columnfor_refele_tel = MyBase.Columns.Add("for_refele_tel", GetType(String))
+            Me.columnfor_refele_email = MyBase.Columns.Add("for_refele_email", GetType(String))
+            Me.columnfor_refsoft = MyBase.Columns.Add("for_refsoft", GetType(String))
+            Me.columnfor_refsoft_tel = MyBase.Columns.Add("for_refsoft_tel", GetType(String))
+            Me.columnfor_refsoft_email = MyBase.Columns.Add("for_refsoft_email", GetType(String))
+            Me.columnfor_refcom = MyBase.Columns.Add("for_refcom", GetType(String))
+            Me.columnfor_refcom_tel = MyBase.Columns.Add("for_refcom_tel", GetType(String))
+            Me.columnfor_refcom_email = MyBase.Columns.Add("for_refcom_email", GetType(String))
+            Me.columnfor_provincia = MyBase.Columns.Add("for_provincia", GetType(String))
+            Me.columnfor_costruttore = MyBase.Columns.Add("for_costruttore", GetType(Boolean))
+            Me.columnfor_id.AllowDBNull = false
+            Me.columnfor_desc.AllowDBNull = false
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FornitoriRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FornitoriRow)
+        End Function
     End Class
     
 End Class

@@ -22,6 +22,28 @@ Partial Public Class MANUTENZIONEDataSet2
         
         Public Event tbl_macstatusRowDeleted As tbl_macstatusRowChangeEventHandler
         
+        Public Sub New()
+            Me.TableName = "tbl_macstatus"
+            Me.BeginInit
+            Me.InitializeMacStatusSchema
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property macstatus_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmacstatus_id
+            End Get
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property macstatus_descColumn() As Global.System.Data.DataColumn
             Get

@@ -543,6 +543,33 @@ Partial Public Class MANUTENZIONEDataSet2
             Me.columnmac_umfreqman = MyBase.Columns("mac_umfreqman")
             Me.columnmac_year = MyBase.Columns("mac_year")
         End Sub
+
+        Private Sub InitClass()
+            Me.columnmac_id = MyBase.Columns.Add("mac_id", GetType(Integer))
+            Me.columnmac_desc = MyBase.Columns.Add("mac_desc", GetType(String))
+            Me.columnmac_stab = MyBase.Columns.Add("mac_stab", GetType(Short))
+            Me.columnmac_rep = MyBase.Columns.Add("mac_rep", GetType(Short))
+            Me.columnmac_for = MyBase.Columns.Add("mac_for", GetType(Short))
+            Me.columnmac_codfor = MyBase.Columns.Add("mac_codfor", GetType(String))
+            Me.columnmac_prod = MyBase.Columns.Add("mac_prod", GetType(Short))
+            Me.columnmac_codprod = MyBase.Columns.Add("mac_codprod", GetType(String))
+            Me.columnmac_descfor = MyBase.Columns.Add("mac_descfor", GetType(String))
+            Me.columnmac_umfreqman = MyBase.Columns.Add("mac_umfreqman", GetType(Short))
+            Me.columnmac_year = MyBase.Columns.Add("mac_year", GetType(Integer))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnmac_id}, true))
+            Me.columnmac_id.AllowDBNull = false
+            Me.columnmac_desc.AllowDBNull = false
+            Me.columnmac_stab.AllowDBNull = false
+            Me.columnmac_rep.AllowDBNull = false
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MACCHINERow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MACCHINERow)
+        End Function
         
     End Class
     

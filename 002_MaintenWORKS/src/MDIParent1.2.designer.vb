@@ -309,7 +309,7 @@ Partial Class MDIParent1
         '
         Me.FieldLabel15.BackColor = System.Drawing.SystemColors.Control
         Me.FieldLabel15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.FieldLabel15.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.PlantBindingSource, "Descrizione", True))
+        Me.FieldLabel15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PlantBindingSource, "stb_desc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.FieldLabel15, "FieldLabel15")
         Me.FieldLabel15.Name = "FieldLabel15"
         '
@@ -346,14 +346,14 @@ Partial Class MDIParent1
         '
         'DivisionNameBox
         '
-        Me.DivisionNameBox.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.DepartmentBindingSource, "Azienda", True))
+        Me.DivisionNameBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DepartmentBindingSource, "Rep_desc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.DivisionNameBox, "DivisionNameBox")
         Me.DivisionNameBox.Name = "DivisionNameBox"
         Me.DivisionNameBox.ReadOnly = True
         '
         'DepartmentBindingSource
         '
-        Me.DepartmentBindingSource.DataMember = "Fornitori"
+        Me.DepartmentBindingSource.DataMember = "Reparto"
         Me.DepartmentBindingSource.DataSource = Me.DataSet1
         '
         'TextBox3
@@ -392,19 +392,19 @@ Partial Class MDIParent1
         '
         'MachineCodeBox
         '
-        Me.MachineCodeBox.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MachineBindingSource, "Popolazione", True))
+        Me.MachineCodeBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MachineBindingSource, "mac_id", True))
         resources.ApplyResources(Me.MachineCodeBox, "MachineCodeBox")
         Me.MachineCodeBox.Name = "MachineCodeBox"
         Me.MachineCodeBox.ReadOnly = True
         '
         'MachineBindingSource
         '
-        Me.MachineBindingSource.DataMember = "MACCHINE_tblMacchineALL"
+        Me.MachineBindingSource.DataMember = "MACCHINE"
         Me.MachineBindingSource.DataSource = Me.DataSet1
         '
         'MachineNameBox
         '
-        Me.MachineNameBox.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MachineBindingSource, "DataAcq", True))
+        Me.MachineNameBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MachineBindingSource, "mac_desc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.MachineNameBox, "MachineNameBox")
         Me.MachineNameBox.Name = "MachineNameBox"
         Me.MachineNameBox.ReadOnly = True
@@ -530,7 +530,7 @@ Partial Class MDIParent1
         '
         'SpareBindingSource
         '
-        Me.SpareBindingSource.DataMember = "Reparto"
+        Me.SpareBindingSource.DataMember = "Fornitori"
         Me.SpareBindingSource.DataSource = Me.DataSet1
         '
         'LabelSerie
@@ -909,7 +909,7 @@ Partial Class MDIParent1
         '
         'DataTable1BindingSource
         '
-        Me.DataTable1BindingSource.DataMember = "ManuPrevSched_ManuPrevSched"
+        Me.DataTable1BindingSource.DataMember = "DataTable1"
         Me.DataTable1BindingSource.DataSource = Me.DataSet1
         '
         'TabPage7
@@ -997,7 +997,7 @@ Partial Class MDIParent1
         '
         'PreviousMaintenanceBindingSource
         '
-        Me.PreviousMaintenanceBindingSource.DataMember = "OPERATORI_update_OPERATORI_Persona"
+        Me.PreviousMaintenanceBindingSource.DataMember = "MPrevView"
         Me.PreviousMaintenanceBindingSource.DataSource = Me.DataSet1
         '
         'TabPage6
@@ -1348,12 +1348,12 @@ Partial Class MDIParent1
         '
         'MachineStatusBindingSource
         '
-        Me.MachineStatusBindingSource.DataMember = "MACCHINE_tblMacStatus_ByID_MacID_ByMacID"
+        Me.MachineStatusBindingSource.DataMember = "tbl_macstatus"
         Me.MachineStatusBindingSource.DataSource = Me.DataSet1
         '
         'MachineStatesBindingSource
         '
-        Me.MachineStatesBindingSource.DataMember = "MANUTENTORIbyMACSTATUS"
+        Me.MachineStatesBindingSource.DataMember = "StatiMacchina"
         Me.MachineStatesBindingSource.DataSource = Me.DataSet1
         '
         'PlantTableAdapter

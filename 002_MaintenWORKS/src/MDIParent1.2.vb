@@ -99,7 +99,7 @@ Partial Public Class MDIParent1
     ''' Asks for confirmation, takes the next plant number, records it with the given name, copies
     ''' the template database file for it and writes the name through Cnn.
     ''' </summary>
-    Private Sub CreatePlant(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TH.Click, BI.Click, HH.Click
+    Private Sub CreatePlant(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click, ToolButton4.Click, MenuItem6.Click
         Dim Query As New SqlCeCommand
         Dim dbfrom, CopyTo, value As String
         Dim risp, counter, Programma As Integer
@@ -164,7 +164,7 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Private Sub OpenPlant(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VH.Click, DI.Click
+    Private Sub OpenPlant(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click, ToolButton5.Click
 
         Dim g As PlantLoad
         Dim tmp As DialogResult
@@ -214,7 +214,7 @@ Partial Public Class MDIParent1
 
         End If
     End Sub
-    Private Sub ExitApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZH.Click
+    Private Sub ExitApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
 
         ' Application.Exit raises FormClosing on the open forms, and any of them can cancel it.
         Application.Exit()
@@ -236,26 +236,26 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Private Sub ArrangeCascade(ByVal sender As Object, ByVal e As EventArgs) Handles JH.Click
+    Private Sub ArrangeCascade(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem8.Click
 
         Me.LayoutMdi(MdiLayout.Cascade)
     End Sub
 
-    Private Sub ArrangeTileVertical(ByVal sender As Object, ByVal e As EventArgs) Handles KH.Click
+    Private Sub ArrangeTileVertical(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem9.Click
         Me.LayoutMdi(MdiLayout.TileVertical)
     End Sub
 
-    Private Sub ArrangeTileHorizontal(ByVal sender As Object, ByVal e As EventArgs) Handles LH.Click
+    Private Sub ArrangeTileHorizontal(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem10.Click
         Me.LayoutMdi(MdiLayout.TileHorizontal)
     End Sub
 
-    Private Sub ArrangeIcons(ByVal sender As Object, ByVal e As EventArgs) Handles FH.Click
+    Private Sub ArrangeIcons(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
 
         Me.LayoutMdi(MdiLayout.ArrangeIcons)
 
     End Sub
 
-    Private Sub CloseAllChildren(ByVal sender As Object, ByVal e As EventArgs) Handles GH.Click
+    Private Sub CloseAllChildren(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem5.Click
         Dim frmChild As Form
         ' MdiChildren returns an array, so closing children inside the loop does not change what
         ' is enumerated.

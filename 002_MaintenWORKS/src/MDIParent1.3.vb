@@ -11,7 +11,7 @@ Partial Public Class MDIParent1
     Friend WithEvents DataGridViewColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
 
 #Region "MAIN TREEVIEW"
-    Private Sub DeleteMachine(sender As System.Object, e As System.EventArgs) Handles TI.Click
+    Private Sub DeleteMachine(sender As System.Object, e As System.EventArgs) Handles MenuItem23.Click
         Dim intVarResult, intMacID As Integer
         Dim VarResult As System.Windows.Forms.DialogResult
         Dim SelNode1, MacAddNode As System.Windows.Forms.TreeNode
@@ -45,7 +45,7 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub AddMachine(sender As System.Object, e As System.EventArgs) Handles QI.Click
+    Private Sub AddMachine(sender As System.Object, e As System.EventArgs) Handles MenuItem21.Click
         Dim intVarResult As Integer
         Dim VarResult As System.Windows.Forms.DialogResult
         Dim SelNode1, MacAddNode As System.Windows.Forms.TreeNode
@@ -141,9 +141,9 @@ Partial Public Class MDIParent1
         Dim Tvimage As New System.Windows.Forms.ImageList
         Dim SP As String
 
-        ' Worked example: StartupPath "C:\App\bin" has its last backslash at index 6, so
-        ' Mid(ExecutablePath, 1, 6) gives "C:\App", the parent folder with no trailing backslash.
-        intAfm = Application.StartupPath.LastIndexOf("\")
+        ' Worked example: StartupPath "C:\App\bin" has its last separator at index 6, so
+        ' Mid(ExecutablePath, 1, 6) gives "C:\App", the parent folder with no trailing separator.
+        intAfm = Application.StartupPath.LastIndexOf(IO.Path.DirectorySeparatorChar)
 
         SP = Mid(Application.ExecutablePath, 1, intAfm)
 
@@ -170,7 +170,7 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub EditSuppliers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VI.Click
+    Private Sub EditSuppliers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
 
         Dim frmForn As New frmFornitori
         Dim VarResult As System.Windows.Forms.DialogResult
@@ -178,12 +178,30 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub OpenSpareParts(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WI.Click
+    Private Sub OpenSpareParts(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
 
         Dim frmRic As New frmRicambi
         Dim VarResult As System.Windows.Forms.DialogResult
         VarResult = frmRic.ShowDialog()
 
+    End Sub
+
+    ''' <summary>
+    ''' Tools menu: the units (marche) and the spare categories (categorie), the lists frmRicambi reads.
+    ''' </summary>
+    Private Sub OpenTableEditor(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem22.Click, MenuItem32.Click
+        Dim f As New GenericEdit
+        f.GenBindTable = If(sender Is MenuItem22, "marche", "categorie")
+        f.GenFormName = CType(sender, ToolStripMenuItem).Text
+        f.ShowDialog()
+        f.Dispose()
+    End Sub
+
+    Private Sub OpenMachineStates(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
+        Dim f As New frmMacState
+        f.StateMac_Id = MachineCodeBox.Text
+        f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub SparesCellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -439,7 +457,7 @@ Partial Public Class MDIParent1
         End If
     End Sub
 
-    Private Sub RenameNode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GK.Click
+    Private Sub RenameNode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem28.Click
         Dim nodoselezionato As System.Windows.Forms.TreeNode = AssetTree.GetNodeAt(AppDatabase.NodeX, AppDatabase.NodeY)
         AssetTree.SelectedNode = nodoselezionato
 
@@ -513,7 +531,7 @@ Partial Public Class MDIParent1
         Me.AssetTree.LabelEdit = False
     End Sub
 
-    Private Sub StartRenameNode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YI.Click
+    Private Sub StartRenameNode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click, MenuItem30.Click
         Dim MyCdCe As New SqlServerCe.SqlCeCommand
         Dim nodoselezionato As System.Windows.Forms.TreeNode = AssetTree.GetNodeAt(AppDatabase.NodeX, AppDatabase.NodeY)
         AssetTree.SelectedNode = nodoselezionato
@@ -551,7 +569,7 @@ Partial Public Class MDIParent1
         End If
     End Sub
 
-    Private Sub AddSpareToMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZM.Click
+    Private Sub AddSpareToMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         Dim frmR As frmRicambi
         Dim VarResult As System.Windows.Forms.DialogResult
         Dim RowAff As Integer
@@ -562,8 +580,8 @@ Partial Public Class MDIParent1
 
         With New Zoom
             .Bindtable = "Ricambi"
-            .FieldID = "IdRic"
-            .FieldDesc = "descroc"
+            .FieldID = "ric_id"
+            .FieldDesc = "ric_desc"
             .EditForm = "Ricambi"
             VarResult = .ShowDialog
             If VarResult = System.Windows.Forms.DialogResult.Yes Then
@@ -575,7 +593,7 @@ Partial Public Class MDIParent1
                 End If
 
 
-                AppDatabase.StrSQL = "INSERT INTO PartList (IDSPARELIST, IdList, IdMacchina, SpareComment) VALUES (" & AppDatabase.New_Ric_Mac & "," & CInt(.I.CurrentRow.Cells(0).Value) & "," & CInt(MachineCodeBox.Text) & ")"
+                AppDatabase.StrSQL = "INSERT INTO PartList (IDSPARELIST, IdList, IdMacchina) VALUES (" & AppDatabase.New_SpareList & "," & CInt(.I.CurrentRow.Cells(0).Value) & "," & CInt(MachineCodeBox.Text) & ")"
                 MyCdCe.Connection = AppDatabase.Cnn
                 MyCdCe.CommandText = AppDatabase.StrSQL
                 RowAff = MyCdCe.ExecuteNonQuery()
@@ -591,7 +609,7 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub RemoveSpareFromMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AN.Click
+    Private Sub RemoveSpareFromMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
 
         Dim MyCdCe As New SqlServerCe.SqlCeCommand
         Dim RowCount As Integer
@@ -605,7 +623,7 @@ Partial Public Class MDIParent1
 
         RowCount = CInt(MainGrid.CurrentRow.Cells(0).Value)
 
-        AppDatabase.StrSQL = "DELETE FROM PartList WHERE PartList.IdList = " & RowCount & "AND PartList.IdMacchina = " & CInt(MachineCodeBox.Text)
+        AppDatabase.StrSQL = "DELETE FROM PartList WHERE PartList.IdList = " & RowCount & " AND PartList.IdMacchina = " & CInt(MachineCodeBox.Text)
 
         MyCdCe.Connection = AppDatabase.Cnn
         MyCdCe.CommandText = AppDatabase.StrSQL
@@ -629,9 +647,9 @@ Partial Public Class MDIParent1
         Dim i As Integer
         i = strFileName.Length - 1
 
-        ' Walks back to the last backslash. "C:\App\tool.exe" gives "C:\App" with no trailing
-        ' backslash.
-        While strFileName.Substring(i, 1) <> "\" : i = i - 1
+        ' Walks back to the last directory separator. "C:\App\tool.exe" gives "C:\App" with no
+        ' trailing separator.
+        While strFileName.Substring(i, 1) <> IO.Path.DirectorySeparatorChar : i = i - 1
         End While
 
         strFileName = strFileName.Substring(0, i)
@@ -703,7 +721,7 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Private Sub SaveMachineClick(sender As System.Object, e As System.EventArgs) Handles WH.Click
+    Private Sub SaveMachineClick(sender As System.Object, e As System.EventArgs) Handles MenuItem15.Click, ToolButton6.Click
         SalvaMacchina()
     End Sub
 
@@ -715,7 +733,7 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub AddDivision(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OI.Click
+    Private Sub AddDivision(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
         Dim RepNew As Integer
 
         Me.MainTabs.SelectTab(1)

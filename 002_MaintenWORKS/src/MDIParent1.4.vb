@@ -3,7 +3,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class MDIParent1
     Inherits Form
 
-    Private Sub DeleteSelectedReparto(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteRepartoMenuItem.Click
+    Private Sub DeleteSelectedReparto(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem222.Click
         ' passo holds the last step reached and is shown in the error message to tell where
         ' the delete stopped.
         Dim passo As Integer = 0
@@ -94,7 +94,7 @@ Partial Public Class MDIParent1
 
 
             MainTabs.SelectTab(2)
-            MachineBindingSource.Filter = "IDMac=" & mac.IdMac & " AND PLANTNUM=" & AppDatabase.PlantNum
+            MachineBindingSource.Filter = "mac_id=" & mac.IdMac & " AND mac_stab=" & AppDatabase.PlantNum
             MaintenanceExecutionBindingSource.Filter = "IdMac=" & mac.IdMac.ToString
             DataTable1BindingSource.Filter = "IdMac=" & MachineCodeBox.Text
             PreviousMaintenanceBindingSource.Filter = "IdMac=" & MachineCodeBox.Text
@@ -112,7 +112,7 @@ Partial Public Class MDIParent1
         If TypeOf nodo.Tag Is Reparto Then
             Dim Rep As Reparto = nodo.Tag
             MainTabs.SelectTab(1)
-            DepartmentBindingSource.Filter = "IDREP=" & Rep.IdRep & " AND PLANTNUM=" & AppDatabase.PlantNum
+            DepartmentBindingSource.Filter = "Rep_id=" & Rep.IdRep & " AND Rep_stab=" & AppDatabase.PlantNum
 
         End If
         If TypeOf nodo.Tag Is Stabilimento Then
@@ -195,7 +195,7 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Private Sub AddPreventiveFromZoom(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddPreventiveButton.Click
+    Private Sub AddPreventiveFromZoom(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Dim cmd As New SqlCeCommand
         Dim ris As DialogResult
         Dim NewChild As New Zoom
@@ -239,7 +239,14 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Private Sub ShowAboutBox(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click
+    ''' <summary>
+    ''' Brings the main window to the front; MainForm_Load calls it once the copy is activated.
+    ''' </summary>
+    Private Sub AttivaForm()
+        Me.Activate()
+    End Sub
+
+    Private Sub ShowAboutBox(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         Dim f As New AboutBox
         f.ShowDialog()
         f.Dispose()
@@ -290,8 +297,8 @@ Partial Public Class MDIParent1
             ' Rows without a due date store DBNull here, and the view below hides them.
             Tabella.Columns(4).AllowDBNull = True
 
-            AppDatabase.StrSQL = "SELECT Id_MPrev, Titolo" & _
-                            " FROM MPREVTABLE WHERE Numero_Stabilimento=" & AppDatabase.PlantNum.ToString
+            AppDatabase.StrSQL = "SELECT mac_id, mac_desc" & _
+                            " FROM MACCHINE WHERE mac_stab=" & AppDatabase.PlantNum.ToString
             cmd.Connection = AppDatabase.Cnn
             cmd.CommandText = AppDatabase.StrSQL
             drPrev = cmd.ExecuteReader
@@ -299,8 +306,8 @@ Partial Public Class MDIParent1
             While drPrev.Read
 
                 idMac = drPrev(0)
-                AppDatabase.StrSQL = "SELECT Id_MPrev" & _
-                    " FROM MPREVMAC WHERE IdMac=" & idMac.ToString
+                AppDatabase.StrSQL = "SELECT MPREVTABLE.Id_MPrev, Titolo, Intervallo" & _
+                    " FROM MPREVMAC, MPREVTABLE WHERE MPREVMAC.Id_MPrev=MPREVTABLE.Id_MPrev AND IdMac=" & idMac.ToString
 
                 cmdMac.Connection = AppDatabase.Cnn
                 cmdMac.CommandText = AppDatabase.StrSQL
@@ -534,6 +541,59 @@ Partial Public Class MDIParent1
         End Try
 
     End Function
+    ''' <summary>
+    ''' The machine's latest state entry: returns its status (1 = working), and gives the state's daily
+    ''' hours (ProdUscita), its Codice (the STATUSWORKDAYS row) and the entry's date. With no entry it
+    ''' returns 0 and leaves the arguments as they were.
+    ''' </summary>
+    Public Function LastMacFuncState(ByRef WHours As Integer, ByVal MacID As Integer, ByRef SNum As Integer, ByRef StateDate As Date) As Integer
+        Return ReadMacState(WHours, MacID, SNum, StateDate, "")
+    End Function
+
+    ''' <summary>
+    ''' The state in force before the day of DataIniziale, that is the last working (1) or stopped (2)
+    ''' entry before it; entries of that day on are read by MacWorkHours2 itself. Returns its status;
+    ''' only a working state gives its daily hours and Codice.
+    ''' </summary>
+    Public Function PreviousMacFuncState(ByRef WorkHours As Integer, ByRef SNum As Integer, ByVal MacID As Integer, ByVal DataIniziale As Date) As Integer
+        Dim StateHours, StateNum As Integer
+        Dim State As Integer = ReadMacState(StateHours, MacID, StateNum, DataIniziale.Date, " AND ManutMacchina.IdMacStatus IN (1, 2) AND DataInizio<@Before")
+        If State = 1 Then
+            WorkHours = StateHours
+            SNum = StateNum
+        End If
+        Return State
+    End Function
+
+    Private Function ReadMacState(ByRef WHours As Integer, ByVal MacID As Integer, ByRef SNum As Integer, ByRef StateDate As Date, ByVal Condition As String) As Integer
+        Dim cmd As New SqlCeCommand
+        cmd.CommandText = "SELECT AssetState.Codice, ManutMacchina.DataInizio, ManutMacchina.IdMacStatus," & _
+         " AssetState.ProdUscita FROM ManutMacchina, AssetState WHERE" & _
+         " ManutMacchina.PlantNum=AssetState.PlantNum AND ManutMacchina.IdMacStatus=AssetState.Id AND" & _
+         " IdMac=@MacID" & Condition & " ORDER BY ID_MANUTMAC DESC"
+        cmd.Connection = AppDatabase.Cnn
+        cmd.Parameters.AddWithValue("@MacID", MacID)
+        If Condition <> "" Then cmd.Parameters.AddWithValue("@Before", StateDate)
+        Dim dr As SqlCeDataReader = cmd.ExecuteReader
+        If Not dr.Read Then Return 0
+        SNum = dr(0)
+        StateDate = dr(1)
+        WHours = dr(3)
+        Return dr(2)
+    End Function
+
+    ''' <summary>
+    ''' The hours still to work (Interval less HoursDone) at DailyHours a day, counted in days from
+    ''' today: 10 hours left at 8 a day fall due the day after tomorrow.
+    ''' </summary>
+    Public Function FutureDateCompute(ByVal DailyHours As Integer, ByVal HoursDone As Integer, ByVal Interval As Object) As String
+        Return CStr(Today.AddDays(Math.Ceiling((CInt(Interval) - HoursDone) / DailyHours)))
+    End Function
+
+    Public Function HourPassed2(ByVal Data1 As Date, ByVal Data2 As Date, ByVal WDays() As Boolean, ByVal WHours As Integer, Optional ByVal Interval As Integer = 0, Optional ByRef Mandueday As String = "") As Double
+        Return HourPassed(Data1, Data2, WDays, WHours, Interval, Mandueday)
+    End Function
+
     Public Function HourPassed(ByVal Data1 As Date, ByVal Data2 As Date, ByVal WDays() As Boolean, ByVal WHours As Integer, Optional ByVal Interval As Integer = 0, Optional ByRef Mandueday As String = "") As Double
         ' Purpose : counts the hours passed between two dates using the work daytime contained in a matrix parameter 'WorkDays' 
         ' Remark : this version is quicker because iterates for specified period not for total days

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Creates objects and forms by class name through reflection on the entry assembly.
+''' Creates objects and forms by class name through reflection on this assembly.
 ''' </summary>
 Public Class ObjectFinder
 
@@ -14,13 +14,13 @@ Public Class ObjectFinder
             ' currently executing assembly
             If objectName.LastIndexOf(".") = -1 Then
 
-                objectName = System.Reflection.Assembly.GetEntryAssembly.GetName.Name _
+                objectName = System.Reflection.Assembly.GetExecutingAssembly.GetName.Name _
                     & "." & objectName
             End If
 
             ' Returns Nothing for an unknown type. Any exception, including one from the
             ' constructor, also gives Nothing.
-            Return System.Reflection.Assembly.GetEntryAssembly.CreateInstance(objectName)
+            Return System.Reflection.Assembly.GetExecutingAssembly.CreateInstance(objectName)
 
         Catch ex As Exception
             Return Nothing

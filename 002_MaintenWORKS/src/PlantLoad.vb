@@ -49,6 +49,8 @@ Public Class PlantLoad
                 Else
                     RegResult = Reg.DialogResult
                 End If
+                ' Registration pointed CnMain at MaintenWORKS.sdf; the plants are listed from Manutenzione.sdf.
+                If MainConnect() = False Then Exit Sub
             End If
             ' This is also reached when PlantNum is not 0, and then RegResult keeps its earlier
             ' value.
@@ -64,12 +66,13 @@ Public Class PlantLoad
                 System.Environment.Exit(1)
             End If
 
-            PlantDataGrid.DataSource = BindingSource1
-
             ' Column 0 is the id that BtnPlantOpen_Click stores in PlantNum. Column 1 is the name,
             ' aliased as descrizione.
             StrSQL = "select Plant.id,Plant.name as 'descrizione' FROM Plant"
             PopulateGrid(StrSQL)
+            ' Bound once the BindingSource holds the table: Mono's grid makes no columns for a
+            ' data source set on the BindingSource after the binding.
+            PlantDataGrid.DataSource = BindingSource1
             With PlantDataGrid
                 .Columns(0).HeaderText = "N"
                 .Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.ColumnHeader
@@ -166,8 +169,8 @@ Public Class PlantLoad
         Me.Visible = False
         NewPlantName = InputBox(Resources.GetValue(ResourceName.PLANTNAMEQ), Resources.GetValue(ResourceName.USERINPUT))
 
-        sourceDB = Application.StartupPath & "\maint_DB_1000.sdf"
-        DBNuovo = Application.StartupPath & "\maint_DB_" & NewPlantSQL.ToString & ".sdf"
+        sourceDB = GetAppPath() & "\maint_DB_1000.sdf"
+        DBNuovo = GetAppPath() & "\maint_DB_" & NewPlantSQL.ToString & ".sdf"
 
 
         ' Yes keeps the existing file and only updates its name (NewDB True). No moves it to
@@ -181,7 +184,7 @@ Public Class PlantLoad
                 NewDB = True
             Else
                 Dim reply As MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.MSGDBEXREN) & "maint_DB_" & NewPlantSQL.ToString & ".sdf_redeleted", MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
-                outFile = Application.StartupPath & "\maint_DB_" & NewPlantSQL.ToString & ".sdf_redeleted"
+                outFile = GetAppPath() & "\maint_DB_" & NewPlantSQL.ToString & ".sdf_redeleted"
 
                 ' An existing backup is never overwritten. Creation stops here, before any file or
                 ' row has changed.

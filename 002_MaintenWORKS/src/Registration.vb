@@ -141,6 +141,15 @@ Public Class Registration
 
 
 
+    ''' <summary>
+    ''' Shows this dialog when the constructor left the copy not activated. True when the check
+    ''' could not run (Err), and PlantLoad then ends the program.
+    ''' </summary>
+    Public Function RegPlant() As Boolean
+        If Not (Err Or AppDatabase.x) Then ShowDialog()
+        Return Err
+    End Function
+
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
         Dim SN As String = "6500-98EF-C30A-6200"
 

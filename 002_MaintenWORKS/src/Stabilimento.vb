@@ -62,8 +62,10 @@ Public Class CalendarCell
     End Sub
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
 
-        ' Set the value of the editing control to the current cell value.
-        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' Set the value of the editing control to the current cell value. Under Mono the text-box
+        ' cell's own set-up would put its text box in place of the picker; there the grid hands the
+        ' picker its grid, style and value itself after this call.
+        If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
         ' The grid builds its editing control from EditType, so this cast matches the control
         ' it created.
         Dim ctl As AppAssets.CalendarEditingControl = CType(Me.DataGridView.EditingControl, AppAssets.CalendarEditingControl)

@@ -426,7 +426,7 @@ Partial Class frmFornitori
         Me.IndTextBox.AccessibleName = Nothing
         resources.ApplyResources(Me.IndTextBox, "IndTextBox")
         Me.IndTextBox.BackgroundImage = Nothing
-        Me.IndTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RecordSource, "For_ind", True))
+        Me.IndTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RecordSource, "For_indir", True))
         Me.IndTextBox.Font = Nothing
         Me.IndTextBox.Name = "IndTextBox"
         '
@@ -565,7 +565,7 @@ Partial Class frmFornitori
         Me.CostruttoreCheckBox.AccessibleName = Nothing
         resources.ApplyResources(Me.CostruttoreCheckBox, "CostruttoreCheckBox")
         Me.CostruttoreCheckBox.BackgroundImage = Nothing
-        Me.CostruttoreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.RecordSource, "For_costruttore", True))
+        Me.CostruttoreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RecordSource, "For_costruttore", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CostruttoreCheckBox.Font = Nothing
         Me.CostruttoreCheckBox.Name = "CostruttoreCheckBox"
         Me.CostruttoreCheckBox.UseVisualStyleBackColor = True

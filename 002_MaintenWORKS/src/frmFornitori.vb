@@ -25,7 +25,8 @@ Public Class frmFornitori
         Dim AChoise As Boolean = CheckSaveORQuit()
         Inserimento = True
         AddNewButton.Enabled = False
-        Me.RecordSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row, so it is moved to the new one.
+        Me.RecordSource.Position = Me.RecordSource.IndexOf(Me.RecordSource.AddNew())
         ' AddNew already counts the new row, so with 12 suppliers this shows 13.
         IdTextBox.Text = RecordSource.Count
         ExitButton.Enabled = False
@@ -47,7 +48,8 @@ Public Class frmFornitori
     Public Sub SalvaRiga()
         AddNewButton.Enabled = True
         ' EndEdit commits the edit in the bound controls to the row; without it Update would not
-        ' see the current edit.
+        ' see the current edit. Under Mono EndEdit writes no box into the row, validation does.
+        Me.ValidateChildren()
         Me.RecordSource.EndEdit()
         Dim Aret As Integer = Me.TableAdapter.Update(Me.DataSet.Fornitori)
         FlagModUpdate = True
@@ -63,8 +65,8 @@ Public Class frmFornitori
             MoveFirstButton.Enabled = True
         Catch ex As Exception
             ' Contains gives a Boolean, and converting True to Integer yields -1, so the message
-            ' shows only when the error text names For_desc.
-            Dim Aapp As Integer = ex.Message.Contains("For_desc") ' Description duplicated
+            ' shows only when the error text names For_desc, in whatever case.
+            Dim Aapp As Integer = ex.Message.ToLower.Contains("for_desc") ' Description duplicated
             If Aapp = -1 Then
                 MsgBox(Resources.GetValue(ResourceName.MSGINSDESCSUPP), MsgBoxStyle.Critical, Resources.GetValue(ResourceName.AVVISO))
             End If
@@ -96,7 +98,14 @@ Public Class frmFornitori
     Private Function CheckSaveORQuit() As Boolean
         ' GetChanges returns Nothing when no row was added, changed or deleted, so the user is
         ' asked nothing. True comes back only after a save; answering No leaves the changes
-        ' pending.
+        ' pending. The box being edited is committed first (under Mono EndEdit alone does not),
+        ' so a changed row counts.
+        If Me.ActiveControl IsNot Nothing Then
+            For Each BoxBinding As Binding In Me.ActiveControl.DataBindings
+                BoxBinding.WriteValue()
+            Next
+        End If
+        Me.RecordSource.EndEdit()
         If Me.DataSet.Fornitori.GetChanges() Is Nothing Then
             Return False
         Else
@@ -128,8 +137,8 @@ Public Class frmFornitori
     ' Select with filter
     Private Sub FilterTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterTextBox.TextChanged
         ' Quotes are doubled so a typed ' cannot close the string literal in the filter
-        ' expression.
-        RecordSource.Filter = "For_ID Like '%" + FilterTextBox.Text.Replace("'", "''") + "%'"
+        ' expression. Like needs text, so the number id is compared as text.
+        RecordSource.Filter = "Convert(For_ID, 'System.String') Like '%" + FilterTextBox.Text.Replace("'", "''") + "%'"
     End Sub
 
 	Private Sub RefmecEmailTextBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefmecEmailTextBox.DoubleClick

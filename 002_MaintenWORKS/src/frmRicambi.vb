@@ -167,14 +167,14 @@ Public Class frmRicambi
 
     End Sub
 
-    Private Sub DataTable2GridView_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub DataTable2GridView_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataTable2GridView.DefaultValuesNeeded
         Dim MyRow = e.Row
         MyRow.Cells(0).Value = AppDatabase.New_Mov()
         MyRow = Nothing
 
     End Sub
 
-    Private Sub DataTable2GridView_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataTable2GridView_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataTable2GridView.RowEnter
         If e.ColumnIndex = 2 Then
 
         End If
@@ -587,7 +587,7 @@ Public Class frmRicambi
 
         SpareDescSecondTextBox.Text = AppDatabase.DescCostruttore(SupplierIdTextBoxButton.Text)
 
-        MarcaLabel.Text = ReturnDesc(MarcaTextBoxButton.Text, "Costruttori", "For_id", "For_desc", Stat)
+        MarcaLabel.Text = ReturnDesc(MarcaTextBoxButton.Text, "Fornitori", "For_id", "For_desc", Stat)
         If Stat = False Then MarcaLabel.Text = ""
     End Sub
 

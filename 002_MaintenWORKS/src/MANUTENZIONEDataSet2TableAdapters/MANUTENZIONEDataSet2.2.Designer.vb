@@ -124,11 +124,11 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
             tableMapping.SourceTable = "FORNITORI_RICAMBI"
             tableMapping.DataSetTable = "Fornitori_Ricambi"
-            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("IDCRICAMBIO_FORNITURA", "IDCRICAMBIO_FORNITURA")
-            tableMapping.ColumnMappings.Add("IDCFORNITORE", "IDCFORNITORE")
-            tableMapping.ColumnMappings.Add("IDCRICAMBIO", "IDCRICAMBIO")
-            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("ARTICOLO", "ARTICOLO")
-            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("RIFERIMENTO", "RIFERIMENTO")
+            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("IDCRICAMBIO_FORNITURA", "ricfor_id")
+            tableMapping.ColumnMappings.Add("IDCFORNITORE", "for_id")
+            tableMapping.ColumnMappings.Add("IDCRICAMBIO", "ric_id")
+            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("ARTICOLO", "for_cod")
+            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("RIFERIMENTO", "for_desc")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection

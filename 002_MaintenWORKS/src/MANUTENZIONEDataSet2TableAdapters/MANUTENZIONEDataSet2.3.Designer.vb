@@ -121,14 +121,14 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "WorkDays"
-            tableMapping.ColumnMappings.Add("ID", "ID")
-            tableMapping.ColumnMappings.Add("Mon", "Mon")
-            tableMapping.ColumnMappings.Add("Tue", "Tue")
-            tableMapping.ColumnMappings.Add("Wed", "Wed")
-            tableMapping.ColumnMappings.Add("Thu", "Thu")
-            tableMapping.ColumnMappings.Add("Fri", "Fri")
-            tableMapping.ColumnMappings.Add("Sat", "Sat")
-            tableMapping.ColumnMappings.Add("Sun", "Sun")
+            tableMapping.ColumnMappings.Add("ID", "wd_sm_id")
+            tableMapping.ColumnMappings.Add("Mon", "wd_lun")
+            tableMapping.ColumnMappings.Add("Tue", "wd_mar")
+            tableMapping.ColumnMappings.Add("Wed", "wd_mer")
+            tableMapping.ColumnMappings.Add("Thu", "wd_gio")
+            tableMapping.ColumnMappings.Add("Fri", "wd_ven")
+            tableMapping.ColumnMappings.Add("Sat", "wd_sab")
+            tableMapping.ColumnMappings.Add("Sun", "wd_dom")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
@@ -396,8 +396,8 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "ManuPrev"
-            tableMapping.ColumnMappings.Add("ManPrevID", "ManPrevID")
-            tableMapping.ColumnMappings.Add("ManPrevDesc", "ManPrevDesc")
+            tableMapping.ColumnMappings.Add("ManPrevID", "MPrev_id")
+            tableMapping.ColumnMappings.Add("ManPrevDesc", "MPrev_desc")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection

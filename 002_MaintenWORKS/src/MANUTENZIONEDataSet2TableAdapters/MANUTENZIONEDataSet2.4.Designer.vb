@@ -124,12 +124,12 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "MPrevExec"
             tableMapping.DataSetTable = "MPrevExec"
-            tableMapping.ColumnMappings.Add("MPEX_ID", "MPEX_ID")
-            tableMapping.ColumnMappings.Add("MPEX_MP_ID", "MPEX_MP_ID")
-            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_UTEX_ID", "MPEX_UTEX_ID")
-            tableMapping.ColumnMappings.Add("MPEX_UTEX_AZ_ID", "MPEX_UTEX_AZ_ID")
-            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_OBB", "MPEX_TU_ID_OBB")
-            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_CODL", "MPEX_TU_ID_CODL")
+            tableMapping.ColumnMappings.Add("MPEX_ID", "mpex_id")
+            tableMapping.ColumnMappings.Add("MPEX_MP_ID", "mpex_macman_id")
+            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_UTEX_ID", "mpex_team")
+            tableMapping.ColumnMappings.Add("MPEX_UTEX_AZ_ID", "mpex_spares")
+            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_OBB", "mpex_smid_start")
+            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_CODL", "mpex_smid_stop")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection

@@ -121,13 +121,13 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
             tableMapping.SourceTable = "Ricambi"
             tableMapping.DataSetTable = "Ricambi"
-            tableMapping.ColumnMappings.Add("ID", "ID")
-            tableMapping.ColumnMappings.Add("Codice", "Codice")
-            tableMapping.ColumnMappings.Add("Peso", "Peso")
-            tableMapping.ColumnMappings.Add("IN_Giacenza", "IN_Giacenza")
-            tableMapping.ColumnMappings.Add("Prezzo", "Prezzo")
-            tableMapping.ColumnMappings.Add("IN_Scorta", "IN_Scorta")
-            tableMapping.ColumnMappings.Add("IffUnidentifiable", "IffUnidentifiable")
+            tableMapping.ColumnMappings.Add("ID", "ric_id")
+            tableMapping.ColumnMappings.Add("Codice", "ric_desc")
+            tableMapping.ColumnMappings.Add("Peso", "ric_codint")
+            tableMapping.ColumnMappings.Add("IN_Giacenza", "ric_um")
+            tableMapping.ColumnMappings.Add("Prezzo", "ric_marca")
+            tableMapping.ColumnMappings.Add("IN_Scorta", "ric_partnum")
+            tableMapping.ColumnMappings.Add("IffUnidentifiable", "ric_categ")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection

@@ -43,6 +43,39 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        ''' <summary>
+        ''' The open plant's database, the one AppDatabase.Collegamento opened.
+        ''' </summary>
+        Public ReadOnly Property MANUTENZIONEConnectionString() As String
+            Get
+                Return Global.MaintenWORKS.AppDatabase.MANUTENZIONEConnectionString
+            End Get
+        End Property
+
+        Public ReadOnly Property M0ConnectionString() As String
+            Get
+                Return Global.MaintenWORKS.AppDatabase.MANUTENZIONEConnectionString
+            End Get
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property SelectStr() As String
+            Get
+                Return CType(Me("SelectStr"), String)
+            End Get
+            Set
+                Me("SelectStr") = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Sets the user setting called name, saved with the others at exit.
+        ''' </summary>
+        Public Sub SetUserOverride(ByVal name As String, ByVal value As String)
+            Me(name) = value
+        End Sub
     End Class
 End Namespace
 

@@ -1,0 +1,104 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Zoom
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Zoom))
+        Me.I = New System.Windows.Forms.DataGridView()
+        Me.PickButton = New System.Windows.Forms.Button()
+        Me.EditButton = New System.Windows.Forms.Button()
+        Me.ExitButton = New System.Windows.Forms.Button()
+        CType(Me.I, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'I
+        '
+        Me.I.AllowUserToAddRows = False
+        Me.I.AllowUserToDeleteRows = False
+        Me.I.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.I.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.I.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.I.Location = New System.Drawing.Point(12, 12)
+        Me.I.MultiSelect = False
+        Me.I.Name = "I"
+        Me.I.ReadOnly = True
+        Me.I.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.I.Size = New System.Drawing.Size(396, 300)
+        Me.I.TabIndex = 0
+        '
+        'PickButton
+        '
+        Me.PickButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.PickButton.Location = New System.Drawing.Point(12, 322)
+        Me.PickButton.Name = "PickButton"
+        Me.PickButton.Size = New System.Drawing.Size(90, 26)
+        Me.PickButton.TabIndex = 1
+        resources.ApplyResources(Me.PickButton, "PickButton")
+        Me.PickButton.UseVisualStyleBackColor = True
+        '
+        'EditButton
+        '
+        Me.EditButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.EditButton.Location = New System.Drawing.Point(108, 322)
+        Me.EditButton.Name = "EditButton"
+        Me.EditButton.Size = New System.Drawing.Size(90, 26)
+        Me.EditButton.TabIndex = 2
+        resources.ApplyResources(Me.EditButton, "EditButton")
+        Me.EditButton.UseVisualStyleBackColor = True
+        '
+        'ExitButton
+        '
+        Me.ExitButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.ExitButton.Location = New System.Drawing.Point(318, 322)
+        Me.ExitButton.Name = "ExitButton"
+        Me.ExitButton.Size = New System.Drawing.Size(90, 26)
+        Me.ExitButton.TabIndex = 3
+        resources.ApplyResources(Me.ExitButton, "ExitButton")
+        Me.ExitButton.UseVisualStyleBackColor = True
+        '
+        'Zoom
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.ExitButton
+        Me.ClientSize = New System.Drawing.Size(420, 360)
+        Me.Controls.Add(Me.ExitButton)
+        Me.Controls.Add(Me.EditButton)
+        Me.Controls.Add(Me.PickButton)
+        Me.Controls.Add(Me.I)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Zoom"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        CType(Me.I, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents I As System.Windows.Forms.DataGridView
+    Friend WithEvents PickButton As System.Windows.Forms.Button
+    Friend WithEvents EditButton As System.Windows.Forms.Button
+    Friend WithEvents ExitButton As System.Windows.Forms.Button
+End Class

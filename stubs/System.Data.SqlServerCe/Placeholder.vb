@@ -1,4 +1,0 @@
-Namespace System.Data.SqlServerCe
-    Friend Class Placeholder
-    End Class
-End Namespace

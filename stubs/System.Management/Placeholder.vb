@@ -1,4 +1,0 @@
-Namespace System.Management
-    Friend Class Placeholder
-    End Class
-End Namespace

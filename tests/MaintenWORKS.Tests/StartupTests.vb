@@ -1,0 +1,182 @@
+''' <summary>
+''' Start-up: the activation dialog (Registration, shown by RegPlant) and the plant chooser (PlantLoad).
+''' No test makes or stores a valid serial; the chooser's tests start behind the check, from the
+''' state a successful check leaves (x = True, RegResult = Yes).
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class StartupTests
+
+    <SetUp>
+    Public Sub SetUp()
+        Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("it-IT")
+        AppDatabase.x = False
+        AppDatabase.RegResult = DialogResult.None
+        AppDatabase.PlantNum = 0
+        TestDialogs.Answer()
+    End Sub
+
+    <TearDown>
+    Public Sub TearDown()
+        If AppDatabase.CnMain IsNot Nothing Then AppDatabase.CnMain.Close()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Close()
+        Next
+    End Sub
+
+    Private Shared Function Ctl(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True).Single
+    End Function
+
+    ' Calls RegPlant as PlantLoad does, and runs act on the dialog once it is shown.
+    Private Shared Function RegPlantDriven(ByVal reg As Registration, ByVal act As Action) As Boolean
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               If Not reg.Visible Then Return
+                               t.Stop()
+                               act()
+                           End Sub
+        t.Start()
+        Try
+            Return reg.RegPlant()
+        Finally
+            t.Dispose()
+        End Try
+    End Function
+
+    Private Shared Sub StoreRegCode(ByVal code As String)
+        Using cn As New System.Data.SqlServerCe.SqlCeConnection("Data Source=" & AppDatabase.GetAppPath() & "\Data\MaintenWORKS.sdf")
+            cn.Open()
+            Dim cmd As New System.Data.SqlServerCe.SqlCeCommand("UPDATE Business SET RegCode = @code", cn)
+            cmd.Parameters.AddWithValue("@code", code)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub NotActivatedCopyShowsTheDialogAndRefusesAWrongSerial()
+        Dim reg As New Registration
+        Dim shownId As String = Nothing
+        Dim err = RegPlantDriven(reg, Sub()
+                                          shownId = Ctl(reg, "InstallID").Text
+                                          For Each box In {"TextBox2", "TextBox3", "TextBox4", "TextBox5"}
+                                              Ctl(reg, box).Text = "ZZZZ"
+                                          Next
+                                          CType(Ctl(reg, "OK_Button"), Button).PerformClick()
+                                      End Sub)
+        Assert.That(err, [Is].False)
+        Assert.That(shownId, Does.Match("^(\d+-)+\d+$"))
+        Assert.That(reg.DialogResult, [Is].EqualTo(DialogResult.No))
+        Assert.That(AppDatabase.x, [Is].False)
+        Assert.That(TestDialogs.Seen, [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub CancelEndsWithNo()
+        Dim reg As New Registration
+        Dim err = RegPlantDriven(reg, Sub() CType(Ctl(reg, "Cancel_Button"), Button).PerformClick())
+        Assert.That(err, [Is].False)
+        Assert.That(reg.DialogResult, [Is].EqualTo(DialogResult.No))
+        Assert.That(AppDatabase.x, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub StoredCodeThatDoesNotMatchIsRefused()
+        StoreRegCode("ZZZZZZZZZZZZZZZZ")
+        Try
+            TestDialogs.Answer(DialogResult.OK)
+            Dim reg As New Registration
+            Assert.That(TestDialogs.Seen, [Is].EqualTo({Resources.GetValue(ResourceName.ERRORE) & "|" & Resources.GetValue(ResourceName.MSGSNINVALID)}))
+            Assert.That(AppDatabase.x, [Is].False)
+            Dim shown As Boolean = False
+            RegPlantDriven(reg, Sub()
+                                    shown = True
+                                    CType(Ctl(reg, "Cancel_Button"), Button).PerformClick()
+                                End Sub)
+            Assert.That(shown, [Is].True)
+        Finally
+            AppDatabase.CnMain.Close()
+            StoreRegCode("")
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub ActivationLanguageButtonsSwitchTexts()
+        Dim reg As New Registration
+        reg.Show()
+        Dim instructions = Ctl(reg, "LInstr")
+        Dim italian = instructions.Text
+        CType(Ctl(reg, "Button4"), Button).PerformClick()
+        Assert.That(Threading.Thread.CurrentThread.CurrentUICulture.Name, [Is].EqualTo("en-US"))
+        Assert.That(instructions.Text, [Is].EqualTo(Resources.GetValue(ResourceName.ACTIVINSTRUCTIONS).Replace("{%actcode}", "")))
+        Assert.That(instructions.Text, [Is].Not.EqualTo(italian))
+        Assert.That(reg.Text, [Is].EqualTo(Resources.GetValue(ResourceName.ACTIVATION)))
+        CType(Ctl(reg, "Button3"), Button).PerformClick()
+        Assert.That(instructions.Text, [Is].EqualTo(italian))
+    End Sub
+
+    Private Shared Function ShowChooser() As PlantLoad
+        AppDatabase.x = True
+        AppDatabase.RegResult = DialogResult.Yes
+        Dim chooser As New PlantLoad
+        chooser.Show()
+        Return chooser
+    End Function
+
+    ' First start behind a successful check: the list comes from the main database (Manutenzione.sdf),
+    ' not from the registration data that the Registration constructor opened.
+    <Test>
+    Public Sub ChooserListsThePlantsAtFirstStart()
+        TestDatabase.Clear()
+        Try
+            TestDatabase.NewPlant("First plant")
+            TestDatabase.NewPlant("Second plant")
+            AppDatabase.PlantNum = 0
+            Dim grid = CType(Ctl(ShowChooser(), "PlantDGV"), DataGridView)
+            Assert.That(grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)), [Is].EqualTo({"First plant", "Second plant"}))
+            Assert.That(TestDialogs.Seen, [Is].Empty)
+        Finally
+            TestDatabase.Clear()
+        End Try
+    End Sub
+
+    ' An exception in a form's event that nothing catches (Mono then ends the message loops still to come).
+    Private ReadOnly Errors As New List(Of String)
+    Private Sub Unhandled(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Errors.Add(e.Exception.ToString)
+    End Sub
+
+    <Test>
+    Public Sub ChooserOpensTheChosenPlant()
+        TestDatabase.Clear()
+        Try
+            TestDatabase.NewPlant("First plant")
+            Dim id = TestDatabase.NewPlant("Second plant")
+            Dim chooser = ShowChooser()
+            Dim grid = CType(Ctl(chooser, "PlantDGV"), DataGridView)
+            grid.CurrentCell = grid.Rows(1).Cells(0)
+            AddHandler Application.ThreadException, AddressOf Unhandled
+            CType(Ctl(chooser, "BtnPlantOpen"), Button).PerformClick()
+            Assert.That(Errors, [Is].Empty)
+            Assert.That(AppDatabase.PlantNum, [Is].EqualTo(id))
+            Assert.That(TestDialogs.Seen, [Is].Empty)
+            Assert.That(Application.OpenForms.OfType(Of MDIParent1).Single.Visible, [Is].True)
+        Finally
+            RemoveHandler Application.ThreadException, AddressOf Unhandled
+            TestDatabase.Clear()
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub ChooserLanguageButtonsSwitchTexts()
+        ' Reopened from the main window: no check runs.
+        AppDatabase.PlantNum = 1
+        Dim chooser = ShowChooser()
+        CType(Ctl(chooser, "Button4"), Button).PerformClick()
+        Dim english = chooser.Text
+        Assert.That(english, [Is].EqualTo(Resources.GetValue(ResourceName.FTSELPLANT)))
+        CType(Ctl(chooser, "Button3"), Button).PerformClick()
+        Assert.That(chooser.Text, [Is].EqualTo(Resources.GetValue(ResourceName.FTSELPLANT)))
+        Assert.That(chooser.Text, [Is].Not.EqualTo(english))
+        Assert.That(CType(Ctl(chooser, "PlantDGV"), DataGridView).Columns(1).HeaderText, [Is].EqualTo(Resources.GetValue(ResourceName.DESCRIZIONE)))
+    End Sub
+End Class
