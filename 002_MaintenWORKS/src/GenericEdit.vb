@@ -21,12 +21,13 @@ Public Class GenericEdit
 
     Private Sub GenericEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        'Aggancio la griglia al BindingSource
-        GenericDgv.DataSource = SourceTable
         'Imposto la stringa di comando SQL
         StrSQL = "SELECT * FROM " & GenBindTable
         'Eseguo la query verso il database
         QueryDatabase(StrSQL)
+        'Aggancio la griglia al BindingSource (after the query: under Mono the grid makes its
+        'columns only when it is bound)
+        GenericDgv.DataSource = SourceTable
         For I = 0 To GenericDgv.ColumnCount - 1
             With GenericDgv.Columns(I)
                 'Copio l'header dalla stringa corrispondente
@@ -38,6 +39,10 @@ Public Class GenericEdit
         Me.Text = GenFormName
         ' IDs are assigned by GenADD_Click, so users cannot edit them.
         GenericDgv.Columns(0).ReadOnly = True
+        ' Mono's grid never raises RowValidating; there leaving the row runs the same check.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            AddHandler GenericDgv.RowLeave, Sub(s, ev) GenericDGV_RowValidating(s, New DataGridViewCellCancelEventArgs(ev.ColumnIndex, ev.RowIndex))
+        End If
 
     End Sub
     Private Sub QueryDatabase(ByVal strTableName As String)

@@ -968,14 +968,14 @@ Partial Class MDIParent1
         'ReportColumn8
         '
         Me.ReportColumn8.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
-        Me.ReportColumn8.DataPropertyName = "ENTE"
+        Me.ReportColumn8.DataPropertyName = "MPrev_id"
         resources.ApplyResources(Me.ReportColumn8, "ReportColumn8")
         Me.ReportColumn8.Name = "ReportColumn8"
         Me.ReportColumn8.ReadOnly = True
         '
         'ReportColumn9
         '
-        Me.ReportColumn9.DataPropertyName = "COGNOME"
+        Me.ReportColumn9.DataPropertyName = "MPrev_desc"
         resources.ApplyResources(Me.ReportColumn9, "ReportColumn9")
         Me.ReportColumn9.Name = "ReportColumn9"
         Me.ReportColumn9.ReadOnly = True

@@ -575,11 +575,14 @@ Partial Public Class MDIParent1
         cmd.Parameters.AddWithValue("@MacID", MacID)
         If Condition <> "" Then cmd.Parameters.AddWithValue("@Before", StateDate)
         Dim dr As SqlCeDataReader = cmd.ExecuteReader
-        If Not dr.Read Then Return 0
-        SNum = dr(0)
-        StateDate = dr(1)
-        WHours = dr(3)
-        Return dr(2)
+        ReadMacState = 0
+        If dr.Read Then
+            SNum = dr(0)
+            StateDate = dr(1)
+            WHours = dr(3)
+            ReadMacState = dr(2)
+        End If
+        dr.Close()
     End Function
 
     ''' <summary>
@@ -590,6 +593,9 @@ Partial Public Class MDIParent1
         Return CStr(Today.AddDays(Math.Ceiling((CInt(Interval) - HoursDone) / DailyHours)))
     End Function
 
+    ''' <summary>
+    ''' HourPassed under the name MacWorkHours2 calls.
+    ''' </summary>
     Public Function HourPassed2(ByVal Data1 As Date, ByVal Data2 As Date, ByVal WDays() As Boolean, ByVal WHours As Integer, Optional ByVal Interval As Integer = 0, Optional ByRef Mandueday As String = "") As Double
         Return HourPassed(Data1, Data2, WDays, WHours, Interval, Mandueday)
     End Function

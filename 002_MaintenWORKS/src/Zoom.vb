@@ -1,5 +1,3 @@
-Imports System.Data.SqlServerCe
-
 ''' <summary>
 ''' Lookup dialog: lists FieldID and FieldDesc of Bindtable. Picking a row answers Yes and leaves
 ''' it as the grid's current row, with the ID in cell 0 and the description in cell 1.
@@ -30,7 +28,7 @@ Public Class Zoom
 
     Private Sub QueryDatabase()
         ' The table and the field names are identifiers, so they are written into the command.
-        Dim DBAdapter As New SqlCeDataAdapter("SELECT " & FieldID & ", " & FieldDesc & " FROM " & Bindtable, Cnn)
+        Dim DBAdapter As New SqlServerCe.SqlCeDataAdapter("SELECT " & FieldID & ", " & FieldDesc & " FROM " & Bindtable, Cnn)
         ZoomTable.Clear()
         DBAdapter.Fill(ZoomTable)
         I.DataSource = ZoomTable

@@ -49,6 +49,7 @@ Public Class frmFornitori
         AddNewButton.Enabled = True
         ' EndEdit commits the edit in the bound controls to the row; without it Update would not
         ' see the current edit. Under Mono EndEdit writes no box into the row, validation does.
+        CommitEditedBox()
         Me.ValidateChildren()
         Me.RecordSource.EndEdit()
         Dim Aret As Integer = Me.TableAdapter.Update(Me.DataSet.Fornitori)
@@ -94,17 +95,24 @@ Public Class frmFornitori
         CheckSaveORQuit()
 	End Sub
 
+    ' Under Mono EndEdit writes no box into the row: the box the user changed is written here, as
+    ' leaving it would do.
+    Private Sub CommitEditedBox()
+        Dim EditedBox As TextBoxBase = TryCast(Me.ActiveControl, TextBoxBase)
+        If EditedBox IsNot Nothing AndAlso EditedBox.Modified Then
+            EditedBox.Modified = False
+            For Each BoxBinding As Binding In EditedBox.DataBindings
+                BoxBinding.WriteValue()
+            Next
+        End If
+    End Sub
+
     ' Check XSave before New, Update, Delete, Move
     Private Function CheckSaveORQuit() As Boolean
         ' GetChanges returns Nothing when no row was added, changed or deleted, so the user is
         ' asked nothing. True comes back only after a save; answering No leaves the changes
-        ' pending. The box being edited is committed first (under Mono EndEdit alone does not),
-        ' so a changed row counts.
-        If Me.ActiveControl IsNot Nothing Then
-            For Each BoxBinding As Binding In Me.ActiveControl.DataBindings
-                BoxBinding.WriteValue()
-            Next
-        End If
+        ' pending. The box being edited is committed first, so a changed row counts.
+        CommitEditedBox()
         Me.RecordSource.EndEdit()
         If Me.DataSet.Fornitori.GetChanges() Is Nothing Then
             Return False

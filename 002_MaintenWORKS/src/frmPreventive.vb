@@ -1,5 +1,3 @@
-Imports System.Data.SqlServerCe
-
 ''' <summary>
 ''' Editor of the open plant's preventive-maintenance plans (MPREVTABLE). A caller may narrow
 ''' OpenMPrevView to one plan with a filter before ShowDialog. Exit answers Yes when at least one
@@ -10,7 +8,7 @@ Public Class frmPreventive
     'Creo la DataTable dei piani
     Dim PlanTable As New DataTable()
     ' Creo il data adapter
-    Dim DBAdapter As SqlCeDataAdapter
+    Dim DBAdapter As SqlServerCe.SqlCeDataAdapter
 
     Dim ModSaveFlag As Boolean = False
 
@@ -21,10 +19,10 @@ Public Class frmPreventive
         IntervalLabel.Text = GetValue(ResourceName.MAXHOURS)
         AddNewButton.Text = GetValue(ResourceName.NUOVO)
 
-        DBAdapter = New SqlCeDataAdapter("SELECT * FROM MPREVTABLE WHERE Numero_Stabilimento = @PlantNum", Cnn)
+        DBAdapter = New SqlServerCe.SqlCeDataAdapter("SELECT * FROM MPREVTABLE WHERE Numero_Stabilimento = @PlantNum", Cnn)
         DBAdapter.SelectCommand.Parameters.AddWithValue("@PlantNum", AppDatabase.PlantNum)
         ' Il Command Builder prepara INSERT e UPDATE per il salvataggio
-        Dim CmdBuild As New SqlCeCommandBuilder(DBAdapter)
+        Dim CmdBuild As New SqlServerCe.SqlCeCommandBuilder(DBAdapter)
         DBAdapter.Fill(PlanTable)
         ' The caller's filter, if any, applies as soon as the table is the source.
         OpenMPrevView.DataSource = PlanTable
@@ -38,7 +36,7 @@ Public Class frmPreventive
         ' AddNew first ends the plan added before, so that new rows not saved yet count too; plan
         ' ids run across all plants.
         Dim NewPlan As DataRowView = OpenMPrevView.AddNew()
-        Dim cmd As New SqlCeCommand("SELECT MAX(Id_MPrev) FROM MPREVTABLE", Cnn)
+        Dim cmd As New SqlServerCe.SqlCeCommand("SELECT MAX(Id_MPrev) FROM MPREVTABLE", Cnn)
         Dim MaxId As Integer = Math.Max(Val(cmd.ExecuteScalar.ToString), Val(PlanTable.Compute("MAX(Id_MPrev)", "").ToString))
         NewPlan("Id_MPrev") = MaxId + 1
         NewPlan("Numero_Stabilimento") = AppDatabase.PlantNum

@@ -7,8 +7,6 @@ Public Class DataSetTests
 
     <SetUp>
     Public Sub SetUp()
-        AppDatabase.x = True
-        AppDatabase.RegResult = DialogResult.Yes
         TestDatabase.NewPlant()
     End Sub
 
@@ -31,7 +29,6 @@ Public Class DataSetTests
         Sql("INSERT INTO MPREVTABLE (Id_MPrev, Titolo, Numero_Stabilimento, Intervallo) VALUES (3, 'Lubrificazione', 1, 30), (5, 'Senza macchine', 1, 30)")
         Sql("INSERT INTO MPREVMAC (IDMPREVMAC, IDMPREV, IDMAC, TYPE) VALUES (1, 3, 7, 0)")
         Sql("INSERT INTO tbl_macstatus VALUES (1, 'In marcia', 1), (2, 'Fermo', 0)")
-        Sql("INSERT INTO Stabilimento VALUES (1, 'Stabilimento 1')")
         Dim main As New MDIParent1
         Dim ds = CType(GetType(MDIParent1).GetProperty("DataSet1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), MANUTENZIONEDataSet2)
         Try

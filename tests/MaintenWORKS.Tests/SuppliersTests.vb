@@ -100,8 +100,10 @@ Public Class SuppliersTests
     <Test>
     Public Sub BrowsingAwayFromAChangedRowAsksToSave_YesSavesIt()
         Dim f = OpenRegister()
-        f.ActiveControl = Ctl(f, "DescTextBox")
-        Ctl(f, "DescTextBox").Text = "Alfa Srl"
+        Dim box = CType(Ctl(f, "DescTextBox"), TextBox)
+        f.ActiveControl = box
+        box.Text = "Alfa Srl"
+        box.Modified = True
         TestDialogs.Answer(DialogResult.Yes)
         Press(f, "MoveNextButton")
         Assert.That(TestDialogs.Seen.Single, Does.EndWith("|" & Resources.GetValue(ResourceName.MSGQSAVEMOD)))

@@ -22,6 +22,7 @@ Public Class ZoomTests
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             f.Close()
         Next
+        StopWaiting()
         TestDatabase.Clear()
     End Sub
 
@@ -39,6 +40,7 @@ Public Class ZoomTests
     ''' </summary>
     Friend Shared Sub WhenShown(Of T As Form)(ByVal answer As Action(Of T))
         Dim tm As New Timer With {.Interval = 50}
+        Waiting.Add(tm)
         AddHandler tm.Tick, Sub()
                                 Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
                                 If f Is Nothing Then Return
@@ -54,6 +56,16 @@ Public Class ZoomTests
     End Sub
 
     Friend Shared Failure As Exception
+    Private Shared ReadOnly Waiting As New List(Of Timer)
+
+    ''' <summary>Drops the answers that no dialog took, so that they do not reach the next test.</summary>
+    Friend Shared Sub StopWaiting()
+        For Each tm In Waiting
+            tm.Dispose()
+        Next
+        Waiting.Clear()
+        Failure = Nothing
+    End Sub
 
     Friend Shared Sub Check()
         Dim ex = Failure

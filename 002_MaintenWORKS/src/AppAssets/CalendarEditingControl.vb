@@ -88,7 +88,8 @@ Namespace Global.AppAssets
             End Get
         End Property
 
-        ' Tells the grid the cell changed, so the date picked is stored when the edit ends.
+        ' Tells the grid the cell changed, so the date picked is stored when the edit ends. The
+        ' cell sets the first date before the grid is handed over (under Mono).
         Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
             ValueIsChanged = True
             If GridView IsNot Nothing Then GridView.NotifyCurrentCellDirty(True)

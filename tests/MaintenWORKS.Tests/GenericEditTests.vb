@@ -1,0 +1,75 @@
+''' <summary>
+''' The table editor (GenericEdit) as the Tools menu opens it: units of measure (marche).
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class GenericEditTests
+
+    <SetUp>
+    Public Sub SetUp()
+        Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("it-IT")
+        AppDatabase.x = True
+        AppDatabase.RegResult = DialogResult.Yes
+        TestDialogs.Answer()
+        TestDatabase.NewPlant()
+        Sql("INSERT INTO marche(mark_id, mark_desc) VALUES (1, 'pz'), (41, 'kg')")
+    End Sub
+
+    <TearDown>
+    Public Sub TearDown()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Close()
+        Next
+        TestDatabase.Clear()
+    End Sub
+
+    Private Shared Function Sql(ByVal text As String) As Object
+        Return New SqlServerCe.SqlCeCommand(text, AppDatabase.Cnn).ExecuteScalar()
+    End Function
+
+    ' Opens the units editor from the main window's Tools menu, adds a row named desc, leaves it
+    ' answering the save question with answer, presses Exit and gives back the editor's result.
+    Private Shared Function AddUnit(ByVal desc As String, ByVal answer As DialogResult, ByRef newId As Object) As DialogResult
+        Dim main As New MDIParent1
+        Dim result As DialogResult = DialogResult.None
+        Dim id As Object = Nothing
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.OfType(Of GenericEdit).FirstOrDefault
+                               If f Is Nothing OrElse Not f.Visible Then Return
+                               t.Stop()
+                               Dim grid = CType(f.Controls.Find("GenericDGV", True).Single, DataGridView)
+                               CType(f.Controls.Find("GenADD", True).Single, Button).PerformClick()
+                               id = grid(0, grid.RowCount - 1).Value
+                               grid.CurrentCell.Value = desc
+                               TestDialogs.Answer(answer, DialogResult.OK)
+                               grid.CurrentCell = grid(1, 0)
+                               CType(f.Controls.Find("ExitBtn", True).Single, Button).PerformClick()
+                               result = f.DialogResult
+                           End Sub
+        t.Start()
+        SuppliersTests.MenuItem(main, "MenuItem22").PerformClick()
+        t.Dispose()
+        main.Dispose()
+        newId = id
+        Return result
+    End Function
+
+    <Test>
+    Public Sub UnitsEditorAddsTheNextIdAndSavesItOnLeavingTheRow()
+        Dim id As Object = Nothing
+        Dim result = AddUnit("m", DialogResult.Yes, id)
+        Assert.That(id, [Is].EqualTo(42))
+        Assert.That(TestDialogs.Seen.First, Does.EndWith("|" & Resources.GetValue(ResourceName.MSGQSAVEMOD)))
+        Assert.That(Sql("SELECT mark_desc FROM marche WHERE mark_id = 42"), [Is].EqualTo("m"))
+        Assert.That(result, [Is].EqualTo(DialogResult.Yes))
+    End Sub
+
+    <Test>
+    Public Sub DecliningTheSaveQuestionDiscardsTheRow()
+        Dim id As Object = Nothing
+        Dim result = AddUnit("m", DialogResult.No, id)
+        Assert.That(TestDialogs.Seen.Single, Does.EndWith("|" & Resources.GetValue(ResourceName.MSGQSAVEMOD)))
+        Assert.That(Sql("SELECT COUNT(*) FROM marche"), [Is].EqualTo(2))
+        Assert.That(result, [Is].EqualTo(DialogResult.No))
+    End Sub
+End Class
