@@ -3,10 +3,6 @@
 ' previous reader is open, as in SQL Server Compact. The SQL Server Compact constructs that
 ' SQLite lacks are translated on the way (TOP n, #date#, WITH(INDEX(...)), a number glued to
 ' AND/OR).
-Imports System.Data.Common
-Imports System.Globalization
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace System.Data.SqlServerCe
     Public Class SqlCeCommand

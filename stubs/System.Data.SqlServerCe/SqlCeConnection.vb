@@ -1,8 +1,5 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe) on SQLite through Mono.Data.Sqlite:
 ' the connection, with the connection-string keys translated for SQLite.
-Imports System.Data.Common
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace System.Data.SqlServerCe
     Public Class SqlCeConnection

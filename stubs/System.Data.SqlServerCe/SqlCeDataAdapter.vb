@@ -1,7 +1,6 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe) on SQLite through Mono.Data.Sqlite:
 ' the data adapter (System.Data's DbDataAdapter does Fill and Update through SqlCeCommand) and
 ' the command builder that writes its INSERT, UPDATE and DELETE commands.
-Imports System.Data.Common
 
 Namespace System.Data.SqlServerCe
     Public Class SqlCeDataAdapter

@@ -1,8 +1,5 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe) on SQLite through Mono.Data.Sqlite:
 ' a data reader handing every call to the SQLite reader.
-Imports System.Data.Common
-Imports System.Collections
-Imports Mono.Data.Sqlite
 
 Namespace System.Data.SqlServerCe
     Public Class SqlCeDataReader

@@ -1,6 +1,5 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe) on SQLite through Mono.Data.Sqlite:
 ' the engine's exception, raised in place of SqliteException.
-Imports System.Data.Common
 
 Namespace System.Data.SqlServerCe
     Public Class SqlCeException

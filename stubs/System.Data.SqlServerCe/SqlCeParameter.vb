@@ -1,8 +1,6 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe) on SQLite through Mono.Data.Sqlite:
 ' a command parameter and the parameter collection. SqlCeCommand copies them into SQLite
 ' parameters when it runs, each value bound by its own type (the SqlDbType is not needed by SQLite).
-Imports System.Data.Common
-Imports System.Collections
 
 Namespace System.Data.SqlServerCe
     Public Class SqlCeParameter

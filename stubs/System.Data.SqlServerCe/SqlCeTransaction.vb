@@ -1,7 +1,5 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe) on SQLite through Mono.Data.Sqlite:
 ' a transaction, handing Commit and Rollback to the SQLite transaction.
-Imports System.Data.Common
-Imports Mono.Data.Sqlite
 
 Namespace System.Data.SqlServerCe
     Public Class SqlCeTransaction
