@@ -96,8 +96,8 @@ Partial Public Class MDIParent1
             MainTabs.SelectTab(2)
             MachineBindingSource.Filter = "mac_id=" & mac.IdMac & " AND mac_stab=" & AppDatabase.PlantNum
             MaintenanceExecutionBindingSource.Filter = "IdMac=" & mac.IdMac.ToString
-            DataTable1BindingSource.Filter = "IdMac=" & MachineCodeBox.Text
-            PreviousMaintenanceBindingSource.Filter = "IdMac=" & MachineCodeBox.Text
+            DataTable1BindingSource.Filter = "ricmac_mac_id=" & MachineCodeBox.Text
+            PreviousMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
             ' An empty filter box leaves the spare parts filter as it was.
             If FilterBox.Text <> "" Then SpareBindingSource.Filter = "IdTipoOrdine=" & FilterBox.Text
 
@@ -218,7 +218,7 @@ Partial Public Class MDIParent1
                 cmd.CommandText = AppDatabase.StrSQL
                 Dim RetRow As Integer = cmd.ExecuteNonQuery()
                 PreventiveViewTableAdapter.Fill(DataSet1.MPrevView)
-                PreviousMaintenanceBindingSource.Filter = "IdMac=" & MachineCodeBox.Text
+                PreviousMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
                 SecondaryGrid.Refresh()
                 AggScadenziario()
             End If
@@ -265,7 +265,7 @@ Partial Public Class MDIParent1
         ' The plan view reloads only on Yes, but the schedule is rebuilt whatever the answer.
         If ris = vbYes Then
             Dim retrows As Integer = PreventiveViewTableAdapter.Fill(DataSet1.MPrevView)
-            PreviousMaintenanceBindingSource.Filter = "IdMac=" & MachineCodeBox.Text
+            PreviousMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
             SecondaryGrid.Refresh()
         End If
         AggScadenziario()

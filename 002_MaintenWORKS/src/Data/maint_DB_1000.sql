@@ -16,11 +16,7 @@ CREATE TABLE AI_Fornitori             (ID_Fornitore INT);
 CREATE TABLE AI_RICAMBI               (Id_RICAMBIO INT);
 CREATE TABLE AI_RICAMBI_MACCHINA      (ID_RICAMBIO INT);
 CREATE TABLE AI_MOVIMENTI             (ID_RECORD INT);
-CREATE TABLE AI_MANUTENZIONI_MACCHINA (ID_RECORD INT, ID_MANUTENZIONE INT, ID_MACCHINA INT, LONG_DESCRIPTION NVARCHAR(4000));
 CREATE TABLE AI_MAN_TEAM              (ID_RECORD INT);
-CREATE TABLE AI_SPARE_LIST            (ID_RECORD INT, ID_Macchina INT, ID_Spare INT, LONG_DESCRIPTION NVARCHAR(4000));
-CREATE TABLE AI_Produttori            (IDProduttore INT, Descrizione NVARCHAR(100) NOT NULL DEFAULT '');
-CREATE TABLE AI_Categorie_Ricambi     (IDCategoria INT, Descrizione NVARCHAR(100) NOT NULL DEFAULT '');
 
 -- Main window: tree (resource SQL), departments, machines, schedule, work hours.
 CREATE TABLE Reparto (Rep_id SMALLINT NOT NULL, Rep_desc NVARCHAR(100), Rep_stab SMALLINT NOT NULL);
@@ -46,17 +42,16 @@ CREATE TABLE StatiMacchina (
 CREATE TABLE ProgrammaCicliMacchina (IdMacchina INT, Q5 BIT, Q10 BIT, Q20 BIT, Q50 BIT, X10 BIT, X20 BIT, X50 BIT);
 CREATE INDEX ProgrammaIndex ON ProgrammaCicliMacchina (IdMacchina);
 
--- Spares (frmRicambi plain SQL, RicambiTableAdapter, typed Ricambi, Zoom IdRic/descroc).
+-- Spares (frmRicambi plain SQL, RicambiTableAdapter, typed Ricambi, Zoom).
 -- Ric_rows holds the image extension; '0' means none (compared = 0 and read as String).
 CREATE TABLE Ricambi (
   ric_id INT, ric_desc NVARCHAR(100) NOT NULL DEFAULT '', ric_codint NVARCHAR(10), ric_um SMALLINT,
   ric_marca INT, ric_partnum NVARCHAR(100), ric_categ INT, Ric_rows NVARCHAR(10) DEFAULT '0',
   ID INT, Codice NVARCHAR(100), Peso NVARCHAR(50), IN_Giacenza SMALLINT, Prezzo INT, IN_Scorta NVARCHAR(50),
-  IffUnidentifiable INT, IdRic INT, descroc NVARCHAR(100)
+  IffUnidentifiable INT
 );
 CREATE TABLE marche      (mark_id INT PRIMARY KEY, mark_desc NVARCHAR(100));
 CREATE TABLE categorie   (Cat_id INT PRIMARY KEY, Cat_desc NVARCHAR(100));
-CREATE TABLE Costruttori (For_id INT PRIMARY KEY, For_desc NVARCHAR(100));
 
 -- Suppliers (typed Fornitori for_*, adapter FORNITORI IDCFORNITORE/DITTA; Zoom For_id/For_desc
 -- are for_id/for_desc).
