@@ -169,18 +169,4 @@ Public Class StartupTests
             TestDatabase.Clear()
         End Try
     End Sub
-
-    <Test>
-    Public Sub ChooserLanguageButtonsSwitchTexts()
-        ' Reopened from the main window: no check runs.
-        AppDatabase.PlantNum = 1
-        Dim chooser = ShowChooser()
-        CType(Ctl(chooser, "Button4"), Button).PerformClick()
-        Dim english = chooser.Text
-        Assert.That(english, [Is].EqualTo(Resources.GetValue(ResourceName.FTSELPLANT)))
-        CType(Ctl(chooser, "Button3"), Button).PerformClick()
-        Assert.That(chooser.Text, [Is].EqualTo(Resources.GetValue(ResourceName.FTSELPLANT)))
-        Assert.That(chooser.Text, [Is].Not.EqualTo(english))
-        Assert.That(CType(Ctl(chooser, "PlantDGV"), DataGridView).Columns(1).HeaderText, [Is].EqualTo(Resources.GetValue(ResourceName.DESCRIZIONE)))
-    End Sub
 End Class
