@@ -49,7 +49,6 @@ Public Class frmFornitori
         AddNewButton.Enabled = True
         ' EndEdit commits the edit in the bound controls to the row; without it Update would not
         ' see the current edit. Under Mono EndEdit writes no box into the row, validation does.
-        CommitEditedBox()
         Me.ValidateChildren()
         Me.RecordSource.EndEdit()
         Dim Aret As Integer = Me.TableAdapter.Update(Me.DataSet.Fornitori)
