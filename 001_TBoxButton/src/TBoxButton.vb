@@ -26,6 +26,9 @@ Public Class TBoxButton
 #Region "Methods"
     Sub New()
         Me.InitializeComponent()
+        ' Under Mono an AutoSize control shrinks to its docked button and the box gets no width,
+        ' so the control keeps the size its host gives it.
+        Me.AutoSize = False
         Me.Height = 20
         Me.Panel1.Dock = DockStyle.Fill
         Btn.Height = Me.Panel1.Height - 10
