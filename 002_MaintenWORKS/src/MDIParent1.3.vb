@@ -193,6 +193,8 @@ Partial Public Class MDIParent1
         Dim f As New GenericEdit
         f.GenBindTable = If(sender Is MenuItem22, "marche", "categorie")
         f.GenFormName = CType(sender, ToolStripMenuItem).Text
+        f.GenColumnNames(0) = GetValue(If(sender Is MenuItem22, ResourceName.MEASUNIT, ResourceName.GROUP))
+        f.GenColumnNames(1) = GetValue(ResourceName.DESCRIZIONE)
         f.ShowDialog()
         f.Dispose()
     End Sub

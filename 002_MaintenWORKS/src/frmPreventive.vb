@@ -46,6 +46,11 @@ Public Class frmPreventive
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         OpenMPrevView.EndEdit()
+        ' Under Mono the boxes write back each plan they show, which marks it changed: a plan whose
+        ' values are all as loaded is no change.
+        For Each Plan As DataRow In PlanTable.Select("", "", DataViewRowState.ModifiedCurrent)
+            If PlanTable.Columns.Cast(Of DataColumn).All(Function(c) Plan(c).Equals(Plan(c, DataRowVersion.Original))) Then Plan.AcceptChanges()
+        Next
         If PlanTable.GetChanges Is Nothing Then Exit Sub
         DBAdapter.Update(PlanTable)
         ModSaveFlag = True

@@ -28,7 +28,7 @@ Public Class GenericEditTests
 
     ' Opens the units editor from the main window's Tools menu, adds a row named desc, leaves it
     ' answering the save question with answer, presses Exit and gives back the editor's result.
-    Private Shared Function AddUnit(ByVal desc As String, ByVal answer As DialogResult, ByRef newId As Object) As DialogResult
+    Private Shared Function AddUnit(ByVal desc As Object, ByVal answer As DialogResult, ByRef newId As Object) As DialogResult
         Dim main As New MDIParent1
         Dim result As DialogResult = DialogResult.None
         Dim id As Object = Nothing
@@ -71,5 +71,17 @@ Public Class GenericEditTests
         Assert.That(TestDialogs.Seen.Single, Does.EndWith("|" & Resources.GetValue(ResourceName.MSGQSAVEMOD)))
         Assert.That(Sql("SELECT COUNT(*) FROM marche"), [Is].EqualTo(2))
         Assert.That(result, [Is].EqualTo(DialogResult.No))
+    End Sub
+
+    ' A row left empty reaches the table as NULL, one emptied as ''.
+    <Test>
+    Public Sub AnEmptyDescriptionIsRefused()
+        For Each desc As Object In {DBNull.Value, ""}
+            Dim id As Object = Nothing
+            Dim result = AddUnit(desc, DialogResult.Yes, id)
+            Assert.That(TestDialogs.Seen.Last, Does.EndWith("|" & Resources.GetValue(ResourceName.MSGFIELDNOTSET)))
+            Assert.That(Sql("SELECT COUNT(*) FROM marche"), [Is].EqualTo(2))
+            Assert.That(result, [Is].EqualTo(DialogResult.No))
+        Next
     End Sub
 End Class

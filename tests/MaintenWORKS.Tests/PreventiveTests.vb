@@ -108,6 +108,17 @@ Public Class PreventiveTests
         AppDatabase.FlagMPrevAddMod = False
     End Sub
 
+    <Test>
+    Public Sub SavingWithoutAChangeSaysNothing()
+        Dim f As New frmPreventive
+        f.Show()
+        Press(f, "MoveNextButton")
+        Press(f, "SaveButton")
+        Press(f, "ExitButton")
+        Assert.That(TestDialogs.Seen, [Is].Empty)
+        Assert.That(f.DialogResult, [Is].EqualTo(DialogResult.No))
+    End Sub
+
     ' Attaching a plan or a spare to a machine reads the machine's id from MachineCodeBox, which
     ' only the MACCHINE adapter (hidden strings) fills, so the handlers cannot run. The check and
     ' the numbering they use must read the link tables that their INSERTs write.

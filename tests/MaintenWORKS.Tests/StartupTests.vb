@@ -142,31 +142,4 @@ Public Class StartupTests
             TestDatabase.Clear()
         End Try
     End Sub
-
-    ' An exception in a form's event that nothing catches (Mono then ends the message loops still to come).
-    Private ReadOnly Errors As New List(Of String)
-    Private Sub Unhandled(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
-        Errors.Add(e.Exception.ToString)
-    End Sub
-
-    <Test, Ignore("The main window's load stops at the StatiMacchina adapter, whose SQL is a hidden string (AppAssets.StringTable).")>
-    Public Sub ChooserOpensTheChosenPlant()
-        TestDatabase.Clear()
-        Try
-            TestDatabase.NewPlant("First plant")
-            Dim id = TestDatabase.NewPlant("Second plant")
-            Dim chooser = ShowChooser()
-            Dim grid = CType(Ctl(chooser, "PlantDGV"), DataGridView)
-            grid.CurrentCell = grid.Rows(1).Cells(0)
-            AddHandler Application.ThreadException, AddressOf Unhandled
-            CType(Ctl(chooser, "BtnPlantOpen"), Button).PerformClick()
-            Assert.That(Errors, [Is].Empty)
-            Assert.That(AppDatabase.PlantNum, [Is].EqualTo(id))
-            Assert.That(TestDialogs.Seen, [Is].Empty)
-            Assert.That(Application.OpenForms.OfType(Of MDIParent1).Single.Visible, [Is].True)
-        Finally
-            RemoveHandler Application.ThreadException, AddressOf Unhandled
-            TestDatabase.Clear()
-        End Try
-    End Sub
 End Class

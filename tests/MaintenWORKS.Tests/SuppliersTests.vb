@@ -124,6 +124,20 @@ Public Class SuppliersTests
     End Sub
 
     <Test>
+    Public Sub AfterASaveMovingOnAsksNothing()
+        Dim f = OpenRegister()
+        Press(f, "AddNewButton")
+        Dim box = CType(Ctl(f, "DescTextBox"), TextBox)
+        f.ActiveControl = box
+        box.Text = "Delta"
+        box.Modified = True
+        Press(f, "SaveButton")
+        Press(f, "MoveFirstButton")
+        Assert.That(TestDialogs.Seen, [Is].Empty)
+        Assert.That(Sql("SELECT COUNT(*) FROM Fornitori"), [Is].EqualTo(4))
+    End Sub
+
+    <Test>
     Public Sub DeleteAndSaveRemovesTheSupplier()
         Dim f = OpenRegister()
         Press(f, "MoveNextButton")
@@ -182,11 +196,13 @@ Public Class SuppliersTests
     End Sub
 
     <Test>
-    Public Sub AnEmptyDescriptionIsRefused()
+    Public Sub AnEmptyOrDuplicateDescriptionIsRefused()
         Dim f = OpenRegister()
         Press(f, "AddNewButton")
         Press(f, "SaveButton")
-        Assert.That(TestDialogs.Seen.Single, Does.EndWith("|" & Resources.GetValue(ResourceName.MSGINSDESCSUPP)))
+        Ctl(f, "DescTextBox").Text = "Beta"
+        Press(f, "SaveButton")
+        Assert.That(TestDialogs.Seen, Has.Count.EqualTo(2).And.All.EndWith("|" & Resources.GetValue(ResourceName.MSGINSDESCSUPP)))
         Assert.That(Sql("SELECT COUNT(*) FROM Fornitori"), [Is].EqualTo(3))
     End Sub
 End Class

@@ -50,13 +50,13 @@ CREATE TABLE Ricambi (
   ID INT, Codice NVARCHAR(100), Peso NVARCHAR(50), IN_Giacenza SMALLINT, Prezzo INT, IN_Scorta NVARCHAR(50),
   IffUnidentifiable INT
 );
-CREATE TABLE marche      (mark_id INT PRIMARY KEY, mark_desc NVARCHAR(100));
-CREATE TABLE categorie   (Cat_id INT PRIMARY KEY, Cat_desc NVARCHAR(100));
+CREATE TABLE marche      (mark_id INT PRIMARY KEY, mark_desc NVARCHAR(100) NOT NULL CONSTRAINT mark_desc_required CHECK (mark_desc <> ''));
+CREATE TABLE categorie   (Cat_id INT PRIMARY KEY, Cat_desc NVARCHAR(100) NOT NULL CONSTRAINT Cat_desc_required CHECK (Cat_desc <> ''));
 
 -- Suppliers (typed Fornitori for_*, adapter FORNITORI IDCFORNITORE/DITTA; Zoom For_id/For_desc
 -- are for_id/for_desc).
 CREATE TABLE Fornitori (
-  for_id SMALLINT, for_desc NVARCHAR(100) NOT NULL CONSTRAINT for_desc_required CHECK (for_desc <> ''), for_indir NVARCHAR(100), for_cap NVARCHAR(10), "for_città" NVARCHAR(100),
+  for_id SMALLINT, for_desc NVARCHAR(100) NOT NULL UNIQUE CONSTRAINT for_desc_required CHECK (for_desc <> ''), for_indir NVARCHAR(100), for_cap NVARCHAR(10), "for_città" NVARCHAR(100),
   for_tel NVARCHAR(50), for_fax NVARCHAR(50), for_email NVARCHAR(100), for_web NVARCHAR(100), for_piva NVARCHAR(20),
   for_cfisc NVARCHAR(20), for_reftec NVARCHAR(100), for_refmec_cel NVARCHAR(50), for_refmec_email NVARCHAR(100),
   for_refele NVARCHAR(100), for_refele_tel NVARCHAR(50), for_refele_email NVARCHAR(100), for_refsoft NVARCHAR(100),
