@@ -112,9 +112,14 @@ Public Class frmFornitori
     Private Function CheckSaveORQuit() As Boolean
         ' GetChanges returns Nothing when no row was added, changed or deleted, so the user is
         ' asked nothing. True comes back only after a save; answering No leaves the changes
-        ' pending. The box being edited is committed first, so a changed row counts.
+        ' pending. The box being edited is committed first, so a changed row counts. Under Mono
+        ' a box left after a save writes back its value, which marks the row changed: a supplier
+        ' whose values are all as saved is no change.
         CommitEditedBox()
         Me.RecordSource.EndEdit()
+        For Each Supplier As DataRow In Me.DataSet.Fornitori.Select("", "", DataViewRowState.ModifiedCurrent)
+            If Me.DataSet.Fornitori.Columns.Cast(Of DataColumn).All(Function(c) Supplier(c).Equals(Supplier(c, DataRowVersion.Original))) Then Supplier.AcceptChanges()
+        Next
         If Me.DataSet.Fornitori.GetChanges() Is Nothing Then
             Return False
         Else

@@ -131,10 +131,15 @@ Public Class SuppliersTests
         f.ActiveControl = box
         box.Text = "Delta"
         box.Modified = True
+        Dim address = CType(Ctl(f, "IndTextBox"), TextBox)
+        f.ActiveControl = address
+        address.Text = "Via Tevere 4"
+        address.Modified = True
         Press(f, "SaveButton")
+        f.ActiveControl = box
         Press(f, "MoveFirstButton")
         Assert.That(TestDialogs.Seen, [Is].Empty)
-        Assert.That(Sql("SELECT COUNT(*) FROM Fornitori"), [Is].EqualTo(4))
+        Assert.That(Sql("SELECT COUNT(*) FROM Fornitori WHERE for_desc = 'Delta' AND for_indir = 'Via Tevere 4'"), [Is].EqualTo(1))
     End Sub
 
     <Test>
