@@ -48,9 +48,7 @@ Public Class frmFornitori
     Public Sub SalvaRiga()
         AddNewButton.Enabled = True
         ' EndEdit commits the edit in the bound controls to the row; without it Update would not
-        ' see the current edit. Under Mono EndEdit writes no box into the row, validation does;
-        ' the edited box is committed too, so that once saved it no longer counts as changed.
-        CommitEditedBox()
+        ' see the current edit. Under Mono EndEdit writes no box into the row, validation does.
         Me.ValidateChildren()
         Me.RecordSource.EndEdit()
         Dim Aret As Integer = Me.TableAdapter.Update(Me.DataSet.Fornitori)
