@@ -54,7 +54,12 @@ Public Module AppDatabase
     Public Function New_For() As Integer
         StrSQL = "SELECT MAX(ID_Fornitore) FROM AI_Fornitori"
         Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
-        New_For = cmd.ExecuteScalar + 1
+        Dim ID_For As Object = cmd.ExecuteScalar
+        If ID_For Is DBNull.Value Then
+            New_For = 1
+        Else
+            New_For = ID_For + 1
+        End If
     End Function
 
     ''' <summary>
@@ -86,7 +91,12 @@ Public Module AppDatabase
     Public Function New_Mov() As Integer
         StrSQL = "SELECT MAX(ID_RECORD) from AI_MOVIMENTI"
         Dim cmd As SqlCeCommand = New SqlCeCommand(StrSQL, Cnn)
-        New_Mov = cmd.ExecuteScalar + 1
+        Dim ID_Mov As Object = cmd.ExecuteScalar
+        If ID_Mov Is DBNull.Value Then
+            New_Mov = 1
+        Else
+            New_Mov = ID_Mov + 1
+        End If
     End Function
 
     Public Function New_ManMac() As Integer

@@ -78,9 +78,10 @@ Public Class GenericEdit
         ' Column 1 is used because column 0 holds the read-only ID; the last grid row is the one
         ' just added, since users cannot add rows themselves.
         GenericDgv.CurrentCell = GenericDgv(1, GenericDgv.RowCount - 1)
-        ' The ID is the largest stored ID plus one, for example 41 gives 42; an empty table gives
-        ' 1.
-        NewRecord(0) = GetMaxIndex() + 1
+        ' The ID is the largest ID stored or already added here plus one, for example 41 gives 42
+        ' and a second row before the save 43; an empty table gives 1.
+        Dim AddedMax As Object = DSTable.Tables("GendTable").Compute("MAX([" & DSTable.Tables("GendTable").Columns(0).ColumnName & "])", "")
+        NewRecord(0) = Math.Max(GetMaxIndex(), If(IsDBNull(AddedMax), 0, CInt(AddedMax))) + 1
         InitialFlag = False
     End Sub
     ''' <summary>
@@ -100,6 +101,7 @@ Public Class GenericEdit
         Dim Res As Boolean = reader.Read()
 
         Dim PrimaryKey As String = CStr(reader(0))
+        reader.Close()
         StrSQL = "SELECT MAX(" & PrimaryKey & ") from " & GenBindTable
         cmd.CommandText = StrSQL
         cmd.Connection = Cnn
@@ -112,6 +114,7 @@ Public Class GenericEdit
             GetMaxIndex = CInt(reader(0))
         End If
         reader.Close()
+        cmd.Dispose()
 
     End Function
     Private Sub GenericDGV_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles _

@@ -125,10 +125,15 @@ Partial Public Class MDIParent1
         Else
             counter = 1
         End If
+        DatiCosto.Close()
 
-        ' InputBox returns an empty string on Cancel, and that value is used as the plant name as
-        ' is.
+        ' InputBox returns an empty string on Cancel: then, as for an empty name, nothing is
+        ' created.
         value = InputBox(Resources.GetValue(ResourceName.PLANTNAMEQ), Resources.GetValue(ResourceName.USERINPUT))
+        If value = "" Then
+            CnMain.Close()
+            Exit Sub
+        End If
 
         ' Single quotes are doubled so a name like O'Neil stays inside the SQL literal as O''Neil.
         Query.CommandText = StringTable.GetString(53867) & counter.ToString & StringTable.GetString(12564) & value.Replace("'", "''") & StringTable.GetString(12571)

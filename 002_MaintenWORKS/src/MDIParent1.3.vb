@@ -546,6 +546,8 @@ Partial Public Class MDIParent1
 
 #Region "Ricambi"
     Private Sub SparesGridMouseDown(sender As Object, e As MouseEventArgs) Handles MainGrid.MouseDoubleClick
+        ' An empty grid has no current row to read.
+        If MainGrid.CurrentRow Is Nothing Then Exit Sub
         Dim frmRic As New frmRicambi
         Dim VarResult As System.Windows.Forms.DialogResult
         Dim IDRic As Integer

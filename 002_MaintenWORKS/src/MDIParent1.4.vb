@@ -58,6 +58,7 @@ Partial Public Class MDIParent1
 
                 Dim retrowsMacMan As Integer = cmdDeleteMac.ExecuteNonQuery()
             End While
+            drAsset.Close()
             passo = 4
             AppDatabase.StrSQL = "DELETE FROM Macchine WHERE IdRep=" & Rep.IdRep & " AND PLANTNUM=" & AppDatabase.PlantNum
 
@@ -180,6 +181,7 @@ Partial Public Class MDIParent1
             For i = 0 To 6
                 WDays(i) = False
             Next
+            dr.Close()
             Exit Sub
         End If
         'leggi dati giorni in ordine mon, tue, wed...a tab. è mon, mon, tue...
@@ -191,6 +193,7 @@ Partial Public Class MDIParent1
         Next
         ' Sunday, the last column, takes index 0.
         WDays(0) = dr(6)
+        dr.Close()
 
     End Sub
 
@@ -318,7 +321,7 @@ Partial Public Class MDIParent1
 
                     'leggere ultima data impostata sul registro macchina
                     AppDatabase.StrSQL = "SELECT TOP 1 DataInizio, DataFine, AssetState.Codice FROM MANUTMACCHINA, assetstate WHERE" &
-                    " manutmacchina.IdMac=" & idMac.ToString & " AND manutmacchina.PlantNum=" & idPrev.ToString &
+                    " manutmacchina.IdMac=" & idMac.ToString & " AND manutmacchina.PlantNum=" & AppDatabase.PlantNum.ToString &
                     " AND manutmacchina.PlantNum=assetstate.PLANTNUM AND manutmacchina.IdMacStatus=assetstate.Id" &
                     " ORDER BY Manutmacchina.DataInizio DESC"
                     cmdLastState.CommandText = AppDatabase.StrSQL
@@ -336,6 +339,7 @@ Partial Public Class MDIParent1
                         DataFine = #1/1/1900#
 
                     End If
+                    drLastState.Close()
 
                     ' A plan without an interval gets no due date.
                     If Not IsDBNull(drMac(2)) Then
@@ -364,7 +368,9 @@ Partial Public Class MDIParent1
                     End If
 
                 End While
+                drMac.Close()
             End While
+            drPrev.Close()
             Dim dv As New DataView(Tabella)
             ' Only jobs with a due date are listed, earliest first.
             dv.RowFilter = Resources.GetValue(ResourceName.DATALIMITE) & " is not null"
@@ -532,6 +538,7 @@ Partial Public Class MDIParent1
             Catch Ex As Exception
                 MsgBox(Resources.GetValue(ResourceName.ERRORON) & " MacWorkHours2: " & Ex.Message)
             End Try
+            drMacState.Close()
 
             ' An error inside the loop still returns the hours counted so far; an error before
             ' it leaves the result at 0.
@@ -616,16 +623,16 @@ Partial Public Class MDIParent1
         End If
         ' set the start day finishing time
         enDay = DateSerial(Data2.Year, Data2.Month, Data2.Day)
-        ' The last-day part below counts from this 08:00. It is skipped when Data1 is already
-        ' past it, so a span after 08:00 inside one day is counted only once, by the first-day
-        ' part.
+        ' The last-day part below counts from this 08:00. It is skipped when Data2 falls on
+        ' Data1's day, so a span inside one day is counted only once, by the first-day part.
         enDay = DateAdd(DateInterval.Hour, 8, enDay)
-        If WDays(Data1.DayOfWeek) Then
+        If WDays(Data1.DayOfWeek) And Data1 < StDay Then
 
             ' The first day counts from Data1 up to 17:00, or up to Data2 when that comes
-            ' first, capped at WHours. Example: Data1 Monday 10:00, Data2 Wednesday 12:00,
-            ' WHours 8, Monday to Friday working. That gives 7 h here, 8 h for Tuesday in the
-            ' loop and 4 h from 08:00 to 12:00 on Wednesday, 19 h in all.
+            ' first, capped at WHours; a start at or after 17:00 counts nothing that day.
+            ' Example: Data1 Monday 10:00, Data2 Wednesday 12:00, WHours 8, Monday to Friday
+            ' working. That gives 7 h here, 8 h for Tuesday in the loop and 4 h from 08:00 to
+            ' 12:00 on Wednesday, 19 h in all.
             MinPasDay = DateDiff(DateInterval.Minute, Data1, StDay, FirstDayOfWeek.Sunday)
             DayHours = MinPasDay / 60
             If DayHours > WHours Then
@@ -654,9 +661,10 @@ Partial Public Class MDIParent1
         End While
 
         ' calculates the last day hours
-        If enDay > Data1 Then
+        If Data2.Date > Data1.Date Then
 
-            If WDays(Data2.DayOfWeek) Then
+            ' An end before 08:00 counts nothing on its day.
+            If WDays(Data2.DayOfWeek) And Data2 > enDay Then
                 MinPasDay = DateDiff(DateInterval.Minute, enDay, Data2, FirstDayOfWeek.Sunday)
                 DayHours = MinPasDay / 60
                 If DayHours > WHours Then

@@ -168,6 +168,12 @@ Public Class PlantLoad
         ' Visible back to True.
         Me.Visible = False
         NewPlantName = InputBox(Resources.GetValue(ResourceName.PLANTNAMEQ), Resources.GetValue(ResourceName.USERINPUT))
+        ' InputBox gives an empty string on Cancel: then, as for an empty name, nothing is created.
+        If NewPlantName = "" Then
+            CnMain.Close()
+            Me.Visible = True
+            Exit Sub
+        End If
 
         sourceDB = GetAppPath() & "\maint_DB_1000.sdf"
         DBNuovo = GetAppPath() & "\maint_DB_" & NewPlantSQL.ToString & ".sdf"
@@ -239,7 +245,7 @@ Public Class PlantLoad
 
             Dim CrPlantID As Integer = CmdLc.ExecuteNonQuery()
         Else
-            CmdLc.CommandText = "Update Plant set description = @name WHERE Id = " & NewPlantSQL.ToString & ""
+            CmdLc.CommandText = "Update Plant set name = @name WHERE Id = " & NewPlantSQL.ToString & ""
 
             Dim CrPlantID As Integer = CmdLc.ExecuteNonQuery()
         End If

@@ -27,8 +27,9 @@ Public Class frmFornitori
         AddNewButton.Enabled = False
         ' Under Mono AddNew leaves the position on the old row, so it is moved to the new one.
         Me.RecordSource.Position = Me.RecordSource.IndexOf(Me.RecordSource.AddNew())
-        ' AddNew already counts the new row, so with 12 suppliers this shows 13.
-        IdTextBox.Text = RecordSource.Count
+        ' The new id is the largest id plus one, so with ids 1, 2 and 12 this shows 13.
+        Dim LastId As Object = Me.DataSet.Fornitori.Compute("MAX(For_Id)", "")
+        IdTextBox.Text = If(IsDBNull(LastId), 1, LastId + 1)
         ExitButton.Enabled = False
         MovePreviousButton.Enabled = False
         MoveFirstButton.Enabled = False
@@ -65,10 +66,13 @@ Public Class frmFornitori
             MoveFirstButton.Enabled = True
         Catch ex As Exception
             ' Contains gives a Boolean, and converting True to Integer yields -1, so the message
-            ' shows only when the error text names For_desc, in whatever case.
+            ' on the description shows when the error text names For_desc, in whatever case; any
+            ' other failure shows its own text.
             Dim Aapp As Integer = ex.Message.ToLower.Contains("for_desc") ' Description duplicated
             If Aapp = -1 Then
                 MsgBox(Resources.GetValue(ResourceName.MSGINSDESCSUPP), MsgBoxStyle.Critical, Resources.GetValue(ResourceName.AVVISO))
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Critical, Resources.GetValue(ResourceName.ERRORE))
             End If
         End Try
         Inserimento = True

@@ -225,11 +225,12 @@ Public Class frmMacState
         k = 0
         While MySqlDr.Read()
             NewRow = StatiMacGrid.Rows.Add()
-            For i = 0 To 9
+            For i = 0 To 10
                 StatiMacGrid.Rows(k).Cells(i).Value = MySqlDr.Item(i)
             Next
             k += 1
         End While
+        MySqlDr.Close()
         MySqlCmd.Dispose()
     End Sub
 

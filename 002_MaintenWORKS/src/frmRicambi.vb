@@ -148,10 +148,10 @@ Public Class frmRicambi
             If Ris = 6 Then
                 Dim ris1 As Integer = SpareTableAdapter.Update(DataSet.Ricambi)
                 MainSplitContainer.Panel2.Enabled = True
+                DD = True
             Else
-                ' Answering No removes the current row from the binding list rather than rejecting
-                ' every change in the table.
-                SpareBindingSource.RemoveCurrent()
+                ' Answering No rejects every pending change in the table, as Ask4SaveRic does.
+                DataSet.Ricambi.RejectChanges()
             End If
         End If
 
@@ -285,7 +285,6 @@ Public Class frmRicambi
 
     Private Sub UndoSupplierButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoSupplierButton.Click
 
-        DataSet.Fornitori_Ricambi.RejectChanges()
         Me.SupplierSpareBindingSource.EndEdit()
         If CheckSupplierChanges() Then
             Dim ris = MsgBox(Resources.GetValue(ResourceName.MSGUNDOCHANGE), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
@@ -493,6 +492,8 @@ Public Class frmRicambi
     ''' text. Id 12 gives "Ricfor_id = 12".
     ''' </summary>
     Private Sub SpareIdBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpareIdBox.TextChanged
+        ' The box is emptied when the last spare is deleted; then there is no id to filter on.
+        If SpareIdBox.Text = "" Then Exit Sub
 
         ' Zero means no machine was passed in, so the machine links are left unfiltered.
         If MacIDPub <> 0 Then
@@ -527,9 +528,13 @@ Public Class frmRicambi
         cmd.Connection = AppDatabase.Cnn
         cmd.CommandText = AppDatabase.StrSQL
         cmd.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
-        FS = cmd.ExecuteScalar
-        ' In VB, comparing a String with Nothing is a string comparison, so a null and an empty
-        ' Ric_rows both skip loading.
+        FS = Convert.ToString(cmd.ExecuteScalar)
+        ' The previous spare's picture is released, so a spare without one shows none and the
+        ' file it came from is no longer locked.
+        If SparePictureBox.Image IsNot Nothing Then SparePictureBox.Image.Dispose()
+        SparePictureBox.Image = Nothing
+        ' A null Ric_rows reads as "", and in VB comparing a String with Nothing is a string
+        ' comparison, so a null and an empty Ric_rows both skip loading.
         If FS <> Nothing Then 'C'è immagine collegata
             FN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
             SpareFile = "spare_" + SpareIdBox.Text + "_" + FS
@@ -569,6 +574,7 @@ Public Class frmRicambi
                 Rs = ""
                 stat = False
             End If
+            Rdr.Close()
         End If
         Return Rs
     End Function
@@ -859,7 +865,7 @@ Public Class frmRicambi
                 FConncmd.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
                 ' Both branches write the same lower-case extension into Ric_rows. MainImageSet
                 ' and ZoomImageMenuItem rebuild the file name from that value.
-                If FConncmd.ExecuteScalar = 0 Then 'no immagine collegata a Codice
+                If Convert.ToString(FConncmd.ExecuteScalar) = "" Then 'no immagine collegata a Codice
                     AppDatabase.StrSQL = "UPDATE ricambi SET ric_rows = @ext WHERE ric_id = @id"
                     FConncmd.CommandText = AppDatabase.StrSQL
                     FConncmd.Connection = AppDatabase.Cnn
@@ -896,7 +902,7 @@ Public Class frmRicambi
         fconn.Connection = AppDatabase.Cnn
         fconn.CommandText = AppDatabase.StrSQL
         fconn.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
-        FS = fconn.ExecuteScalar
+        FS = Convert.ToString(fconn.ExecuteScalar)
         If FS <> Nothing Then 'C'è immagine collegata
             FN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
             SpareFile = "spare_" + SpareIdBox.Text + "_" + FS

@@ -76,6 +76,21 @@ Public Class DataSetTests
     End Sub
 
     <Test>
+    Public Sub SupplierLinksFillWithTheirSupplier_AndASparesLinksAreDeletedWithIt()
+        Sql("INSERT INTO ANAGRAFICA_RICAMBI (IDCRICAMBIO, CODICE, COSTO) VALUES (8, 'C-8', 2.5), (9, 'C-9', 4)")
+        Sql("INSERT INTO Fornitori (for_id, for_desc, IDCFORNITORE, DITTA) VALUES (1, 'Alfa', 1, 'Alfa srl')")
+        Sql("INSERT INTO FORNITORI_RICAMBI (IDCRICAMBIO_FORNITURA, IDCFORNITORE, IDCRICAMBIO, ARTICOLO) VALUES (1, 1, 8, 'A-8'), (2, 1, 9, 'A-9')")
+        Dim adapter As New MANUTENZIONEDataSet2TableAdapters.Fornitori_RicambiTableAdapter
+        Dim ds As New MANUTENZIONEDataSet2
+        Assert.That(adapter.Fill(ds.Fornitori_Ricambi), [Is].EqualTo(2))
+        Assert.That(Values(ds.Fornitori_Ricambi, "for_cod"), [Is].EqualTo({"A-8", "A-9"}))
+        Assert.That(Values(ds.Fornitori_Ricambi, "DITTA"), [Is].EqualTo({"Alfa srl", "Alfa srl"}))
+
+        Assert.That(adapter.Supplier4SpareDelete(8), [Is].EqualTo(1))
+        Assert.That(Sql("SELECT group_concat(IDCRICAMBIO) FROM FORNITORI_RICAMBI"), [Is].EqualTo("9"))
+    End Sub
+
+    <Test>
     Public Sub RenamedPlantIsSavedThroughTheAdapter()
         Sql("INSERT INTO Stabilimento VALUES (1, 'Stabilimento 1'), (2, 'Stabilimento 2')")
         Dim adapter As New MANUTENZIONEDataSet2TableAdapters.StabilimentoTableAdapter

@@ -85,21 +85,25 @@ Public Class DatabaseTests
         Assert.That(New SqlServerCe.SqlCeCommand("SELECT name FROM Plant", AppDatabase.Cnn).ExecuteScalar(), [Is].EqualTo("South"))
     End Sub
 
+    ' No to the question, Cancel on the name prompt, or an empty name.
     <Test>
-    Public Sub NewPlantAnsweredNoCreatesNothing()
+    Public Sub NewPlantAnsweredNoCancelledOrUnnamedCreatesNothing()
         Dim chooser = OpenChooser()
         PressNew(chooser, DialogResult.No)
+        PressNew(chooser, DialogResult.Yes, Nothing)
+        PressNew(chooser, DialogResult.Yes, "")
         Assert.That(Listed(chooser), [Is].Empty)
+        Assert.That(chooser.Visible, [Is].True)
         Assert.That(IO.File.Exists(TestDatabase.PlantFile(1)), [Is].False)
     End Sub
 
     <Test>
-    Public Sub ExistingFileKeptGetsTheNewNameAsDescription()
+    Public Sub ExistingFileKeptGetsTheNewName()
         OldPlantFile()
         Dim chooser = OpenChooser()
         PressNew(chooser, DialogResult.Yes, "Kept", DialogResult.Yes, DialogResult.OK)
         Assert.That(Listed(chooser), [Is].EqualTo({"1=Kept"}))
-        Assert.That(Scalar(TestDatabase.PlantFile(1), "SELECT name || '/' || description FROM Plant WHERE id = 1"), [Is].EqualTo("Old/Kept"))
+        Assert.That(Scalar(TestDatabase.PlantFile(1), "SELECT group_concat(name) FROM Plant"), [Is].EqualTo("Kept"))
         Assert.That(IO.File.Exists(TestDatabase.PlantFile(1) & "_redeleted"), [Is].False)
     End Sub
 

@@ -73,6 +73,33 @@ Public Class GenericEditTests
         Assert.That(result, [Is].EqualTo(DialogResult.No))
     End Sub
 
+    <Test>
+    Public Sub TwoRowsAddedBeforeASaveTakeTwoIdsAndAreBothSaved()
+        Dim main As New MDIParent1
+        Dim ids As New List(Of Object)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.OfType(Of GenericEdit).FirstOrDefault
+                               If f Is Nothing OrElse Not f.Visible Then Return
+                               t.Stop()
+                               Dim grid = CType(f.Controls.Find("GenericDGV", True).Single, DataGridView)
+                               For Each desc In {"m", "cm"}
+                                   CType(f.Controls.Find("GenADD", True).Single, Button).PerformClick()
+                                   ids.Add(grid(0, grid.RowCount - 1).Value)
+                                   grid.CurrentCell.Value = desc
+                               Next
+                               TestDialogs.Answer(DialogResult.Yes, DialogResult.OK)
+                               grid.CurrentCell = grid(1, 0)
+                               CType(f.Controls.Find("ExitBtn", True).Single, Button).PerformClick()
+                           End Sub
+        t.Start()
+        SuppliersTests.MenuItem(main, "MenuItem22").PerformClick()
+        t.Dispose()
+        main.Dispose()
+        Assert.That(ids, [Is].EqualTo({42, 43}))
+        Assert.That(Sql("SELECT group_concat(mark_id || '=' || mark_desc) FROM marche WHERE mark_id > 41"), [Is].EqualTo("42=m,43=cm"))
+    End Sub
+
     ' A row left empty reaches the table as NULL, one emptied as ''.
     <Test>
     Public Sub AnEmptyDescriptionIsRefused()

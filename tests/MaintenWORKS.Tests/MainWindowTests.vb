@@ -185,6 +185,17 @@ Public Class MainWindowTests
         Assert.That(Count("SELECT COUNT(*) FROM ANCILLARYASSETS WHERE IdRep = 1") + Count("SELECT COUNT(*) FROM MANUTMACCHINA WHERE IdMac = 10") + Count("SELECT COUNT(*) FROM MACCHINE WHERE IdRep = 1"), [Is].EqualTo(3))
     End Sub
 
+    ' The machine's spare-parts grid is empty here (its DataTable1 SQL is hidden).
+    <Test>
+    Public Sub DoubleClickOnTheEmptySparesGridOpensNothing()
+        Dim w = OpenPlant()
+        Errors.Clear()
+        Dim raise = GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        raise.Invoke(w.MainGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        Assert.That(Application.OpenForms.OfType(Of frmRicambi), [Is].Empty)
+        Assert.That(Errors, [Is].Empty)
+    End Sub
+
     <Test>
     Public Sub OpenPlant_AsksToLeaveThePlant_ThenTheChooserOpensTheOtherPlantInANewWindow()
         TestDatabase.NewPlant("Plant B")

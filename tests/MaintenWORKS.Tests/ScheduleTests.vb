@@ -114,6 +114,28 @@ Public Class ScheduleTests
         Log(7, 1, Mon(2, 6))
         Log(7, 2, Mon(3, 12))
         Assert.That(Worked(Mon(2, 0)), [Is].EqualTo(8 + 4))
+        ' Friday 18:00 to Monday 07:00 counts nothing; Tuesday 07:00 to 12:00 counts 5 hours once.
+        Log(7, 1, Mon(4, 18))
+        Log(7, 2, Mon(7, 7))
+        Assert.That(Worked(Mon(4, 0)), [Is].EqualTo(0))
+        Log(7, 1, Mon(8, 7))
+        Log(7, 2, Mon(8, 12))
+        Assert.That(Worked(Mon(8, 0)), [Is].EqualTo(5))
+    End Sub
+
+    <Test>
+    Public Sub TheScheduleCountsFromTheMachinesLastLogEntry()
+        ' Working from Monday 10:00, stopped on Wednesday 12:00: nothing is worked from the stop
+        ' on, whatever the plan's id.
+        MainWindowTests.Run("INSERT INTO MACCHINE(mac_id, mac_desc, mac_stab) VALUES(7, 'Press', @p0)", AppDatabase.PlantNum)
+        Log(7, 1, Mon(0, 10))
+        Log(7, 2, Mon(2, 12))
+        MainWindowTests.Run("INSERT INTO MPREVTABLE(Id_MPrev, Titolo, Numero_Stabilimento, Intervallo) VALUES(@p1, 'Oil', @p0, 100)", AppDatabase.PlantNum, AppDatabase.PlantNum + 1)
+        MainWindowTests.Run("INSERT INTO MPREVMAC(IDMPREVMAC, IDMPREV, IDMAC, TYPE) VALUES(1, @p0, 7, 0)", AppDatabase.PlantNum + 1)
+        Window.Show()
+        Window.AggScadenziario()
+        Dim plan As DataRow = CType(Window.DataGridView1.DataSource, DataView).Table.Rows.Cast(Of DataRow).Single
+        Assert.That(plan(6), [Is].EqualTo(0))
     End Sub
 
     <Test>

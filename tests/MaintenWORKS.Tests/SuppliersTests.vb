@@ -115,11 +115,12 @@ Public Class SuppliersTests
     Public Sub AddEditAndSaveStoresTheNewSupplier()
         Dim f = OpenRegister()
         Press(f, "AddNewButton")
-        Assert.That(Ctl(f, "IdTextBox").Text, [Is].EqualTo("4"))
+        ' The ids are 1, 2 and 12: the next one follows the largest.
+        Assert.That(Ctl(f, "IdTextBox").Text, [Is].EqualTo("13"))
         Ctl(f, "DescTextBox").Text = "Delta"
         Ctl(f, "IndTextBox").Text = "Via Tevere 4"
         Press(f, "SaveButton")
-        Assert.That(Sql("SELECT for_desc || '/' || for_indir FROM Fornitori WHERE for_id = 4"), [Is].EqualTo("Delta/Via Tevere 4"))
+        Assert.That(Sql("SELECT for_desc || '/' || for_indir FROM Fornitori WHERE for_id = 13"), [Is].EqualTo("Delta/Via Tevere 4"))
         Assert.That(TestDialogs.Seen, [Is].Empty)
     End Sub
 

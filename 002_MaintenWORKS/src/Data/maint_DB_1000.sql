@@ -6,9 +6,9 @@
 -- here, with the columns of every spelling.
 -- Keys are plain INT: the code computes the ids itself (New_* in AppDatabase, MAX()+1).
 
--- Plant row of this plant (PlantLoad new plant: INSERT id, name; kept file: UPDATE description;
+-- Plant row of this plant (PlantLoad new plant: INSERT id, name; kept file: UPDATE name;
 -- main window tree: SELECT id, name WHERE id = PlantNum).
-CREATE TABLE Plant (id INT PRIMARY KEY, name NVARCHAR(100), description NVARCHAR(100));
+CREATE TABLE Plant (id INT PRIMARY KEY, name NVARCHAR(100));
 
 -- AppDatabase numbering and lookups.
 CREATE TABLE AI_Macchine              (IDMAC INT, IDReparto INT);

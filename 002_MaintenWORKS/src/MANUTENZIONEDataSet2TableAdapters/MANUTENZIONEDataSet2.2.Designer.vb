@@ -174,7 +174,7 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT R.CODICE AS RIC, FR.IDCRICAMBIO_FORNITURA, F.DITTA, R.COSTO, FR.ARTICOLO, "& _ 
-                "(SELECT DATA_ACQUISTO FROM RICAMBI_ASSISTENZA WHERE (IDCFORNITORE = F.IDCFORNITO"& _ 
+                "(SELECT DATA_ACQUISTO FROM RICAMBI_ASSISTENZA RA WHERE (IDCFORNITORE = F.IDCFORNITO"& _ 
                 "RE AND IDCRICAMBIO = FR.IDCRICAMBIO) AND (IDCASSISTENZA = RA.IDCASSISTENZA) ) AS"& _ 
                 " DATA, FR.IDCFORNITORE, FR.IDCRICAMBIO, FR.RIFERIMENTO FROM FORNITORI_RICAMBI FR"& _ 
                 " INNER JOIN ANAGRAFICA_RICAMBI R ON R.IDCRICAMBIO = FR.IDCRICAMBIO LEFT OUTER JO"& _ 
@@ -192,10 +192,9 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3) = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._commandCollection(3).Connection = Me.Connection
-            Me._commandCollection(3).CommandText = "SELECT FORNITORI_ASSOCIATI.IDCFORNITORE FROM FORNITORI_ASSOCIATI INNER JOIN FORN"& _ 
-                "ITORI_RICAMBI ON FORNITORI_ASSOCIATI.IDCFORNITORE = @IDCFORNITORE"
+            Me._commandCollection(3).CommandText = "DELETE FROM [FORNITORI_RICAMBI] WHERE ([IDCRICAMBIO] = @IDCRICAMBIO)"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
-            Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Original_IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCFORNITORE", Global.System.Data.DataRowVersion.Original, Nothing))
+            Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO", Global.System.Data.DataRowVersion.Original, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
