@@ -29,18 +29,26 @@ Public Class GenericEditTests
     ' Opens the units editor from the main window's Tools menu, adds a row named desc, leaves it
     ' answering the save question with answer, presses Exit and gives back the editor's result.
     Private Shared Function AddUnit(ByVal desc As Object, ByVal answer As DialogResult, ByRef newId As Object) As DialogResult
+        Dim ids As New List(Of Object)
+        AddUnit = AddUnits(answer, ids, desc)
+        newId = ids.FirstOrDefault
+    End Function
+
+    ' As AddUnit, with one row added for each of descs before the row is left; ids gets their ids.
+    Private Shared Function AddUnits(ByVal answer As DialogResult, ByVal ids As List(Of Object), ByVal ParamArray descs() As Object) As DialogResult
         Dim main As New MDIParent1
         Dim result As DialogResult = DialogResult.None
-        Dim id As Object = Nothing
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                Dim f = Application.OpenForms.OfType(Of GenericEdit).FirstOrDefault
                                If f Is Nothing OrElse Not f.Visible Then Return
                                t.Stop()
                                Dim grid = CType(f.Controls.Find("GenericDGV", True).Single, DataGridView)
-                               CType(f.Controls.Find("GenADD", True).Single, Button).PerformClick()
-                               id = grid(0, grid.RowCount - 1).Value
-                               grid.CurrentCell.Value = desc
+                               For Each desc In descs
+                                   CType(f.Controls.Find("GenADD", True).Single, Button).PerformClick()
+                                   ids.Add(grid(0, grid.RowCount - 1).Value)
+                                   grid.CurrentCell.Value = desc
+                               Next
                                TestDialogs.Answer(answer, DialogResult.OK)
                                grid.CurrentCell = grid(1, 0)
                                CType(f.Controls.Find("ExitBtn", True).Single, Button).PerformClick()
@@ -50,7 +58,6 @@ Public Class GenericEditTests
         SuppliersTests.MenuItem(main, "MenuItem22").PerformClick()
         t.Dispose()
         main.Dispose()
-        newId = id
         Return result
     End Function
 
@@ -75,27 +82,8 @@ Public Class GenericEditTests
 
     <Test>
     Public Sub TwoRowsAddedBeforeASaveTakeTwoIdsAndAreBothSaved()
-        Dim main As New MDIParent1
         Dim ids As New List(Of Object)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim f = Application.OpenForms.OfType(Of GenericEdit).FirstOrDefault
-                               If f Is Nothing OrElse Not f.Visible Then Return
-                               t.Stop()
-                               Dim grid = CType(f.Controls.Find("GenericDGV", True).Single, DataGridView)
-                               For Each desc In {"m", "cm"}
-                                   CType(f.Controls.Find("GenADD", True).Single, Button).PerformClick()
-                                   ids.Add(grid(0, grid.RowCount - 1).Value)
-                                   grid.CurrentCell.Value = desc
-                               Next
-                               TestDialogs.Answer(DialogResult.Yes, DialogResult.OK)
-                               grid.CurrentCell = grid(1, 0)
-                               CType(f.Controls.Find("ExitBtn", True).Single, Button).PerformClick()
-                           End Sub
-        t.Start()
-        SuppliersTests.MenuItem(main, "MenuItem22").PerformClick()
-        t.Dispose()
-        main.Dispose()
+        AddUnits(DialogResult.Yes, ids, "m", "cm")
         Assert.That(ids, [Is].EqualTo({42, 43}))
         Assert.That(Sql("SELECT group_concat(mark_id || '=' || mark_desc) FROM marche WHERE mark_id > 41"), [Is].EqualTo("42=m,43=cm"))
     End Sub
