@@ -185,6 +185,22 @@ Public Class MainWindowTests
         Assert.That(Count("SELECT COUNT(*) FROM ANCILLARYASSETS WHERE IdRep = 1") + Count("SELECT COUNT(*) FROM MANUTMACCHINA WHERE IdMac = 10") + Count("SELECT COUNT(*) FROM MACCHINE WHERE IdRep = 1"), [Is].EqualTo(3))
     End Sub
 
+    <Test>
+    Public Sub ASparePickedInTheLookupIsLinkedToTheMachine()
+        Dim w = OpenPlant()
+        Run("INSERT INTO Ricambi(ric_id, ric_desc) VALUES(5, 'Cinghia')")
+        w.MachineCodeBox.Text = "10"
+        ZoomTests.WhenShown(Of Zoom)(Sub(z)
+                                         z.DG1.CurrentCell = z.DG1(0, 0)
+                                         ZoomTests.Press(z, "PickButton")
+                                     End Sub)
+        Dim handler = GetType(MDIParent1).GetMethod("AddSpareToMachine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' The grid's refill after the insert runs the hidden DataTable1 SQL and fails there.
+        Assert.Catch(Sub() handler.Invoke(w, New Object() {w.RefreshButton, EventArgs.Empty}))
+        ZoomTests.Check()
+        Assert.That(Count("SELECT COUNT(*) FROM PartList WHERE IDSPARELIST = 1 AND IdList = 5 AND IdMacchina = 10"), [Is].EqualTo(1))
+    End Sub
+
     ' The machine's spare-parts grid is empty here (its DataTable1 SQL is hidden).
     <Test>
     Public Sub DoubleClickOnTheEmptySparesGridOpensNothing()

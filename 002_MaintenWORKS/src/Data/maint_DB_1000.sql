@@ -43,10 +43,10 @@ CREATE TABLE ProgrammaCicliMacchina (IdMacchina INT, Q5 BIT, Q10 BIT, Q20 BIT, Q
 CREATE INDEX ProgrammaIndex ON ProgrammaCicliMacchina (IdMacchina);
 
 -- Spares (frmRicambi plain SQL, RicambiTableAdapter, typed Ricambi, Zoom).
--- Ric_rows holds the image extension; '0' means none (compared = 0 and read as String).
+-- Ric_rows holds the image extension; NULL or '' means none.
 CREATE TABLE Ricambi (
   ric_id INT, ric_desc NVARCHAR(100) NOT NULL DEFAULT '', ric_codint NVARCHAR(10), ric_um SMALLINT,
-  ric_marca INT, ric_partnum NVARCHAR(100), ric_categ INT, Ric_rows NVARCHAR(10) DEFAULT '0',
+  ric_marca INT, ric_partnum NVARCHAR(100), ric_categ INT, Ric_rows NVARCHAR(10),
   ID INT, Codice NVARCHAR(100), Peso NVARCHAR(50), IN_Giacenza SMALLINT, Prezzo INT, IN_Scorta NVARCHAR(50),
   IffUnidentifiable INT
 );
