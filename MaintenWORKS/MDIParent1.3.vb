@@ -100,7 +100,7 @@ Partial Public Class MDIParent1
 
     Public Sub PopulateDataset()
         'CARICO IL DB DALLE TABELLE.
-        AppAssets.AppSettingsModule.Settings.SetUserOverride("SelectStr", "SELECT * FROM Macchine WHERE PlantID=" + AppDatabase.PlantNum.ToString + " or PlantID=0")
+        My.Settings.SelectStr = "SELECT * FROM Macchine WHERE PlantID=" + AppDatabase.PlantNum.ToString + " or PlantID=0"
 
         Me.MaintenanceExecutionTableAdapter.Fill(Me.DataSet1.MPrevExecView)
         Dim CountRows As Integer = Me.PreventiveViewTableAdapter.Fill(Me.DataSet1.MPrevView)

@@ -148,7 +148,7 @@ Namespace MANUTENZIONEDataSet2TableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlServerCe.SqlCeConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.M0ConnectionString
+            Me._connection.ConnectionString = My.MySettings.Default.MANUTENZIONEConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -53,12 +53,6 @@ Namespace My
             End Get
         End Property
 
-        Public ReadOnly Property M0ConnectionString() As String
-            Get
-                Return Global.MaintenWORKS.AppDatabase.MANUTENZIONEConnectionString
-            End Get
-        End Property
-
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
         Public Property SelectStr() As String
@@ -69,13 +63,6 @@ Namespace My
                 Me("SelectStr") = value
             End Set
         End Property
-
-        ''' <summary>
-        ''' Sets the user setting called name, saved with the others at exit.
-        ''' </summary>
-        Public Sub SetUserOverride(ByVal name As String, ByVal value As String)
-            Me(name) = value
-        End Sub
     End Class
 End Namespace
 
