@@ -8,13 +8,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property sm_workdayhours() As Short
             Get
                 Try 
-                    Return CType(Me(Me._statiMacViewTable.sm_workdayhoursColumn),Short)
+                    Return CType(Me(Me._table.sm_workdayhoursColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(24807), e)
                 End Try
             End Get
             Set
-                Me(Me._statiMacViewTable.sm_workdayhoursColumn) = value
+                Me(Me._table.sm_workdayhoursColumn) = value
             End Set
         End Property
         
@@ -22,13 +22,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property sm_mac_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._statiMacViewTable.sm_mac_idColumn),Integer)
+                    Return CType(Me(Me._table.sm_mac_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(24955), e)
                 End Try
             End Get
             Set
-                Me(Me._statiMacViewTable.sm_mac_idColumn) = value
+                Me(Me._table.sm_mac_idColumn) = value
             End Set
         End Property
         
@@ -36,64 +36,64 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property sm_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._statiMacViewTable.sm_idColumn),Integer)
+                    Return CType(Me(Me._table.sm_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(25091), e)
                 End Try
             End Get
             Set
-                Me(Me._statiMacViewTable.sm_idColumn) = value
+                Me(Me._table.sm_idColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Issm_date_fromNull() As Boolean
-            Return Me.IsNull(Me._statiMacViewTable.sm_date_fromColumn)
+            Return Me.IsNull(Me._table.sm_date_fromColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setsm_date_fromNull()
-            Me(Me._statiMacViewTable.sm_date_fromColumn) = Global.System.Convert.DBNull
+            Me(Me._table.sm_date_fromColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismacstatus_descNull() As Boolean
-            Return Me.IsNull(Me._statiMacViewTable.macstatus_descColumn)
+            Return Me.IsNull(Me._table.macstatus_descColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmacstatus_descNull()
-            Me(Me._statiMacViewTable.macstatus_descColumn) = Global.System.Convert.DBNull
+            Me(Me._table.macstatus_descColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Issm_workdayhoursNull() As Boolean
-            Return Me.IsNull(Me._statiMacViewTable.sm_workdayhoursColumn)
+            Return Me.IsNull(Me._table.sm_workdayhoursColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setsm_workdayhoursNull()
-            Me(Me._statiMacViewTable.sm_workdayhoursColumn) = Global.System.Convert.DBNull
+            Me(Me._table.sm_workdayhoursColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Issm_mac_idNull() As Boolean
-            Return Me.IsNull(Me._statiMacViewTable.sm_mac_idColumn)
+            Return Me.IsNull(Me._table.sm_mac_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setsm_mac_idNull()
-            Me(Me._statiMacViewTable.sm_mac_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.sm_mac_idColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Issm_idNull() As Boolean
-            Return Me.IsNull(Me._statiMacViewTable.sm_idColumn)
+            Return Me.IsNull(Me._table.sm_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setsm_idNull()
-            Me(Me._statiMacViewTable.sm_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.sm_idColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -8,21 +8,21 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class RicambiRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _ricambiRow As RicambiRow
+        Private _row As RicambiRow
         
         Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As RicambiRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._ricambiRow = row
+            Me._row = row
             Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As RicambiRow
             Get
-                Return Me._ricambiRow
+                Return Me._row
             End Get
         End Property
         
@@ -38,28 +38,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class FornitoriRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _fornitoriRow As FornitoriRow
+        Private _row As FornitoriRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As FornitoriRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._fornitoriRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As FornitoriRow
             Get
-                Return Me._fornitoriRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -68,28 +68,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class Fornitori_RicambiRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _fornitoriRicambiRow As Fornitori_RicambiRow
+        Private _row As Fornitori_RicambiRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As Fornitori_RicambiRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._fornitoriRicambiRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As Fornitori_RicambiRow
             Get
-                Return Me._fornitoriRicambiRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -98,28 +98,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class DataTable2RowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _dataTable2Row As DataTable2Row
+        Private _row As DataTable2Row
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As DataTable2Row, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._dataTable2Row = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As DataTable2Row
             Get
-                Return Me._dataTable2Row
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -128,28 +128,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class tbl_macstatusRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _macStatusRow As tbl_macstatusRow
+        Private _row As tbl_macstatusRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As tbl_macstatusRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._macStatusRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As tbl_macstatusRow
             Get
-                Return Me._macStatusRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -158,28 +158,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class WorkDaysRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _workDaysRow As WorkDaysRow
+        Private _row As WorkDaysRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As WorkDaysRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._workDaysRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As WorkDaysRow
             Get
-                Return Me._workDaysRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -188,28 +188,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class ManuPrevRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _manuPrevRow As ManuPrevRow
+        Private _row As ManuPrevRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As ManuPrevRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._manuPrevRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As ManuPrevRow
             Get
-                Return Me._manuPrevRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -218,28 +218,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class MACCHINERowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _machineRow As MACCHINERow
+        Private _row As MACCHINERow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As MACCHINERow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._machineRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As MACCHINERow
             Get
-                Return Me._machineRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -248,28 +248,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class MPrevViewRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _mPrevViewRow As MPrevViewRow
+        Private _row As MPrevViewRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As MPrevViewRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._mPrevViewRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As MPrevViewRow
             Get
-                Return Me._mPrevViewRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -278,28 +278,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class ManuPrevMacRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _manuPrevMacRow As ManuPrevMacRow
+        Private _row As ManuPrevMacRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As ManuPrevMacRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._manuPrevMacRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As ManuPrevMacRow
             Get
-                Return Me._manuPrevMacRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -308,28 +308,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class StatiMacViewRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _statiMacViewRow As StatiMacViewRow
+        Private _row As StatiMacViewRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As StatiMacViewRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._statiMacViewRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As StatiMacViewRow
             Get
-                Return Me._statiMacViewRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -338,28 +338,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class StatiMacchinaRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _statiMacchinaRow As StatiMacchinaRow
+        Private _row As StatiMacchinaRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As StatiMacchinaRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._statiMacchinaRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As StatiMacchinaRow
             Get
-                Return Me._statiMacchinaRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -368,28 +368,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class MPrevExecRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _mPrevExecRow As MPrevExecRow
+        Private _row As MPrevExecRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As MPrevExecRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._mPrevExecRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As MPrevExecRow
             Get
-                Return Me._mPrevExecRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class
@@ -398,28 +398,28 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class MPrevExecViewRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _mPrevExecViewRow As MPrevExecViewRow
+        Private _row As MPrevExecViewRow
         
-        Private _changeAction As Global.System.Data.DataRowAction
+        Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal row As MPrevExecViewRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me._mPrevExecViewRow = row
-            Me._changeAction = action
+            Me._row = row
+            Me._action = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As MPrevExecViewRow
             Get
-                Return Me._mPrevExecViewRow
+                Return Me._row
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
-                Return Me._changeAction
+                Return Me._action
             End Get
         End Property
     End Class

@@ -54,102 +54,102 @@ Partial Public Class MANUTENZIONEDataSet2
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption01() As Boolean
+    Private Function ShouldSerializeReparto() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption02() As Boolean
+    Private Function ShouldSerializeStabilimento() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption03() As Boolean
+    Private Function ShouldSerializeRicambi_Macchine() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption04() As Boolean
+    Private Function ShouldSerializeDataTable1() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption05() As Boolean
+    Private Function ShouldSerializeManutentori() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption06() As Boolean
+    Private Function ShouldSerializetbl_causmov() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption07() As Boolean
+    Private Function ShouldSerializeRicambi() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption08() As Boolean
+    Private Function ShouldSerializeFornitori() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption09() As Boolean
+    Private Function ShouldSerializeFornitori_Ricambi() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption10() As Boolean
+    Private Function ShouldSerializeDataTable2() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption11() As Boolean
+    Private Function ShouldSerializetbl_macstatus() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption12() As Boolean
+    Private Function ShouldSerializeWorkDays() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption13() As Boolean
+    Private Function ShouldSerializeManuPrev() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption14() As Boolean
+    Private Function ShouldSerializeMACCHINE() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption15() As Boolean
+    Private Function ShouldSerializeMPrevView() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption16() As Boolean
+    Private Function ShouldSerializeManuPrevMac() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption17() As Boolean
+    Private Function ShouldSerializeStatiMacView() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption18() As Boolean
+    Private Function ShouldSerializeStatiMacchina() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption19() As Boolean
+    Private Function ShouldSerializeMPrevExec() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeOption20() As Boolean
+    Private Function ShouldSerializeMPrevExecView() As Boolean
         Return false
     End Function
     
@@ -230,7 +230,7 @@ Partial Public Class MANUTENZIONEDataSet2
             MyBase.New
             Me.TableName = "Reparto"
             Me.BeginInit
-            Me.BuildColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -254,7 +254,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.InitColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -323,7 +323,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RepartoDataTable = CType(MyBase.Clone,RepartoDataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -333,14 +333,14 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnRep_id = MyBase.Columns("Rep_id")
             Me.columnRep_desc = MyBase.Columns("Rep_desc")
             Me.columnRep_stab = MyBase.Columns("Rep_stab")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub BuildColumns()
+        Private Sub InitClass()
             Me.columnRep_id = New Global.System.Data.DataColumn("Rep_id", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRep_id)
             Me.columnRep_desc = New Global.System.Data.DataColumn("Rep_desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -489,7 +489,7 @@ Partial Public Class MANUTENZIONEDataSet2
             MyBase.New
             Me.TableName = "Stabilimento"
             Me.BeginInit
-            Me.BuildColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -513,7 +513,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.InitColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -580,7 +580,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As StabilimentoDataTable = CType(MyBase.Clone,StabilimentoDataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -590,13 +590,13 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnstb_id = MyBase.Columns("stb_id")
             Me.columnstb_desc = MyBase.Columns("stb_desc")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub BuildColumns()
+        Private Sub InitClass()
             Me.columnstb_id = New Global.System.Data.DataColumn("stb_id", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnstb_id)
             Me.columnstb_desc = New Global.System.Data.DataColumn("stb_desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)

@@ -21,7 +21,7 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Sub New()
             Me.TableName = "tbl_causmov"
             Me.BeginInit
-            Me.BuildSchema
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -78,7 +78,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As tbl_causmovDataTable = CType(MyBase.Clone,tbl_causmovDataTable)
-            cln.BindColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -88,14 +88,14 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub BindColumns()
+        Friend Sub InitVars()
             Me.columncausamov_id = MyBase.Columns("causamov_id")
             Me.columncausamov_desc = MyBase.Columns("causamov_desc")
             Me.columncausamov_varmag = MyBase.Columns("causamov_varmag")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub BuildSchema()
+        Private Sub InitClass()
             Me.columncausamov_id = New Global.System.Data.DataColumn("causamov_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncausamov_id)
             Me.columncausamov_desc = New Global.System.Data.DataColumn("causamov_desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -252,7 +252,7 @@ Partial Public Class MANUTENZIONEDataSet2
             MyBase.New
             Me.TableName = "Ricambi"
             Me.BeginInit
-            Me.BuildSchema
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -276,7 +276,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.BindColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -378,7 +378,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RicambiDataTable = CType(MyBase.Clone,RicambiDataTable)
-            cln.BindColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -388,7 +388,7 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub BindColumns()
+        Friend Sub InitVars()
             Me.columnric_id = MyBase.Columns("ric_id")
             Me.columnric_desc = MyBase.Columns("ric_desc")
             Me.columnric_codint = MyBase.Columns("ric_codint")
@@ -399,7 +399,7 @@ Partial Public Class MANUTENZIONEDataSet2
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub BuildSchema()
+        Private Sub InitClass()
             Me.columnric_id = New Global.System.Data.DataColumn("ric_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnric_id)
             Me.columnric_desc = New Global.System.Data.DataColumn("ric_desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)

@@ -25,7 +25,7 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Sub New()
             Me.TableName = "tbl_macstatus"
             Me.BeginInit
-            Me.InitializeMacStatusSchema
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -100,7 +100,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As tbl_macstatusDataTable = CType(MyBase.Clone,tbl_macstatusDataTable)
-            cln.InitializeMacStatusColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -110,14 +110,14 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitializeMacStatusColumns()
+        Friend Sub InitVars()
             Me.columnmacstatus_id = MyBase.Columns("macstatus_id")
             Me.columnmacstatus_desc = MyBase.Columns("macstatus_desc")
             Me.columnmacstatus_needhour = MyBase.Columns("macstatus_needhour")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitializeMacStatusSchema()
+        Private Sub InitClass()
             Me.columnmacstatus_id = New Global.System.Data.DataColumn("macstatus_id", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmacstatus_id)
             Me.columnmacstatus_desc = New Global.System.Data.DataColumn("macstatus_desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -271,7 +271,7 @@ Partial Public Class MANUTENZIONEDataSet2
             MyBase.New
             Me.TableName = "WorkDays"
             Me.BeginInit
-            Me.InitializeWorkDaysSchema
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -295,7 +295,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.InitializeWorkDaysColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -404,7 +404,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As WorkDaysDataTable = CType(MyBase.Clone,WorkDaysDataTable)
-            cln.InitializeWorkDaysColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -414,7 +414,7 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitializeWorkDaysColumns()
+        Friend Sub InitVars()
             Me.columnwd_sm_id = MyBase.Columns("wd_sm_id")
             Me.columnwd_lun = MyBase.Columns("wd_lun")
             Me.columnwd_mar = MyBase.Columns("wd_mar")
@@ -426,7 +426,7 @@ Partial Public Class MANUTENZIONEDataSet2
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitializeWorkDaysSchema()
+        Private Sub InitClass()
             Me.columnwd_sm_id = New Global.System.Data.DataColumn("wd_sm_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnwd_sm_id)
             Me.columnwd_lun = New Global.System.Data.DataColumn("wd_lun", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)

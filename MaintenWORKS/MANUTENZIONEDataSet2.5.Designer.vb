@@ -90,7 +90,7 @@ Partial Public Class MANUTENZIONEDataSet2
             MyBase.New
             Me.TableName = "ManuPrev"
             Me.BeginInit
-            Me.CreateColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -114,7 +114,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.BindColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -181,7 +181,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ManuPrevDataTable = CType(MyBase.Clone,ManuPrevDataTable)
-            cln.BindColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -191,13 +191,13 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub BindColumns()
+        Friend Sub InitVars()
             Me.columnMPrev_id = MyBase.Columns("MPrev_id")
             Me.columnMPrev_desc = MyBase.Columns("MPrev_desc")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub CreateColumns()
+        Private Sub InitClass()
             Me.columnMPrev_id = New Global.System.Data.DataColumn("MPrev_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMPrev_id)
             Me.columnMPrev_desc = New Global.System.Data.DataColumn("MPrev_desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -379,7 +379,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.BindColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -520,7 +520,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As MACCHINEDataTable = CType(MyBase.Clone,MACCHINEDataTable)
-            cln.BindColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -530,7 +530,7 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub BindColumns()
+        Friend Sub InitVars()
             Me.columnmac_id = MyBase.Columns("mac_id")
             Me.columnmac_desc = MyBase.Columns("mac_desc")
             Me.columnmac_stab = MyBase.Columns("mac_stab")

@@ -28,7 +28,7 @@ Partial Public Class MANUTENZIONEDataSet2
             MyBase.New
             Me.TableName = Global.AppAssets.StringTable.GetString(13307)
             Me.BeginInit
-            Me.CreateColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -52,7 +52,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.BindColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -142,7 +142,7 @@ Partial Public Class MANUTENZIONEDataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As MPrevExecViewDataTable = CType(MyBase.Clone,MPrevExecViewDataTable)
-            cln.BindColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -152,7 +152,7 @@ Partial Public Class MANUTENZIONEDataSet2
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub BindColumns()
+        Friend Sub InitVars()
             Me.columnmpex_id = MyBase.Columns("mpex_id")
             Me.columnmanmac_mprev_id = MyBase.Columns("manmac_mprev_id")
             Me.columnMPrev_desc = MyBase.Columns("MPrev_desc")
@@ -162,7 +162,7 @@ Partial Public Class MANUTENZIONEDataSet2
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub CreateColumns()
+        Private Sub InitClass()
             Me.columnmpex_id = New Global.System.Data.DataColumn("mpex_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmpex_id)
             Me.columnmanmac_mprev_id = New Global.System.Data.DataColumn("manmac_mprev_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -461,25 +461,25 @@ Partial Public Class MANUTENZIONEDataSet2
     Partial Public Class DataTable1Row
         Inherits Global.System.Data.DataRow
         
-        Private _dataTable As DataTable1DataTable
+        Private _table As DataTable1DataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._dataTable = CType(Me.Table,DataTable1DataTable)
+            Me._table = CType(Me.Table,DataTable1DataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ric_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.ric_idColumn),Integer)
+                    Return CType(Me(Me._table.ric_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'ric_id' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.ric_idColumn) = value
+                Me(Me._table.ric_idColumn) = value
             End Set
         End Property
         
@@ -487,13 +487,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_desc() As String
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.ric_descColumn),String)
+                    Return CType(Me(Me._table.ric_descColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'ric_desc' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.ric_descColumn) = value
+                Me(Me._table.ric_descColumn) = value
             End Set
         End Property
         
@@ -501,13 +501,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_codint() As String
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.ric_codintColumn),String)
+                    Return CType(Me(Me._table.ric_codintColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'ric_codint' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.ric_codintColumn) = value
+                Me(Me._table.ric_codintColumn) = value
             End Set
         End Property
         
@@ -515,13 +515,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ricmac_qtaxmac() As Short
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.ricmac_qtaxmacColumn),Short)
+                    Return CType(Me(Me._table.ricmac_qtaxmacColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'ricmac_qtaxmac' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.ricmac_qtaxmacColumn) = value
+                Me(Me._table.ricmac_qtaxmacColumn) = value
             End Set
         End Property
         
@@ -529,13 +529,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ricmac_mac_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.ricmac_mac_idColumn),Integer)
+                    Return CType(Me(Me._table.ricmac_mac_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'ricmac_mac_id' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.ricmac_mac_idColumn) = value
+                Me(Me._table.ricmac_mac_idColumn) = value
             End Set
         End Property
         
@@ -543,13 +543,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property UM_Desc() As String
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.UM_DescColumn),String)
+                    Return CType(Me(Me._table.UM_DescColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'UM_Desc' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.UM_DescColumn) = value
+                Me(Me._table.UM_DescColumn) = value
             End Set
         End Property
         
@@ -557,13 +557,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_partnum() As String
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.ric_partnumColumn),String)
+                    Return CType(Me(Me._table.ric_partnumColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'ric_partnum' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.ric_partnumColumn) = value
+                Me(Me._table.ric_partnumColumn) = value
             End Set
         End Property
         
@@ -571,44 +571,44 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_desc() As String
             Get
                 Try 
-                    Return CType(Me(Me._dataTable.for_descColumn),String)
+                    Return CType(Me(Me._table.for_descColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'for_desc' nella tabella 'DataTable1' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._dataTable.for_descColumn) = value
+                Me(Me._table.for_descColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_idNull() As Boolean
-            Return Me.IsNull(Me._dataTable.ric_idColumn)
+            Return Me.IsNull(Me._table.ric_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_idNull()
-            Me(Me._dataTable.ric_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_idColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_descNull() As Boolean
-            Return Me.IsNull(Me._dataTable.ric_descColumn)
+            Return Me.IsNull(Me._table.ric_descColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_descNull()
-            Me(Me._dataTable.ric_descColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_descColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_codintNull() As Boolean
-            Return Me.IsNull(Me._dataTable.ric_codintColumn)
+            Return Me.IsNull(Me._table.ric_codintColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_codintNull()
-            Me(Me._dataTable.ric_codintColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_codintColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -9,52 +9,52 @@ Partial Public Class MANUTENZIONEDataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isricmac_qtaxmacNull() As Boolean
-            Return Me.IsNull(Me._dataTable.ricmac_qtaxmacColumn)
+            Return Me.IsNull(Me._table.ricmac_qtaxmacColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setricmac_qtaxmacNull()
-            Me(Me._dataTable.ricmac_qtaxmacColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ricmac_qtaxmacColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isricmac_mac_idNull() As Boolean
-            Return Me.IsNull(Me._dataTable.ricmac_mac_idColumn)
+            Return Me.IsNull(Me._table.ricmac_mac_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setricmac_mac_idNull()
-            Me(Me._dataTable.ricmac_mac_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ricmac_mac_idColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsUM_DescNull() As Boolean
-            Return Me.IsNull(Me._dataTable.UM_DescColumn)
+            Return Me.IsNull(Me._table.UM_DescColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetUM_DescNull()
-            Me(Me._dataTable.UM_DescColumn) = Global.System.Convert.DBNull
+            Me(Me._table.UM_DescColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_partnumNull() As Boolean
-            Return Me.IsNull(Me._dataTable.ric_partnumColumn)
+            Return Me.IsNull(Me._table.ric_partnumColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_partnumNull()
-            Me(Me._dataTable.ric_partnumColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_partnumColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isfor_descNull() As Boolean
-            Return Me.IsNull(Me._dataTable.for_descColumn)
+            Return Me.IsNull(Me._table.for_descColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setfor_descNull()
-            Me(Me._dataTable.for_descColumn) = Global.System.Convert.DBNull
+            Me(Me._table.for_descColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -65,41 +65,41 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class ManutentoriRow
         Inherits Global.System.Data.DataRow
         
-        Private _manutentoriDataTable As ManutentoriDataTable
+        Private _table As ManutentoriDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._manutentoriDataTable = CType(Me.Table,ManutentoriDataTable)
+            Me._table = CType(Me.Table,ManutentoriDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property manut_id() As Integer
             Get
-                Return CType(Me(Me._manutentoriDataTable.manut_idColumn),Integer)
+                Return CType(Me(Me._table.manut_idColumn),Integer)
             End Get
             Set
-                Me(Me._manutentoriDataTable.manut_idColumn) = value
+                Me(Me._table.manut_idColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property manut_nome() As String
             Get
-                Return CType(Me(Me._manutentoriDataTable.manut_nomeColumn),String)
+                Return CType(Me(Me._table.manut_nomeColumn),String)
             End Get
             Set
-                Me(Me._manutentoriDataTable.manut_nomeColumn) = value
+                Me(Me._table.manut_nomeColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property manut_cognome() As String
             Get
-                Return CType(Me(Me._manutentoriDataTable.manut_cognomeColumn),String)
+                Return CType(Me(Me._table.manut_cognomeColumn),String)
             End Get
             Set
-                Me(Me._manutentoriDataTable.manut_cognomeColumn) = value
+                Me(Me._table.manut_cognomeColumn) = value
             End Set
         End Property
         
@@ -107,24 +107,24 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property manut_livello() As Short
             Get
                 Try 
-                    Return CType(Me(Me._manutentoriDataTable.manut_livelloColumn),Short)
+                    Return CType(Me(Me._table.manut_livelloColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(16597), e)
                 End Try
             End Get
             Set
-                Me(Me._manutentoriDataTable.manut_livelloColumn) = value
+                Me(Me._table.manut_livelloColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismanut_livelloNull() As Boolean
-            Return Me.IsNull(Me._manutentoriDataTable.manut_livelloColumn)
+            Return Me.IsNull(Me._table.manut_livelloColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmanut_livelloNull()
-            Me(Me._manutentoriDataTable.manut_livelloColumn) = Global.System.Convert.DBNull
+            Me(Me._table.manut_livelloColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -135,25 +135,25 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class tbl_causmovRow
         Inherits Global.System.Data.DataRow
         
-        Private _causmovDataTable As tbl_causmovDataTable
+        Private _table As tbl_causmovDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._causmovDataTable = CType(Me.Table,tbl_causmovDataTable)
+            Me._table = CType(Me.Table,tbl_causmovDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property causamov_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._causmovDataTable.causamov_idColumn),Integer)
+                    Return CType(Me(Me._table.causamov_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(16739), e)
                 End Try
             End Get
             Set
-                Me(Me._causmovDataTable.causamov_idColumn) = value
+                Me(Me._table.causamov_idColumn) = value
             End Set
         End Property
         
@@ -161,13 +161,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property causamov_desc() As String
             Get
                 Try 
-                    Return CType(Me(Me._causmovDataTable.causamov_descColumn),String)
+                    Return CType(Me(Me._table.causamov_descColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(16877), e)
                 End Try
             End Get
             Set
-                Me(Me._causmovDataTable.causamov_descColumn) = value
+                Me(Me._table.causamov_descColumn) = value
             End Set
         End Property
         
@@ -175,44 +175,44 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property causamov_varmag() As Short
             Get
                 Try 
-                    Return CType(Me(Me._causmovDataTable.causamov_varmagColumn),Short)
+                    Return CType(Me(Me._table.causamov_varmagColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17019), e)
                 End Try
             End Get
             Set
-                Me(Me._causmovDataTable.causamov_varmagColumn) = value
+                Me(Me._table.causamov_varmagColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Iscausamov_idNull() As Boolean
-            Return Me.IsNull(Me._causmovDataTable.causamov_idColumn)
+            Return Me.IsNull(Me._table.causamov_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setcausamov_idNull()
-            Me(Me._causmovDataTable.causamov_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.causamov_idColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Iscausamov_descNull() As Boolean
-            Return Me.IsNull(Me._causmovDataTable.causamov_descColumn)
+            Return Me.IsNull(Me._table.causamov_descColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setcausamov_descNull()
-            Me(Me._causmovDataTable.causamov_descColumn) = Global.System.Convert.DBNull
+            Me(Me._table.causamov_descColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Iscausamov_varmagNull() As Boolean
-            Return Me.IsNull(Me._causmovDataTable.causamov_varmagColumn)
+            Return Me.IsNull(Me._table.causamov_varmagColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setcausamov_varmagNull()
-            Me(Me._causmovDataTable.causamov_varmagColumn) = Global.System.Convert.DBNull
+            Me(Me._table.causamov_varmagColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -223,31 +223,31 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class RicambiRow
         Inherits Global.System.Data.DataRow
         
-        Private _ricambiDataTable As RicambiDataTable
+        Private _table As RicambiDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._ricambiDataTable = CType(Me.Table,RicambiDataTable)
+            Me._table = CType(Me.Table,RicambiDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ric_id() As Integer
             Get
-                Return CType(Me(Me._ricambiDataTable.ric_idColumn),Integer)
+                Return CType(Me(Me._table.ric_idColumn),Integer)
             End Get
             Set
-                Me(Me._ricambiDataTable.ric_idColumn) = value
+                Me(Me._table.ric_idColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ric_desc() As String
             Get
-                Return CType(Me(Me._ricambiDataTable.ric_descColumn),String)
+                Return CType(Me(Me._table.ric_descColumn),String)
             End Get
             Set
-                Me(Me._ricambiDataTable.ric_descColumn) = value
+                Me(Me._table.ric_descColumn) = value
             End Set
         End Property
         
@@ -255,13 +255,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_codint() As String
             Get
                 Try 
-                    Return CType(Me(Me._ricambiDataTable.ric_codintColumn),String)
+                    Return CType(Me(Me._table.ric_codintColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17165), e)
                 End Try
             End Get
             Set
-                Me(Me._ricambiDataTable.ric_codintColumn) = value
+                Me(Me._table.ric_codintColumn) = value
             End Set
         End Property
         
@@ -269,13 +269,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_um() As Short
             Get
                 Try 
-                    Return CType(Me(Me._ricambiDataTable.ric_umColumn),Short)
+                    Return CType(Me(Me._table.ric_umColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17292), e)
                 End Try
             End Get
             Set
-                Me(Me._ricambiDataTable.ric_umColumn) = value
+                Me(Me._table.ric_umColumn) = value
             End Set
         End Property
         
@@ -283,13 +283,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_marca() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._ricambiDataTable.ric_marcaColumn),Integer)
+                    Return CType(Me(Me._table.ric_marcaColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17411), e)
                 End Try
             End Get
             Set
-                Me(Me._ricambiDataTable.ric_marcaColumn) = value
+                Me(Me._table.ric_marcaColumn) = value
             End Set
         End Property
         
@@ -297,13 +297,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_partnum() As String
             Get
                 Try 
-                    Return CType(Me(Me._ricambiDataTable.ric_partnumColumn),String)
+                    Return CType(Me(Me._table.ric_partnumColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17536), e)
                 End Try
             End Get
             Set
-                Me(Me._ricambiDataTable.ric_partnumColumn) = value
+                Me(Me._table.ric_partnumColumn) = value
             End Set
         End Property
         
@@ -311,64 +311,64 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property ric_categ() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._ricambiDataTable.ric_categColumn),Integer)
+                    Return CType(Me(Me._table.ric_categColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17666), e)
                 End Try
             End Get
             Set
-                Me(Me._ricambiDataTable.ric_categColumn) = value
+                Me(Me._table.ric_categColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_codintNull() As Boolean
-            Return Me.IsNull(Me._ricambiDataTable.ric_codintColumn)
+            Return Me.IsNull(Me._table.ric_codintColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_codintNull()
-            Me(Me._ricambiDataTable.ric_codintColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_codintColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_umNull() As Boolean
-            Return Me.IsNull(Me._ricambiDataTable.ric_umColumn)
+            Return Me.IsNull(Me._table.ric_umColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_umNull()
-            Me(Me._ricambiDataTable.ric_umColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_umColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_marcaNull() As Boolean
-            Return Me.IsNull(Me._ricambiDataTable.ric_marcaColumn)
+            Return Me.IsNull(Me._table.ric_marcaColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_marcaNull()
-            Me(Me._ricambiDataTable.ric_marcaColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_marcaColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_partnumNull() As Boolean
-            Return Me.IsNull(Me._ricambiDataTable.ric_partnumColumn)
+            Return Me.IsNull(Me._table.ric_partnumColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_partnumNull()
-            Me(Me._ricambiDataTable.ric_partnumColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_partnumColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Isric_categNull() As Boolean
-            Return Me.IsNull(Me._ricambiDataTable.ric_categColumn)
+            Return Me.IsNull(Me._table.ric_categColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setric_categNull()
-            Me(Me._ricambiDataTable.ric_categColumn) = Global.System.Convert.DBNull
+            Me(Me._table.ric_categColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -379,31 +379,31 @@ Partial Public Class MANUTENZIONEDataSet2
     Partial Public Class FornitoriRow
         Inherits Global.System.Data.DataRow
         
-        Private _fornitoriDataTable As FornitoriDataTable
+        Private _table As FornitoriDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._fornitoriDataTable = CType(Me.Table,FornitoriDataTable)
+            Me._table = CType(Me.Table,FornitoriDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property for_id() As Short
             Get
-                Return CType(Me(Me._fornitoriDataTable.for_idColumn),Short)
+                Return CType(Me(Me._table.for_idColumn),Short)
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_idColumn) = value
+                Me(Me._table.for_idColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property for_desc() As String
             Get
-                Return CType(Me(Me._fornitoriDataTable.for_descColumn),String)
+                Return CType(Me(Me._table.for_descColumn),String)
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_descColumn) = value
+                Me(Me._table.for_descColumn) = value
             End Set
         End Property
         
@@ -411,13 +411,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_indir() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_indirColumn),String)
+                    Return CType(Me(Me._table.for_indirColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17791), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_indirColumn) = value
+                Me(Me._table.for_indirColumn) = value
             End Set
         End Property
         
@@ -425,13 +425,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_cap() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_capColumn),String)
+                    Return CType(Me(Me._table.for_capColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(17921), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_capColumn) = value
+                Me(Me._table.for_capColumn) = value
             End Set
         End Property
         
@@ -439,13 +439,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_città() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_cittàColumn),String)
+                    Return CType(Me(Me._table.for_cittàColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18046), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_cittàColumn) = value
+                Me(Me._table.for_cittàColumn) = value
             End Set
         End Property
         
@@ -453,13 +453,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_tel() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_telColumn),String)
+                    Return CType(Me(Me._table.for_telColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18176), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_telColumn) = value
+                Me(Me._table.for_telColumn) = value
             End Set
         End Property
         
@@ -467,13 +467,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_fax() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_faxColumn),String)
+                    Return CType(Me(Me._table.for_faxColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18301), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_faxColumn) = value
+                Me(Me._table.for_faxColumn) = value
             End Set
         End Property
         
@@ -481,13 +481,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_email() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_emailColumn),String)
+                    Return CType(Me(Me._table.for_emailColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18426), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_emailColumn) = value
+                Me(Me._table.for_emailColumn) = value
             End Set
         End Property
         
@@ -495,13 +495,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_web() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_webColumn),String)
+                    Return CType(Me(Me._table.for_webColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18556), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_webColumn) = value
+                Me(Me._table.for_webColumn) = value
             End Set
         End Property
         
@@ -509,13 +509,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_piva() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_pivaColumn),String)
+                    Return CType(Me(Me._table.for_pivaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18681), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_pivaColumn) = value
+                Me(Me._table.for_pivaColumn) = value
             End Set
         End Property
         
@@ -523,13 +523,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_cfisc() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_cfiscColumn),String)
+                    Return CType(Me(Me._table.for_cfiscColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18808), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_cfiscColumn) = value
+                Me(Me._table.for_cfiscColumn) = value
             End Set
         End Property
         
@@ -537,13 +537,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_reftec() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_reftecColumn),String)
+                    Return CType(Me(Me._table.for_reftecColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(18938), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_reftecColumn) = value
+                Me(Me._table.for_reftecColumn) = value
             End Set
         End Property
         
@@ -551,13 +551,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_refmec_cel() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_refmec_celColumn),String)
+                    Return CType(Me(Me._table.for_refmec_celColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(19070), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_refmec_celColumn) = value
+                Me(Me._table.for_refmec_celColumn) = value
             End Set
         End Property
         
@@ -565,13 +565,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_refmec_email() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_refmec_emailColumn),String)
+                    Return CType(Me(Me._table.for_refmec_emailColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(19210), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_refmec_emailColumn) = value
+                Me(Me._table.for_refmec_emailColumn) = value
             End Set
         End Property
         
@@ -579,13 +579,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_refele() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_refeleColumn),String)
+                    Return CType(Me(Me._table.for_refeleColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(19354), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_refeleColumn) = value
+                Me(Me._table.for_refeleColumn) = value
             End Set
         End Property
         
@@ -593,13 +593,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_refele_tel() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_refele_telColumn),String)
+                    Return CType(Me(Me._table.for_refele_telColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(19486), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_refele_telColumn) = value
+                Me(Me._table.for_refele_telColumn) = value
             End Set
         End Property
         
@@ -607,13 +607,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_refele_email() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_refele_emailColumn),String)
+                    Return CType(Me(Me._table.for_refele_emailColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(19626), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_refele_emailColumn) = value
+                Me(Me._table.for_refele_emailColumn) = value
             End Set
         End Property
         
@@ -621,13 +621,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_refsoft() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_refsoftColumn),String)
+                    Return CType(Me(Me._table.for_refsoftColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(19770), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_refsoftColumn) = value
+                Me(Me._table.for_refsoftColumn) = value
             End Set
         End Property
         
@@ -635,13 +635,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property for_refsoft_tel() As String
             Get
                 Try 
-                    Return CType(Me(Me._fornitoriDataTable.for_refsoft_telColumn),String)
+                    Return CType(Me(Me._table.for_refsoft_telColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.AppAssets.StringTable.GetString(19904), e)
                 End Try
             End Get
             Set
-                Me(Me._fornitoriDataTable.for_refsoft_telColumn) = value
+                Me(Me._table.for_refsoft_telColumn) = value
             End Set
         End Property
         

@@ -6,7 +6,7 @@ Partial Public Class MANUTENZIONEDataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmacstatus_needhourNull()
-            Me(Me._macStatusTable.macstatus_needhourColumn) = Global.System.Convert.DBNull
+            Me(Me._table.macstatus_needhourColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -17,71 +17,71 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class WorkDaysRow
         Inherits Global.System.Data.DataRow
         
-        Private _workDaysTable As WorkDaysDataTable
+        Private _table As WorkDaysDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._workDaysTable = CType(Me.Table,WorkDaysDataTable)
+            Me._table = CType(Me.Table,WorkDaysDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property wd_sm_id() As Long
             Get
-                Return CType(Me(Me._workDaysTable.wd_sm_idColumn),Long)
+                Return CType(Me(Me._table.wd_sm_idColumn),Long)
             End Get
             Set
-                Me(Me._workDaysTable.wd_sm_idColumn) = value
+                Me(Me._table.wd_sm_idColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property wd_lun() As Boolean
             Get
-                Return CType(Me(Me._workDaysTable.wd_lunColumn),Boolean)
+                Return CType(Me(Me._table.wd_lunColumn),Boolean)
             End Get
             Set
-                Me(Me._workDaysTable.wd_lunColumn) = value
+                Me(Me._table.wd_lunColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property wd_mar() As Boolean
             Get
-                Return CType(Me(Me._workDaysTable.wd_marColumn),Boolean)
+                Return CType(Me(Me._table.wd_marColumn),Boolean)
             End Get
             Set
-                Me(Me._workDaysTable.wd_marColumn) = value
+                Me(Me._table.wd_marColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property wd_mer() As Boolean
             Get
-                Return CType(Me(Me._workDaysTable.wd_merColumn),Boolean)
+                Return CType(Me(Me._table.wd_merColumn),Boolean)
             End Get
             Set
-                Me(Me._workDaysTable.wd_merColumn) = value
+                Me(Me._table.wd_merColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property wd_gio() As Boolean
             Get
-                Return CType(Me(Me._workDaysTable.wd_gioColumn),Boolean)
+                Return CType(Me(Me._table.wd_gioColumn),Boolean)
             End Get
             Set
-                Me(Me._workDaysTable.wd_gioColumn) = value
+                Me(Me._table.wd_gioColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property wd_ven() As Boolean
             Get
-                Return CType(Me(Me._workDaysTable.wd_venColumn),Boolean)
+                Return CType(Me(Me._table.wd_venColumn),Boolean)
             End Get
             Set
-                Me(Me._workDaysTable.wd_venColumn) = value
+                Me(Me._table.wd_venColumn) = value
             End Set
         End Property
         
@@ -89,13 +89,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property wd_sab() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._workDaysTable.wd_sabColumn),Boolean)
+                    Return CType(Me(Me._table.wd_sabColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'workdays.wd_sab' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._workDaysTable.wd_sabColumn) = value
+                Me(Me._table.wd_sabColumn) = value
             End Set
         End Property
         
@@ -103,34 +103,34 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property wd_dom() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._workDaysTable.wd_domColumn),Boolean)
+                    Return CType(Me(Me._table.wd_domColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'workdays.wd_dom' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._workDaysTable.wd_domColumn) = value
+                Me(Me._table.wd_domColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Iswd_sabNull() As Boolean
-            Return Me.IsNull(Me._workDaysTable.wd_sabColumn)
+            Return Me.IsNull(Me._table.wd_sabColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setwd_sabNull()
-            Me(Me._workDaysTable.wd_sabColumn) = Global.System.Convert.DBNull
+            Me(Me._table.wd_sabColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Iswd_domNull() As Boolean
-            Return Me.IsNull(Me._workDaysTable.wd_domColumn)
+            Return Me.IsNull(Me._table.wd_domColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setwd_domNull()
-            Me(Me._workDaysTable.wd_domColumn) = Global.System.Convert.DBNull
+            Me(Me._table.wd_domColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -141,21 +141,21 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class ManuPrevRow
         Inherits Global.System.Data.DataRow
         
-        Private _manuPrevTable As ManuPrevDataTable
+        Private _table As ManuPrevDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._manuPrevTable = CType(Me.Table,ManuPrevDataTable)
+            Me._table = CType(Me.Table,ManuPrevDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property MPrev_id() As Integer
             Get
-                Return CType(Me(Me._manuPrevTable.MPrev_idColumn),Integer)
+                Return CType(Me(Me._table.MPrev_idColumn),Integer)
             End Get
             Set
-                Me(Me._manuPrevTable.MPrev_idColumn) = value
+                Me(Me._table.MPrev_idColumn) = value
             End Set
         End Property
         
@@ -163,24 +163,24 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property MPrev_desc() As String
             Get
                 Try 
-                    Return CType(Me(Me._manuPrevTable.MPrev_descColumn),String)
+                    Return CType(Me(Me._table.MPrev_descColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'manuprev.MPrev_desc' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._manuPrevTable.MPrev_descColumn) = value
+                Me(Me._table.MPrev_descColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsMPrev_descNull() As Boolean
-            Return Me.IsNull(Me._manuPrevTable.MPrev_descColumn)
+            Return Me.IsNull(Me._table.MPrev_descColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetMPrev_descNull()
-            Me(Me._manuPrevTable.MPrev_descColumn) = Global.System.Convert.DBNull
+            Me(Me._table.MPrev_descColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -191,51 +191,51 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class MACCHINERow
         Inherits Global.System.Data.DataRow
         
-        Private _macchineTable As MACCHINEDataTable
+        Private _table As MACCHINEDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._macchineTable = CType(Me.Table,MACCHINEDataTable)
+            Me._table = CType(Me.Table,MACCHINEDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property mac_id() As Integer
             Get
-                Return CType(Me(Me._macchineTable.mac_idColumn),Integer)
+                Return CType(Me(Me._table.mac_idColumn),Integer)
             End Get
             Set
-                Me(Me._macchineTable.mac_idColumn) = value
+                Me(Me._table.mac_idColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property mac_desc() As String
             Get
-                Return CType(Me(Me._macchineTable.mac_descColumn),String)
+                Return CType(Me(Me._table.mac_descColumn),String)
             End Get
             Set
-                Me(Me._macchineTable.mac_descColumn) = value
+                Me(Me._table.mac_descColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property mac_stab() As Short
             Get
-                Return CType(Me(Me._macchineTable.mac_stabColumn),Short)
+                Return CType(Me(Me._table.mac_stabColumn),Short)
             End Get
             Set
-                Me(Me._macchineTable.mac_stabColumn) = value
+                Me(Me._table.mac_stabColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property mac_rep() As Short
             Get
-                Return CType(Me(Me._macchineTable.mac_repColumn),Short)
+                Return CType(Me(Me._table.mac_repColumn),Short)
             End Get
             Set
-                Me(Me._macchineTable.mac_repColumn) = value
+                Me(Me._table.mac_repColumn) = value
             End Set
         End Property
         
@@ -243,13 +243,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property mac_for() As Short
             Get
                 Try 
-                    Return CType(Me(Me._macchineTable.mac_forColumn),Short)
+                    Return CType(Me(Me._table.mac_forColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'macchine.mac_for' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._macchineTable.mac_forColumn) = value
+                Me(Me._table.mac_forColumn) = value
             End Set
         End Property
         
@@ -257,13 +257,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property mac_codfor() As String
             Get
                 Try 
-                    Return CType(Me(Me._macchineTable.mac_codforColumn),String)
+                    Return CType(Me(Me._table.mac_codforColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'macchine.mac_codfor' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._macchineTable.mac_codforColumn) = value
+                Me(Me._table.mac_codforColumn) = value
             End Set
         End Property
         
@@ -271,13 +271,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property mac_prod() As Short
             Get
                 Try 
-                    Return CType(Me(Me._macchineTable.mac_prodColumn),Short)
+                    Return CType(Me(Me._table.mac_prodColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'macchine.mac_prod' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._macchineTable.mac_prodColumn) = value
+                Me(Me._table.mac_prodColumn) = value
             End Set
         End Property
         
@@ -285,13 +285,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property mac_codprod() As String
             Get
                 Try 
-                    Return CType(Me(Me._macchineTable.mac_codprodColumn),String)
+                    Return CType(Me(Me._table.mac_codprodColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'macchine.mac_codprod' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._macchineTable.mac_codprodColumn) = value
+                Me(Me._table.mac_codprodColumn) = value
             End Set
         End Property
         
@@ -299,13 +299,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property mac_descfor() As String
             Get
                 Try 
-                    Return CType(Me(Me._macchineTable.mac_descforColumn),String)
+                    Return CType(Me(Me._table.mac_descforColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'macchine.mac_descfor' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._macchineTable.mac_descforColumn) = value
+                Me(Me._table.mac_descforColumn) = value
             End Set
         End Property
         
@@ -313,13 +313,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property mac_umfreqman() As Short
             Get
                 Try 
-                    Return CType(Me(Me._macchineTable.mac_umfreqmanColumn),Short)
+                    Return CType(Me(Me._table.mac_umfreqmanColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'macchine.mac_umfreqman' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._macchineTable.mac_umfreqmanColumn) = value
+                Me(Me._table.mac_umfreqmanColumn) = value
             End Set
         End Property
         
@@ -327,84 +327,84 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property mac_year() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._macchineTable.mac_yearColumn),Integer)
+                    Return CType(Me(Me._table.mac_yearColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'macchine.mac_year' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._macchineTable.mac_yearColumn) = value
+                Me(Me._table.mac_yearColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismac_forNull() As Boolean
-            Return Me.IsNull(Me._macchineTable.mac_forColumn)
+            Return Me.IsNull(Me._table.mac_forColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmac_forNull()
-            Me(Me._macchineTable.mac_forColumn) = Global.System.Convert.DBNull
+            Me(Me._table.mac_forColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismac_codforNull() As Boolean
-            Return Me.IsNull(Me._macchineTable.mac_codforColumn)
+            Return Me.IsNull(Me._table.mac_codforColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmac_codforNull()
-            Me(Me._macchineTable.mac_codforColumn) = Global.System.Convert.DBNull
+            Me(Me._table.mac_codforColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismac_prodNull() As Boolean
-            Return Me.IsNull(Me._macchineTable.mac_prodColumn)
+            Return Me.IsNull(Me._table.mac_prodColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmac_prodNull()
-            Me(Me._macchineTable.mac_prodColumn) = Global.System.Convert.DBNull
+            Me(Me._table.mac_prodColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismac_codprodNull() As Boolean
-            Return Me.IsNull(Me._macchineTable.mac_codprodColumn)
+            Return Me.IsNull(Me._table.mac_codprodColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmac_codprodNull()
-            Me(Me._macchineTable.mac_codprodColumn) = Global.System.Convert.DBNull
+            Me(Me._table.mac_codprodColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismac_descforNull() As Boolean
-            Return Me.IsNull(Me._macchineTable.mac_descforColumn)
+            Return Me.IsNull(Me._table.mac_descforColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmac_descforNull()
-            Me(Me._macchineTable.mac_descforColumn) = Global.System.Convert.DBNull
+            Me(Me._table.mac_descforColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismac_umfreqmanNull() As Boolean
-            Return Me.IsNull(Me._macchineTable.mac_umfreqmanColumn)
+            Return Me.IsNull(Me._table.mac_umfreqmanColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmac_umfreqmanNull()
-            Me(Me._macchineTable.mac_umfreqmanColumn) = Global.System.Convert.DBNull
+            Me(Me._table.mac_umfreqmanColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismac_yearNull() As Boolean
-            Return Me.IsNull(Me._macchineTable.mac_yearColumn)
+            Return Me.IsNull(Me._table.mac_yearColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmac_yearNull()
-            Me(Me._macchineTable.mac_yearColumn) = Global.System.Convert.DBNull
+            Me(Me._table.mac_yearColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -415,25 +415,25 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class MPrevViewRow
         Inherits Global.System.Data.DataRow
         
-        Private _mPrevViewTable As MPrevViewDataTable
+        Private _table As MPrevViewDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._mPrevViewTable = CType(Me.Table,MPrevViewDataTable)
+            Me._table = CType(Me.Table,MPrevViewDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property MPrev_desc() As String
             Get
                 Try 
-                    Return CType(Me(Me._mPrevViewTable.MPrev_descColumn),String)
+                    Return CType(Me(Me._table.MPrev_descColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'MPrevView.MPrev_desc' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._mPrevViewTable.MPrev_descColumn) = value
+                Me(Me._table.MPrev_descColumn) = value
             End Set
         End Property
         
@@ -441,13 +441,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property manmac_freq() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._mPrevViewTable.manmac_freqColumn),Integer)
+                    Return CType(Me(Me._table.manmac_freqColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'MPrevView.manmac_freq' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._mPrevViewTable.manmac_freqColumn) = value
+                Me(Me._table.manmac_freqColumn) = value
             End Set
         End Property
         
@@ -455,13 +455,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property manmac_mac_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._mPrevViewTable.manmac_mac_idColumn),Integer)
+                    Return CType(Me(Me._table.manmac_mac_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'MPrevView.manmac_mac_id' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._mPrevViewTable.manmac_mac_idColumn) = value
+                Me(Me._table.manmac_mac_idColumn) = value
             End Set
         End Property
         
@@ -469,54 +469,54 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property MPrev_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._mPrevViewTable.MPrev_idColumn),Integer)
+                    Return CType(Me(Me._table.MPrev_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'MPrevView.MPrev_id' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._mPrevViewTable.MPrev_idColumn) = value
+                Me(Me._table.MPrev_idColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsMPrev_descNull() As Boolean
-            Return Me.IsNull(Me._mPrevViewTable.MPrev_descColumn)
+            Return Me.IsNull(Me._table.MPrev_descColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetMPrev_descNull()
-            Me(Me._mPrevViewTable.MPrev_descColumn) = Global.System.Convert.DBNull
+            Me(Me._table.MPrev_descColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismanmac_freqNull() As Boolean
-            Return Me.IsNull(Me._mPrevViewTable.manmac_freqColumn)
+            Return Me.IsNull(Me._table.manmac_freqColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmanmac_freqNull()
-            Me(Me._mPrevViewTable.manmac_freqColumn) = Global.System.Convert.DBNull
+            Me(Me._table.manmac_freqColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismanmac_mac_idNull() As Boolean
-            Return Me.IsNull(Me._mPrevViewTable.manmac_mac_idColumn)
+            Return Me.IsNull(Me._table.manmac_mac_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmanmac_mac_idNull()
-            Me(Me._mPrevViewTable.manmac_mac_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.manmac_mac_idColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsMPrev_idNull() As Boolean
-            Return Me.IsNull(Me._mPrevViewTable.MPrev_idColumn)
+            Return Me.IsNull(Me._table.MPrev_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetMPrev_idNull()
-            Me(Me._mPrevViewTable.MPrev_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.MPrev_idColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -527,21 +527,21 @@ Partial Public Class MANUTENZIONEDataSet2
     Public Class ManuPrevMacRow
         Inherits Global.System.Data.DataRow
         
-        Private _manuPrevMacTable As ManuPrevMacDataTable
+        Private _table As ManuPrevMacDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._manuPrevMacTable = CType(Me.Table,ManuPrevMacDataTable)
+            Me._table = CType(Me.Table,ManuPrevMacDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property manmac_id() As Integer
             Get
-                Return CType(Me(Me._manuPrevMacTable.manmac_idColumn),Integer)
+                Return CType(Me(Me._table.manmac_idColumn),Integer)
             End Get
             Set
-                Me(Me._manuPrevMacTable.manmac_idColumn) = value
+                Me(Me._table.manmac_idColumn) = value
             End Set
         End Property
         
@@ -549,13 +549,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property manmac_mprev_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._manuPrevMacTable.manmac_mprev_idColumn),Integer)
+                    Return CType(Me(Me._table.manmac_mprev_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'manuprevmac.manmac_mprev_id' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._manuPrevMacTable.manmac_mprev_idColumn) = value
+                Me(Me._table.manmac_mprev_idColumn) = value
             End Set
         End Property
         
@@ -563,13 +563,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property manmac_mac_id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._manuPrevMacTable.manmac_mac_idColumn),Integer)
+                    Return CType(Me(Me._table.manmac_mac_idColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'manuprevmac.manmac_mac_id' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._manuPrevMacTable.manmac_mac_idColumn) = value
+                Me(Me._table.manmac_mac_idColumn) = value
             End Set
         End Property
         
@@ -577,44 +577,44 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property manmac_freq() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._manuPrevMacTable.manmac_freqColumn),Integer)
+                    Return CType(Me(Me._table.manmac_freqColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'manuprevmac.manmac_freq' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._manuPrevMacTable.manmac_freqColumn) = value
+                Me(Me._table.manmac_freqColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismanmac_mprev_idNull() As Boolean
-            Return Me.IsNull(Me._manuPrevMacTable.manmac_mprev_idColumn)
+            Return Me.IsNull(Me._table.manmac_mprev_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmanmac_mprev_idNull()
-            Me(Me._manuPrevMacTable.manmac_mprev_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.manmac_mprev_idColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismanmac_mac_idNull() As Boolean
-            Return Me.IsNull(Me._manuPrevMacTable.manmac_mac_idColumn)
+            Return Me.IsNull(Me._table.manmac_mac_idColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmanmac_mac_idNull()
-            Me(Me._manuPrevMacTable.manmac_mac_idColumn) = Global.System.Convert.DBNull
+            Me(Me._table.manmac_mac_idColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function Ismanmac_freqNull() As Boolean
-            Return Me.IsNull(Me._manuPrevMacTable.manmac_freqColumn)
+            Return Me.IsNull(Me._table.manmac_freqColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub Setmanmac_freqNull()
-            Me(Me._manuPrevMacTable.manmac_freqColumn) = Global.System.Convert.DBNull
+            Me(Me._table.manmac_freqColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -625,25 +625,25 @@ Partial Public Class MANUTENZIONEDataSet2
     Partial Public Class StatiMacViewRow
         Inherits Global.System.Data.DataRow
         
-        Private _statiMacViewTable As StatiMacViewDataTable
+        Private _table As StatiMacViewDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._statiMacViewTable = CType(Me.Table,StatiMacViewDataTable)
+            Me._table = CType(Me.Table,StatiMacViewDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property sm_date_from() As Date
             Get
                 Try 
-                    Return CType(Me(Me._statiMacViewTable.sm_date_fromColumn),Date)
+                    Return CType(Me(Me._table.sm_date_fromColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'StatiMacView.sm_date_from' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._statiMacViewTable.sm_date_fromColumn) = value
+                Me(Me._table.sm_date_fromColumn) = value
             End Set
         End Property
         
@@ -651,13 +651,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Public Property macstatus_desc() As String
             Get
                 Try 
-                    Return CType(Me(Me._statiMacViewTable.macstatus_descColumn),String)
+                    Return CType(Me(Me._table.macstatus_descColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Il valore di 'StatiMacView.macstatus_desc' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._statiMacViewTable.macstatus_descColumn) = value
+                Me(Me._table.macstatus_descColumn) = value
             End Set
         End Property
         

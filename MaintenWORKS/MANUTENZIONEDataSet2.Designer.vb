@@ -396,7 +396,7 @@ Partial Public Class MANUTENZIONEDataSet2
         If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
-            Dim xmlRead As Global.System.Data.XmlReadMode = ds.ReadXml(reader)
+            ds.ReadXml(reader)
             If (Not (ds.Tables("Reparto")) Is Nothing) Then
                 MyBase.Tables.Add(New RepartoDataTable(ds.Tables("Reparto")))
             End If
@@ -489,13 +489,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Me.tableReparto = CType(MyBase.Tables("Reparto"),RepartoDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReparto) Is Nothing) Then
-                Me.tableReparto.InitColumns
+                Me.tableReparto.InitVars
             End If
         End If
         Me.tableStabilimento = CType(MyBase.Tables("Stabilimento"),StabilimentoDataTable)
         If (initTable = true) Then
             If (Not (Me.tableStabilimento) Is Nothing) Then
-                Me.tableStabilimento.InitColumns
+                Me.tableStabilimento.InitVars
             End If
         End If
         Me.tableRicambi_Macchine = CType(MyBase.Tables("Ricambi_Macchine"),Ricambi_MacchineDataTable)
@@ -519,13 +519,13 @@ Partial Public Class MANUTENZIONEDataSet2
         Me.tabletbl_causmov = CType(MyBase.Tables("tbl_causmov"),tbl_causmovDataTable)
         If (initTable = true) Then
             If (Not (Me.tabletbl_causmov) Is Nothing) Then
-                Me.tabletbl_causmov.BindColumns
+                Me.tabletbl_causmov.InitVars
             End If
         End If
         Me.tableRicambi = CType(MyBase.Tables("Ricambi"),RicambiDataTable)
         If (initTable = true) Then
             If (Not (Me.tableRicambi) Is Nothing) Then
-                Me.tableRicambi.BindColumns
+                Me.tableRicambi.InitVars
             End If
         End If
         Me.tableFornitori = CType(MyBase.Tables("Fornitori"),FornitoriDataTable)
@@ -549,25 +549,25 @@ Partial Public Class MANUTENZIONEDataSet2
         Me.tabletbl_macstatus = CType(MyBase.Tables("tbl_macstatus"),tbl_macstatusDataTable)
         If (initTable = true) Then
             If (Not (Me.tabletbl_macstatus) Is Nothing) Then
-                Me.tabletbl_macstatus.InitializeMacStatusColumns
+                Me.tabletbl_macstatus.InitVars
             End If
         End If
         Me.tableWorkDays = CType(MyBase.Tables("WorkDays"),WorkDaysDataTable)
         If (initTable = true) Then
             If (Not (Me.tableWorkDays) Is Nothing) Then
-                Me.tableWorkDays.InitializeWorkDaysColumns
+                Me.tableWorkDays.InitVars
             End If
         End If
         Me.tableManuPrev = CType(MyBase.Tables("ManuPrev"),ManuPrevDataTable)
         If (initTable = true) Then
             If (Not (Me.tableManuPrev) Is Nothing) Then
-                Me.tableManuPrev.BindColumns
+                Me.tableManuPrev.InitVars
             End If
         End If
         Me.tableMACCHINE = CType(MyBase.Tables("MACCHINE"),MACCHINEDataTable)
         If (initTable = true) Then
             If (Not (Me.tableMACCHINE) Is Nothing) Then
-                Me.tableMACCHINE.BindColumns
+                Me.tableMACCHINE.InitVars
             End If
         End If
         Me.tableMPrevView = CType(MyBase.Tables("MPrevView"),MPrevViewDataTable)
@@ -603,7 +603,7 @@ Partial Public Class MANUTENZIONEDataSet2
         Me.tableMPrevExecView = CType(MyBase.Tables("MPrevExecView"),MPrevExecViewDataTable)
         If (initTable = true) Then
             If (Not (Me.tableMPrevExecView) Is Nothing) Then
-                Me.tableMPrevExecView.BindColumns
+                Me.tableMPrevExecView.InitVars
             End If
         End If
     End Sub

@@ -124,11 +124,11 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
             tableMapping.SourceTable = "FORNITORI_RICAMBI"
             tableMapping.DataSetTable = "Fornitori_Ricambi"
-            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("IDCRICAMBIO_FORNITURA", "ricfor_id")
+            tableMapping.ColumnMappings.Add("IDCRICAMBIO_FORNITURA", "ricfor_id")
             tableMapping.ColumnMappings.Add("IDCFORNITORE", "for_id")
             tableMapping.ColumnMappings.Add("IDCRICAMBIO", "ric_id")
-            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("ARTICOLO", "for_cod")
-            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("RIFERIMENTO", "for_desc")
+            tableMapping.ColumnMappings.Add("ARTICOLO", "for_cod")
+            tableMapping.ColumnMappings.Add("RIFERIMENTO", "for_desc")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -142,11 +142,11 @@ Namespace MANUTENZIONEDataSet2TableAdapters
                 "CAMBIO], [ARTICOLO], [RIFERIMENTO]) VALUES (@IDCRICAMBIO_FORNITURA, @IDCFORNITORE"& _ 
                 ", @IDCRICAMBIO, @ARTICOLO, @RIFERIMENTO)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO_FORNITURA", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCFORNITORE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCFORNITORE", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param2 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param3 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@ARTICOLO", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "ARTICOLO", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param4 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@RIFERIMENTO", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "RIFERIMENTO", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO_FORNITURA", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCFORNITORE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCFORNITORE", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@ARTICOLO", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "ARTICOLO", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@RIFERIMENTO", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "RIFERIMENTO", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [FORNITORI_RICAMBI] SET [IDCRICAMBIO_FORNITURA] = @IDCRICAMBIO_FORNITURA, "& _ 
@@ -155,11 +155,11 @@ Namespace MANUTENZIONEDataSet2TableAdapters
                 "DCRICAMBIO_FORNITURA))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO_FORNITURA", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param5 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCFORNITORE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCFORNITORE", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param6 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCFORNITORE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCFORNITORE", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@ARTICOLO", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "ARTICOLO", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@RIFERIMENTO", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "RIFERIMENTO", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param7 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Original_IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO_FORNITURA", Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Original_IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO_FORNITURA", Global.System.Data.DataRowVersion.Original, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -185,7 +185,7 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Me._commandCollection(1).CommandText = "DELETE FROM [FORNITORI_RICAMBI] WHERE (([IDCRICAMBIO_FORNITURA] = @Original_IDCRI"& _ 
                 "CAMBIO_FORNITURA))"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Original_IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO_FORNITURA", Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Original_IDCRICAMBIO_FORNITURA", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO_FORNITURA", Global.System.Data.DataRowVersion.Original, Nothing))
             Me._commandCollection(2) = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT MAX(IDCRICAMBIO_FORNITURA) FROM FORNITORI_RICAMBI"
@@ -194,7 +194,7 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "DELETE FROM [FORNITORI_RICAMBI] WHERE ([IDCRICAMBIO] = @IDCRICAMBIO)"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
-            Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO", Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@IDCRICAMBIO", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "IDCRICAMBIO", Global.System.Data.DataRowVersion.Original, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -215,7 +215,7 @@ Namespace MANUTENZIONEDataSet2TableAdapters
         Public Overloads Overridable Function GetData() As MANUTENZIONEDataSet2.Fornitori_RicambiDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Dim dataTable As MANUTENZIONEDataSet2.Fornitori_RicambiDataTable = New MANUTENZIONEDataSet2.Fornitori_RicambiDataTable
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
         
@@ -537,10 +537,10 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
             tableMapping.SourceTable = "FORNITORI_RICAMBI"
             tableMapping.DataSetTable = "DataTable2"
-            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("IDCRICAMBIO_FORNITURA", "IDCRICAMBIO_FORNITURA")
+            tableMapping.ColumnMappings.Add("IDCRICAMBIO_FORNITURA", "IDCRICAMBIO_FORNITURA")
             tableMapping.ColumnMappings.Add("IDCFORNITORE", "IDCFORNITORE")
-            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("IDCRICAMBIO", "IDCRICAMBIO")
-            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("ARTICOLO", "ARTICOLO")
+            tableMapping.ColumnMappings.Add("IDCRICAMBIO", "IDCRICAMBIO")
+            tableMapping.ColumnMappings.Add("ARTICOLO", "ARTICOLO")
             tableMapping.ColumnMappings.Add("RIFERIMENTO", "RIFERIMENTO")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub

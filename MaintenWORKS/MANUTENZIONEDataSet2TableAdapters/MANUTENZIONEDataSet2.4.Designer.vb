@@ -126,10 +126,10 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             tableMapping.DataSetTable = "MPrevExec"
             tableMapping.ColumnMappings.Add("MPEX_ID", "mpex_id")
             tableMapping.ColumnMappings.Add("MPEX_MP_ID", "mpex_macman_id")
-            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_UTEX_ID", "mpex_team")
+            tableMapping.ColumnMappings.Add("MPEX_UTEX_ID", "mpex_team")
             tableMapping.ColumnMappings.Add("MPEX_UTEX_AZ_ID", "mpex_spares")
-            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_OBB", "mpex_smid_start")
-            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_CODL", "mpex_smid_stop")
+            tableMapping.ColumnMappings.Add("MPEX_TU_ID_OBB", "mpex_smid_start")
+            tableMapping.ColumnMappings.Add("MPEX_TU_ID_CODL", "mpex_smid_stop")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -143,10 +143,10 @@ Namespace MANUTENZIONEDataSet2TableAdapters
                 "TEX_ID, @MPEX_UTEX_AZ_ID, @MPEX_TU_ID_OBB, @MPEX_TU_ID_CODL)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_ID", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_MP_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_MP_ID", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_MP_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_MP_ID", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_UTEX_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_UTEX_ID", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_UTEX_AZ_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_UTEX_AZ_ID", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param2 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_TU_ID_OBB", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_TU_ID_OBB", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_UTEX_AZ_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_UTEX_AZ_ID", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_TU_ID_OBB", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_TU_ID_OBB", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_TU_ID_CODL", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_TU_ID_CODL", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
@@ -157,11 +157,11 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_ID", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_MP_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_MP_ID", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param4 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_UTEX_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_UTEX_ID", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_UTEX_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_UTEX_ID", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_UTEX_AZ_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_UTEX_AZ_ID", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_TU_ID_OBB", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_TU_ID_OBB", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param6 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_TU_ID_CODL", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_TU_ID_CODL", Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param7 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Original_MPEX_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_ID", Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@MPEX_TU_ID_CODL", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_TU_ID_CODL", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Original_MPEX_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "MPEX_ID", Global.System.Data.DataRowVersion.Original, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -490,12 +490,12 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "MPrevExec"
             tableMapping.DataSetTable = "ManuPrevExecView"
-            Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_ID", "MPEX_ID")
-            Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_MP_ID", "MPEX_MP_ID")
+            tableMapping.ColumnMappings.Add("MPEX_ID", "MPEX_ID")
+            tableMapping.ColumnMappings.Add("MPEX_MP_ID", "MPEX_MP_ID")
             tableMapping.ColumnMappings.Add("MPEX_UTEX_ID", "MPEX_UTEX_ID")
             tableMapping.ColumnMappings.Add("MPEX_UTEX_AZ_ID", "MPEX_UTEX_AZ_ID")
-            Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_OBB", "MPEX_TU_ID_OBB")
-            Dim columnMapping3 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add("MPEX_TU_ID_CODL", "MPEX_TU_ID_CODL")
+            tableMapping.ColumnMappings.Add("MPEX_TU_ID_OBB", "MPEX_TU_ID_OBB")
+            tableMapping.ColumnMappings.Add("MPEX_TU_ID_CODL", "MPEX_TU_ID_CODL")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         

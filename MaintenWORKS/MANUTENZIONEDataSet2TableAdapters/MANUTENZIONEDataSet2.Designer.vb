@@ -133,23 +133,23 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = Global.AppAssets.StringTable.GetString(28723)
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Original, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = Global.AppAssets.StringTable.GetString(28840)
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param2 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13810), Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param3 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13837), Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param4 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27685), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11600), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13810), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13837), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27685), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11600), Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = Global.AppAssets.StringTable.GetString(29090)
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param5 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param6 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13810), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13810), Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13837), Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param7 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27685), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11600), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27685), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11600), Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(29382), Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Original, Nothing))
         End Sub
         
@@ -163,21 +163,21 @@ Namespace MANUTENZIONEDataSet2TableAdapters
         Private Sub InitCommandCollection()
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(2) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
-            CType(Me._commandCollection(0),Global.System.Data.SqlServerCe.SqlCeCommand).Connection = Me.Connection
-            CType(Me._commandCollection(0),Global.System.Data.SqlServerCe.SqlCeCommand).CommandText = Global.AppAssets.StringTable.GetString(29389)
-            CType(Me._commandCollection(0),Global.System.Data.SqlServerCe.SqlCeCommand).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = Global.AppAssets.StringTable.GetString(29389)
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
-            CType(Me._commandCollection(1),Global.System.Data.SqlServerCe.SqlCeCommand).Connection = Me.Connection
-            CType(Me._commandCollection(1),Global.System.Data.SqlServerCe.SqlCeCommand).CommandText = Global.AppAssets.StringTable.GetString(29559)
-            CType(Me._commandCollection(1),Global.System.Data.SqlServerCe.SqlCeCommand).CommandType = Global.System.Data.CommandType.Text
-            CType(Me._commandCollection(1),Global.System.Data.SqlServerCe.SqlCeCommand).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13837), Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = CType(Me._commandCollection(1),Global.System.Data.SqlServerCe.SqlCeCommand).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Current, Nothing))
-            Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = CType(Me._commandCollection(1),Global.System.Data.SqlServerCe.SqlCeCommand).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(29861), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = Global.AppAssets.StringTable.GetString(29559)
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13837), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(11568), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(29861), Global.System.Data.DataRowVersion.Current, Nothing))
             Me._commandCollection(2) = New Global.System.Data.SqlServerCe.SqlCeCommand()
-            CType(Me._commandCollection(2),Global.System.Data.SqlServerCe.SqlCeCommand).Connection = Me.Connection
-            CType(Me._commandCollection(2),Global.System.Data.SqlServerCe.SqlCeCommand).CommandText = Global.AppAssets.StringTable.GetString(29890)
-            CType(Me._commandCollection(2),Global.System.Data.SqlServerCe.SqlCeCommand).CommandType = Global.System.Data.CommandType.Text
-            CType(Me._commandCollection(2),Global.System.Data.SqlServerCe.SqlCeCommand).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13810), Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._commandCollection(2).Connection = Me.Connection
+            Me._commandCollection(2).CommandText = Global.AppAssets.StringTable.GetString(29890)
+            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13810), Global.System.Data.DataRowVersion.Current, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -491,7 +491,7 @@ Namespace MANUTENZIONEDataSet2TableAdapters
             tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(12180), Global.AppAssets.StringTable.GetString(12180))
             tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(9943), Global.AppAssets.StringTable.GetString(9943))
             tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(3646), Global.AppAssets.StringTable.GetString(3646))
-            Dim p As Integer = Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -504,9 +504,9 @@ Namespace MANUTENZIONEDataSet2TableAdapters
         Private Sub InitCommandCollection()
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
-            CType(Me._commandCollection(0),Global.System.Data.SqlServerCe.SqlCeCommand).Connection = Me.Connection
-            CType(Me._commandCollection(0),Global.System.Data.SqlServerCe.SqlCeCommand).CommandText = Global.AppAssets.StringTable.GetString(30076)
-            CType(Me._commandCollection(0),Global.System.Data.SqlServerCe.SqlCeCommand).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = Global.AppAssets.StringTable.GetString(30076)
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

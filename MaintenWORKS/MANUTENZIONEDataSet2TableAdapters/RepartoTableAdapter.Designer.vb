@@ -117,30 +117,30 @@ Namespace MANUTENZIONEDataSet2TableAdapters
       Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
       tableMapping.SourceTable = Global.AppAssets.StringTable.GetString(27206)
       tableMapping.DataSetTable = Global.AppAssets.StringTable.GetString(13120)
-      Dim columnMapping As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(13440), Global.AppAssets.StringTable.GetString(13440))
-      Dim columnMapping1 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(13453), Global.AppAssets.StringTable.GetString(13453))
-      Dim columnMapping2 As Global.System.Data.Common.DataColumnMapping = tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(13470), Global.AppAssets.StringTable.GetString(13470))
+      tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(13440), Global.AppAssets.StringTable.GetString(13440))
+      tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(13453), Global.AppAssets.StringTable.GetString(13453))
+      tableMapping.ColumnMappings.Add(Global.AppAssets.StringTable.GetString(13470), Global.AppAssets.StringTable.GetString(13470))
       Me._adapter.TableMappings.Add(tableMapping)
       Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
       Me._adapter.DeleteCommand.Connection = Me.Connection
       Me._adapter.DeleteCommand.CommandText = Global.AppAssets.StringTable.GetString(27217)
       Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-      Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Original, Nothing))
+      Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Original, Nothing))
       Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
       Me._adapter.InsertCommand.Connection = Me.Connection
       Me._adapter.InsertCommand.CommandText = Global.AppAssets.StringTable.GetString(27317)
       Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-      Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Current, Nothing))
-      Dim param2 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13453), Global.System.Data.DataRowVersion.Current, Nothing))
-      Dim param3 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Current, Nothing))
+      Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Current, Nothing))
+      Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13453), Global.System.Data.DataRowVersion.Current, Nothing))
+      Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Current, Nothing))
       Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
       Me._adapter.UpdateCommand.Connection = Me.Connection
       Me._adapter.UpdateCommand.CommandText = Global.AppAssets.StringTable.GetString(27491)
       Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
-      Dim param4 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Current, Nothing))
-      Dim param5 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13453), Global.System.Data.DataRowVersion.Current, Nothing))
-      Dim param6 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Current, Nothing))
-      Dim param7 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27685), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Original, Nothing))
+      Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Current, Nothing))
+      Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13453), Global.System.Data.DataRowVersion.Current, Nothing))
+      Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27484), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Current, Nothing))
+      Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27685), Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Original, Nothing))
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -160,13 +160,13 @@ Namespace MANUTENZIONEDataSet2TableAdapters
       Me._commandCollection(1).Connection = Me.Connection
       Me._commandCollection(1).CommandText = Global.AppAssets.StringTable.GetString(27801)
       Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-      Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Original, Nothing))
-      Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Original, Nothing))
+      Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13440), Global.System.Data.DataRowVersion.Original, Nothing))
+      Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27477), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Original, Nothing))
       Me._commandCollection(2) = New Global.System.Data.SqlServerCe.SqlCeCommand()
       Me._commandCollection(2).Connection = Me.Connection
       Me._commandCollection(2).CommandText = Global.AppAssets.StringTable.GetString(27941)
       Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
-      Dim param2 As Global.System.Data.SqlServerCe.SqlCeParameter = Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Current, Nothing))
+      Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter(Global.AppAssets.StringTable.GetString(27310), Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), Global.AppAssets.StringTable.GetString(13470), Global.System.Data.DataRowVersion.Current, Nothing))
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -187,7 +187,7 @@ Namespace MANUTENZIONEDataSet2TableAdapters
     Public Overloads Overridable Function GetData() As MANUTENZIONEDataSet2.RepartoDataTable
       Me.Adapter.SelectCommand = Me.CommandCollection(0)
       Dim dataTable As MANUTENZIONEDataSet2.RepartoDataTable = New MANUTENZIONEDataSet2.RepartoDataTable()
-      Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+      Me.Adapter.Fill(dataTable)
       Return dataTable
     End Function
 
