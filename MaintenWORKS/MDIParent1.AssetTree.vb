@@ -199,7 +199,7 @@ Partial Public Class MDIParent1
         f.Dispose()
     End Sub
 
-    Private Sub OpenMachineStates(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
+    Private Sub OpenMachineStates(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachineStatesButton.Click
         Dim f As New frmMacState
         f.StateMac_Id = MachineCodeBox.Text
         f.ShowDialog()
@@ -221,13 +221,13 @@ Partial Public Class MDIParent1
         If FilterBox.Text = "" Then
         Else
             ' CInt throws when the text is not a whole number.
-            Me.SpareBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
+            Me.SupplierBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
         End If
     End Sub
 
     Private Sub FilterBoxKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If e.KeyChar = ChrW(Keys.Enter) Then
-            Me.SpareBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
+            Me.SupplierBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
         End If
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class MDIParent1
             If FilterBox.Text = "" Then
                 FieldLabel13.Text = ""
             Else
-                Me.SpareBindingSource.Filter = "Id Macchina = " + FilterBox.Text
+                Me.SupplierBindingSource.Filter = "Id Macchina = " + FilterBox.Text
             End If
 
         End If
@@ -545,14 +545,14 @@ Partial Public Class MDIParent1
 #End Region
 
 #Region "Ricambi"
-    Private Sub SparesGridMouseDown(sender As Object, e As MouseEventArgs) Handles MainGrid.MouseDoubleClick
+    Private Sub SparesGridMouseDown(sender As Object, e As MouseEventArgs) Handles SparesGrid.MouseDoubleClick
         ' An empty grid has no current row to read.
-        If MainGrid.CurrentRow Is Nothing Then Exit Sub
+        If SparesGrid.CurrentRow Is Nothing Then Exit Sub
         Dim frmRic As New frmRicambi
         Dim VarResult As System.Windows.Forms.DialogResult
         Dim IDRic As Integer
 
-        With Me.MainGrid
+        With Me.SparesGrid
             ' Cell 0 of the current row holds the spare part id.
             IDRic = .Rows(.CurrentRow.Index).Cells(0).Value
         End With
@@ -567,13 +567,13 @@ Partial Public Class MDIParent1
 
         ' The spare list is reloaded only when the dialog returns Yes.
         If VarResult = System.Windows.Forms.DialogResult.Yes Then
-            Call Me.MainGrid.EndEdit()
+            Call Me.SparesGrid.EndEdit()
             Call Me.DataTable1TableAdapter.Fill(Me.DataSet1.DataTable1)
-            Call Me.MainGrid.Refresh()
+            Call Me.SparesGrid.Refresh()
         End If
     End Sub
 
-    Private Sub AddSpareToMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
+    Private Sub AddSpareToMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSpareButton.Click
         Dim frmR As frmRicambi
         Dim VarResult As System.Windows.Forms.DialogResult
         Dim RowAff As Integer
@@ -602,7 +602,7 @@ Partial Public Class MDIParent1
                 MyCdCe.CommandText = AppDatabase.StrSQL
                 RowAff = MyCdCe.ExecuteNonQuery()
                 Call Me.DataTable1TableAdapter.Fill(Me.DataSet1.DataTable1)
-                Me.MainGrid.Refresh()
+                Me.SparesGrid.Refresh()
 
             End If
             ' The zoom window is closed and disposed on every path, the same as the early exit
@@ -613,7 +613,7 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub RemoveSpareFromMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
+    Private Sub RemoveSpareFromMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSpareButton.Click
 
         Dim MyCdCe As New SqlServerCe.SqlCeCommand
         Dim RowCount As Integer
@@ -621,11 +621,11 @@ Partial Public Class MDIParent1
 
 
         ' An empty grid has no current row to read.
-        If MainGrid.RowCount = 0 Then
+        If SparesGrid.RowCount = 0 Then
             Exit Sub
         End If
 
-        RowCount = CInt(MainGrid.CurrentRow.Cells(0).Value)
+        RowCount = CInt(SparesGrid.CurrentRow.Cells(0).Value)
 
         AppDatabase.StrSQL = "DELETE FROM PartList WHERE PartList.IdList = " & RowCount & " AND PartList.IdMacchina = " & CInt(MachineCodeBox.Text)
 
@@ -634,9 +634,9 @@ Partial Public Class MDIParent1
 
         RowAffected = MyCdCe.ExecuteNonQuery()
         ' The grid's data is reloaded so the unlinked part disappears from the list.
-        Me.MainGrid.EndEdit()
+        Me.SparesGrid.EndEdit()
         Call Me.DataTable1TableAdapter.Fill(Me.DataSet1.DataTable1)
-        Call Me.MainGrid.Refresh()
+        Call Me.SparesGrid.Refresh()
 
     End Sub
 
@@ -664,7 +664,7 @@ Partial Public Class MDIParent1
     Private Sub FilterBoxTextChanged(sender As Object, e As System.EventArgs)
         ' VB And evaluates both sides. Only a non-empty numeric text changes the filter.
         If Not (FilterBox.Text = "") And IsNumeric(FilterBox.Text) Then
-            Me.SpareBindingSource.Filter = "Id Macchina = " + FilterBox.Text
+            Me.SupplierBindingSource.Filter = "Id Macchina = " + FilterBox.Text
         End If
     End Sub
 

@@ -61,7 +61,7 @@ Partial Class MDIParent1
     Friend WithEvents MachineTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.MACCHINETableAdapter
     Friend WithEvents MachineBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SupplierTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.FornitoriTableAdapter
-    Friend WithEvents SpareBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SupplierBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DataTable1TableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.DataTable1TableAdapter
     Friend WithEvents DataTable1BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents MachineStatesTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.StatiMacchinaTableAdapter
@@ -78,7 +78,7 @@ Partial Class MDIParent1
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
     Friend WithEvents MenuItem29 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PreviousMaintenanceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PreventiveMaintenanceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents PreventiveViewTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.MPrevViewTableAdapter
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents MenuItem30 As System.Windows.Forms.ToolStripMenuItem

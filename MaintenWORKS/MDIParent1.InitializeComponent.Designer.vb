@@ -14,12 +14,12 @@ Partial Class MDIParent1
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim NomeLabel7 As System.Windows.Forms.Label
         Dim NomeLabel2 As System.Windows.Forms.Label
-        Dim VinLabel As System.Windows.Forms.Label
+        Dim NomeRepartoLabel As System.Windows.Forms.Label
         Dim LabelCodice As System.Windows.Forms.Label
         Dim RepartoLabel As System.Windows.Forms.Label
         Dim LabelCommessa As System.Windows.Forms.Label
         Dim LabelMarca As System.Windows.Forms.Label
-        Dim LabelSerie As System.Windows.Forms.Label
+        Dim LabelAzienda As System.Windows.Forms.Label
         Dim LabelModello As System.Windows.Forms.Label
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer
         Me.AssetTree = New System.Windows.Forms.TreeView
@@ -42,17 +42,17 @@ Partial Class MDIParent1
         Me.TabPage4 = New System.Windows.Forms.TabPage
         Me.MainSplitter = New System.Windows.Forms.SplitContainer
         Me.SideSplitter = New System.Windows.Forms.SplitContainer
-        Me.FilterGroup = New System.Windows.Forms.GroupBox
+        Me.MachineDataGroup = New System.Windows.Forms.GroupBox
         Me.FieldLabel14 = New System.Windows.Forms.Label
-        Me.KeyPressButton1 = New TBoxButton.TBoxButton
+        Me.ManufacturerBox = New TBoxButton.TBoxButton
         Me.FilterBox = New TBoxButton.TBoxButton
         Me.InputBox6 = New System.Windows.Forms.TextBox
         Me.InputBox7 = New System.Windows.Forms.TextBox
         Me.FieldLabel13 = New System.Windows.Forms.Label
-        Me.SpareBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.SupplierBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.InputBox8 = New System.Windows.Forms.TextBox
-        Me.OptionsGroup = New System.Windows.Forms.GroupBox
-        Me.ConfirmButton = New System.Windows.Forms.Button
+        Me.MachineStateGroup = New System.Windows.Forms.GroupBox
+        Me.MachineStatesButton = New System.Windows.Forms.Button
         Me.FieldLabel1 = New System.Windows.Forms.Label
         Me.FieldLabel2 = New System.Windows.Forms.Label
         Me.FieldLabel3 = New System.Windows.Forms.Label
@@ -60,23 +60,23 @@ Partial Class MDIParent1
         Me.FieldLabel5 = New System.Windows.Forms.Label
         Me.FieldLabel6 = New System.Windows.Forms.Label
         Me.FieldLabel7 = New System.Windows.Forms.Label
-        Me.InputBox1 = New System.Windows.Forms.TextBox
+        Me.StateNumberBox = New System.Windows.Forms.TextBox
         Me.CancelButton = New System.Windows.Forms.Button
         Me.FieldLabel8 = New System.Windows.Forms.Label
-        Me.OptionCheck1 = New System.Windows.Forms.CheckBox
+        Me.SundayCheck = New System.Windows.Forms.CheckBox
         Me.InputBox2 = New System.Windows.Forms.TextBox
         Me.InputBox3 = New System.Windows.Forms.TextBox
         Me.FieldLabel9 = New System.Windows.Forms.Label
-        Me.OptionCheck2 = New System.Windows.Forms.CheckBox
-        Me.OptionCheck3 = New System.Windows.Forms.CheckBox
-        Me.OptionCheck4 = New System.Windows.Forms.CheckBox
-        Me.OptionCheck5 = New System.Windows.Forms.CheckBox
-        Me.OptionCheck6 = New System.Windows.Forms.CheckBox
-        Me.OptionCheck7 = New System.Windows.Forms.CheckBox
+        Me.SaturdayCheck = New System.Windows.Forms.CheckBox
+        Me.FridayCheck = New System.Windows.Forms.CheckBox
+        Me.ThursdayCheck = New System.Windows.Forms.CheckBox
+        Me.WednesdayCheck = New System.Windows.Forms.CheckBox
+        Me.TuesdayCheck = New System.Windows.Forms.CheckBox
+        Me.MondayCheck = New System.Windows.Forms.CheckBox
         Me.FieldLabel10 = New System.Windows.Forms.Label
         Me.FieldLabel11 = New System.Windows.Forms.Label
-        Me.InputBox4 = New System.Windows.Forms.TextBox
-        Me.InputBox5 = New System.Windows.Forms.TextBox
+        Me.StateDateBox = New System.Windows.Forms.TextBox
+        Me.StateNameBox = New System.Windows.Forms.TextBox
         Me.FieldLabel12 = New System.Windows.Forms.Label
         Me.DataGridView2 = New System.Windows.Forms.DataGridView
         Me.ReportColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -88,9 +88,9 @@ Partial Class MDIParent1
         Me.MaintenanceExecutionBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.TabPage5 = New System.Windows.Forms.TabPage
         Me.ContentSplitter = New System.Windows.Forms.SplitContainer
-        Me.RefreshButton = New System.Windows.Forms.Button
-        Me.PrintButton = New System.Windows.Forms.Button
-        Me.MainGrid = New System.Windows.Forms.DataGridView
+        Me.AddSpareButton = New System.Windows.Forms.Button
+        Me.RemoveSpareButton = New System.Windows.Forms.Button
+        Me.SparesGrid = New System.Windows.Forms.DataGridView
         Me.ReportColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ReportColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ReportColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -100,15 +100,15 @@ Partial Class MDIParent1
         Me.ReportColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataTable1BindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.TabPage7 = New System.Windows.Forms.TabPage
-        Me.PreviewSplitter = New System.Windows.Forms.SplitContainer
-        Me.ResetButton = New System.Windows.Forms.Button
-        Me.CloseButton = New System.Windows.Forms.Button
-        Me.SecondaryGrid = New System.Windows.Forms.DataGridView
+        Me.PreventiveSplitter = New System.Windows.Forms.SplitContainer
+        Me.RemovePreventiveButton = New System.Windows.Forms.Button
+        Me.AddPreventiveButton = New System.Windows.Forms.Button
+        Me.PreventiveGrid = New System.Windows.Forms.DataGridView
         Me.ReportColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ReportColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ReportColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ReportColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.PreviousMaintenanceBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.PreventiveMaintenanceBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.TabPage6 = New System.Windows.Forms.TabPage
         Me.SplitContainer3 = New System.Windows.Forms.SplitContainer
         Me.Button1 = New System.Windows.Forms.Button
@@ -201,12 +201,12 @@ Partial Class MDIParent1
         Me.ReportColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn
         NomeLabel7 = New System.Windows.Forms.Label
         NomeLabel2 = New System.Windows.Forms.Label
-        VinLabel = New System.Windows.Forms.Label
+        NomeRepartoLabel = New System.Windows.Forms.Label
         LabelCodice = New System.Windows.Forms.Label
         RepartoLabel = New System.Windows.Forms.Label
         LabelCommessa = New System.Windows.Forms.Label
         LabelMarca = New System.Windows.Forms.Label
-        LabelSerie = New System.Windows.Forms.Label
+        LabelAzienda = New System.Windows.Forms.Label
         LabelModello = New System.Windows.Forms.Label
         Me.SplitContainer1.Panel1.SuspendLayout()
         Me.SplitContainer1.Panel2.SuspendLayout()
@@ -230,23 +230,23 @@ Partial Class MDIParent1
         Me.SideSplitter.Panel1.SuspendLayout()
         Me.SideSplitter.Panel2.SuspendLayout()
         Me.SideSplitter.SuspendLayout()
-        Me.FilterGroup.SuspendLayout()
-        CType(Me.SpareBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.OptionsGroup.SuspendLayout()
+        Me.MachineDataGroup.SuspendLayout()
+        CType(Me.SupplierBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.MachineStateGroup.SuspendLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MaintenanceExecutionBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage5.SuspendLayout()
         Me.ContentSplitter.Panel1.SuspendLayout()
         Me.ContentSplitter.Panel2.SuspendLayout()
         Me.ContentSplitter.SuspendLayout()
-        CType(Me.MainGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SparesGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataTable1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage7.SuspendLayout()
-        Me.PreviewSplitter.Panel1.SuspendLayout()
-        Me.PreviewSplitter.Panel2.SuspendLayout()
-        Me.PreviewSplitter.SuspendLayout()
-        CType(Me.SecondaryGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PreviousMaintenanceBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PreventiveSplitter.Panel1.SuspendLayout()
+        Me.PreventiveSplitter.Panel2.SuspendLayout()
+        Me.PreventiveSplitter.SuspendLayout()
+        CType(Me.PreventiveGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PreventiveMaintenanceBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage6.SuspendLayout()
         Me.SplitContainer3.Panel1.SuspendLayout()
         Me.SplitContainer3.Panel2.SuspendLayout()
@@ -339,9 +339,9 @@ Partial Class MDIParent1
         '
         Me.TabPage2.Controls.Add(Me.DivisionNameBox)
         Me.TabPage2.Controls.Add(Me.TextBox3)
-        Me.TabPage2.Controls.Add(VinLabel)
-        resources.ApplyResources(Me.TabPage2, "Fornitori")
-        Me.TabPage2.Name = "Fornitori"
+        Me.TabPage2.Controls.Add(NomeRepartoLabel)
+        resources.ApplyResources(Me.TabPage2, "TabPage2")
+        Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.UseVisualStyleBackColor = True
         '
         'DivisionNameBox
@@ -363,10 +363,10 @@ Partial Class MDIParent1
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.ReadOnly = True
         '
-        'VinLabel
+        'NomeRepartoLabel
         '
-        resources.ApplyResources(VinLabel, "VinLabel")
-        VinLabel.Name = "VinLabel"
+        resources.ApplyResources(NomeRepartoLabel, "NomeRepartoLabel")
+        NomeRepartoLabel.Name = "NomeRepartoLabel"
         '
         'TabPage3
         '
@@ -445,29 +445,29 @@ Partial Class MDIParent1
         '
         'SideSplitter.Panel1
         '
-        Me.SideSplitter.Panel1.Controls.Add(Me.FilterGroup)
+        Me.SideSplitter.Panel1.Controls.Add(Me.MachineDataGroup)
         '
         'SideSplitter.Panel2
         '
-        Me.SideSplitter.Panel2.Controls.Add(Me.OptionsGroup)
+        Me.SideSplitter.Panel2.Controls.Add(Me.MachineStateGroup)
         '
-        'FilterGroup
+        'MachineDataGroup
         '
-        Me.FilterGroup.Controls.Add(Me.FieldLabel14)
-        Me.FilterGroup.Controls.Add(Me.KeyPressButton1)
-        Me.FilterGroup.Controls.Add(Me.FilterBox)
-        Me.FilterGroup.Controls.Add(LabelCodice)
-        Me.FilterGroup.Controls.Add(RepartoLabel)
-        Me.FilterGroup.Controls.Add(Me.InputBox6)
-        Me.FilterGroup.Controls.Add(LabelCommessa)
-        Me.FilterGroup.Controls.Add(LabelMarca)
-        Me.FilterGroup.Controls.Add(Me.InputBox7)
-        Me.FilterGroup.Controls.Add(Me.FieldLabel13)
-        Me.FilterGroup.Controls.Add(LabelSerie)
-        Me.FilterGroup.Controls.Add(Me.InputBox8)
-        resources.ApplyResources(Me.FilterGroup, "FilterGroup")
-        Me.FilterGroup.Name = "FilterGroup"
-        Me.FilterGroup.TabStop = False
+        Me.MachineDataGroup.Controls.Add(Me.FieldLabel14)
+        Me.MachineDataGroup.Controls.Add(Me.ManufacturerBox)
+        Me.MachineDataGroup.Controls.Add(Me.FilterBox)
+        Me.MachineDataGroup.Controls.Add(LabelCodice)
+        Me.MachineDataGroup.Controls.Add(RepartoLabel)
+        Me.MachineDataGroup.Controls.Add(Me.InputBox6)
+        Me.MachineDataGroup.Controls.Add(LabelCommessa)
+        Me.MachineDataGroup.Controls.Add(LabelMarca)
+        Me.MachineDataGroup.Controls.Add(Me.InputBox7)
+        Me.MachineDataGroup.Controls.Add(Me.FieldLabel13)
+        Me.MachineDataGroup.Controls.Add(LabelAzienda)
+        Me.MachineDataGroup.Controls.Add(Me.InputBox8)
+        resources.ApplyResources(Me.MachineDataGroup, "MachineDataGroup")
+        Me.MachineDataGroup.Name = "MachineDataGroup"
+        Me.MachineDataGroup.TabStop = False
         '
         'FieldLabel14
         '
@@ -476,11 +476,11 @@ Partial Class MDIParent1
         resources.ApplyResources(Me.FieldLabel14, "FieldLabel14")
         Me.FieldLabel14.Name = "FieldLabel14"
         '
-        'KeyPressButton1
+        'ManufacturerBox
         '
-        resources.ApplyResources(Me.KeyPressButton1, "KeyPressButton1")
-        Me.KeyPressButton1.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MachineBindingSource, "S_Nome", True))
-        Me.KeyPressButton1.Name = "KeyPressButton1"
+        resources.ApplyResources(Me.ManufacturerBox, "ManufacturerBox")
+        Me.ManufacturerBox.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MachineBindingSource, "S_Nome", True))
+        Me.ManufacturerBox.Name = "ManufacturerBox"
         '
         'FilterBox
         '
@@ -524,19 +524,19 @@ Partial Class MDIParent1
         '
         Me.FieldLabel13.BackColor = System.Drawing.SystemColors.Control
         Me.FieldLabel13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.FieldLabel13.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.SpareBindingSource, "Descrizione", True))
+        Me.FieldLabel13.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.SupplierBindingSource, "Descrizione", True))
         resources.ApplyResources(Me.FieldLabel13, "FieldLabel13")
         Me.FieldLabel13.Name = "FieldLabel13"
         '
-        'SpareBindingSource
+        'SupplierBindingSource
         '
-        Me.SpareBindingSource.DataMember = "Fornitori"
-        Me.SpareBindingSource.DataSource = Me.DataSet1
+        Me.SupplierBindingSource.DataMember = "Fornitori"
+        Me.SupplierBindingSource.DataSource = Me.DataSet1
         '
-        'LabelSerie
+        'LabelAzienda
         '
-        resources.ApplyResources(LabelSerie, "LabelSerie")
-        LabelSerie.Name = "LabelSerie"
+        resources.ApplyResources(LabelAzienda, "LabelAzienda")
+        LabelAzienda.Name = "LabelAzienda"
         '
         'InputBox8
         '
@@ -544,45 +544,45 @@ Partial Class MDIParent1
         resources.ApplyResources(Me.InputBox8, "InputBox8")
         Me.InputBox8.Name = "InputBox8"
         '
-        'OptionsGroup
+        'MachineStateGroup
         '
-        Me.OptionsGroup.Controls.Add(Me.ConfirmButton)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel1)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel2)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel3)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel4)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel5)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel6)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel7)
-        Me.OptionsGroup.Controls.Add(Me.InputBox1)
-        Me.OptionsGroup.Controls.Add(Me.CancelButton)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel8)
-        Me.OptionsGroup.Controls.Add(Me.OptionCheck1)
-        Me.OptionsGroup.Controls.Add(Me.InputBox2)
-        Me.OptionsGroup.Controls.Add(LabelModello)
-        Me.OptionsGroup.Controls.Add(Me.InputBox3)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel9)
-        Me.OptionsGroup.Controls.Add(Me.OptionCheck2)
-        Me.OptionsGroup.Controls.Add(Me.OptionCheck3)
-        Me.OptionsGroup.Controls.Add(Me.OptionCheck4)
-        Me.OptionsGroup.Controls.Add(Me.OptionCheck5)
-        Me.OptionsGroup.Controls.Add(Me.OptionCheck6)
-        Me.OptionsGroup.Controls.Add(Me.OptionCheck7)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel10)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel11)
-        Me.OptionsGroup.Controls.Add(Me.InputBox4)
-        Me.OptionsGroup.Controls.Add(Me.InputBox5)
-        Me.OptionsGroup.Controls.Add(Me.FieldLabel12)
-        resources.ApplyResources(Me.OptionsGroup, "OptionsGroup")
-        Me.OptionsGroup.Name = "OptionsGroup"
-        Me.OptionsGroup.TabStop = False
+        Me.MachineStateGroup.Controls.Add(Me.MachineStatesButton)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel1)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel2)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel3)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel4)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel5)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel6)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel7)
+        Me.MachineStateGroup.Controls.Add(Me.StateNumberBox)
+        Me.MachineStateGroup.Controls.Add(Me.CancelButton)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel8)
+        Me.MachineStateGroup.Controls.Add(Me.SundayCheck)
+        Me.MachineStateGroup.Controls.Add(Me.InputBox2)
+        Me.MachineStateGroup.Controls.Add(LabelModello)
+        Me.MachineStateGroup.Controls.Add(Me.InputBox3)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel9)
+        Me.MachineStateGroup.Controls.Add(Me.SaturdayCheck)
+        Me.MachineStateGroup.Controls.Add(Me.FridayCheck)
+        Me.MachineStateGroup.Controls.Add(Me.ThursdayCheck)
+        Me.MachineStateGroup.Controls.Add(Me.WednesdayCheck)
+        Me.MachineStateGroup.Controls.Add(Me.TuesdayCheck)
+        Me.MachineStateGroup.Controls.Add(Me.MondayCheck)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel10)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel11)
+        Me.MachineStateGroup.Controls.Add(Me.StateDateBox)
+        Me.MachineStateGroup.Controls.Add(Me.StateNameBox)
+        Me.MachineStateGroup.Controls.Add(Me.FieldLabel12)
+        resources.ApplyResources(Me.MachineStateGroup, "MachineStateGroup")
+        Me.MachineStateGroup.Name = "MachineStateGroup"
+        Me.MachineStateGroup.TabStop = False
         '
-        'ConfirmButton
+        'MachineStatesButton
         '
-        Me.ConfirmButton.Image = Global.AppAssets.ImageResources.search_32
-        resources.ApplyResources(Me.ConfirmButton, "ConfirmButton")
-        Me.ConfirmButton.Name = "ConfirmButton"
-        Me.ConfirmButton.UseVisualStyleBackColor = True
+        Me.MachineStatesButton.Image = Global.AppAssets.ImageResources.search_32
+        resources.ApplyResources(Me.MachineStatesButton, "MachineStatesButton")
+        Me.MachineStatesButton.Name = "MachineStatesButton"
+        Me.MachineStatesButton.UseVisualStyleBackColor = True
         '
         'FieldLabel1
         '
@@ -619,11 +619,11 @@ Partial Class MDIParent1
         resources.ApplyResources(Me.FieldLabel7, "FieldLabel7")
         Me.FieldLabel7.Name = "FieldLabel7"
         '
-        'InputBox1
+        'StateNumberBox
         '
-        resources.ApplyResources(Me.InputBox1, "InputBox1")
-        Me.InputBox1.Name = "InputBox1"
-        Me.InputBox1.ReadOnly = True
+        resources.ApplyResources(Me.StateNumberBox, "StateNumberBox")
+        Me.StateNumberBox.Name = "StateNumberBox"
+        Me.StateNumberBox.ReadOnly = True
         '
         'CancelButton
         '
@@ -636,11 +636,11 @@ Partial Class MDIParent1
         resources.ApplyResources(Me.FieldLabel8, "FieldLabel8")
         Me.FieldLabel8.Name = "FieldLabel8"
         '
-        'OptionCheck1
+        'SundayCheck
         '
-        resources.ApplyResources(Me.OptionCheck1, "OptionCheck1")
-        Me.OptionCheck1.Name = "OptionCheck1"
-        Me.OptionCheck1.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.SundayCheck, "SundayCheck")
+        Me.SundayCheck.Name = "SundayCheck"
+        Me.SundayCheck.UseVisualStyleBackColor = True
         '
         'InputBox2
         '
@@ -665,41 +665,41 @@ Partial Class MDIParent1
         resources.ApplyResources(Me.FieldLabel9, "FieldLabel9")
         Me.FieldLabel9.Name = "FieldLabel9"
         '
-        'OptionCheck2
+        'SaturdayCheck
         '
-        resources.ApplyResources(Me.OptionCheck2, "OptionCheck2")
-        Me.OptionCheck2.Name = "OptionCheck2"
-        Me.OptionCheck2.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.SaturdayCheck, "SaturdayCheck")
+        Me.SaturdayCheck.Name = "SaturdayCheck"
+        Me.SaturdayCheck.UseVisualStyleBackColor = True
         '
-        'OptionCheck3
+        'FridayCheck
         '
-        resources.ApplyResources(Me.OptionCheck3, "OptionCheck3")
-        Me.OptionCheck3.Name = "OptionCheck3"
-        Me.OptionCheck3.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.FridayCheck, "FridayCheck")
+        Me.FridayCheck.Name = "FridayCheck"
+        Me.FridayCheck.UseVisualStyleBackColor = True
         '
-        'OptionCheck4
+        'ThursdayCheck
         '
-        resources.ApplyResources(Me.OptionCheck4, "OptionCheck4")
-        Me.OptionCheck4.Name = "OptionCheck4"
-        Me.OptionCheck4.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.ThursdayCheck, "ThursdayCheck")
+        Me.ThursdayCheck.Name = "ThursdayCheck"
+        Me.ThursdayCheck.UseVisualStyleBackColor = True
         '
-        'OptionCheck5
+        'WednesdayCheck
         '
-        resources.ApplyResources(Me.OptionCheck5, "OptionCheck5")
-        Me.OptionCheck5.Name = "OptionCheck5"
-        Me.OptionCheck5.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.WednesdayCheck, "WednesdayCheck")
+        Me.WednesdayCheck.Name = "WednesdayCheck"
+        Me.WednesdayCheck.UseVisualStyleBackColor = True
         '
-        'OptionCheck6
+        'TuesdayCheck
         '
-        resources.ApplyResources(Me.OptionCheck6, "OptionCheck6")
-        Me.OptionCheck6.Name = "OptionCheck6"
-        Me.OptionCheck6.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.TuesdayCheck, "TuesdayCheck")
+        Me.TuesdayCheck.Name = "TuesdayCheck"
+        Me.TuesdayCheck.UseVisualStyleBackColor = True
         '
-        'OptionCheck7
+        'MondayCheck
         '
-        resources.ApplyResources(Me.OptionCheck7, "OptionCheck7")
-        Me.OptionCheck7.Name = "OptionCheck7"
-        Me.OptionCheck7.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.MondayCheck, "MondayCheck")
+        Me.MondayCheck.Name = "MondayCheck"
+        Me.MondayCheck.UseVisualStyleBackColor = True
         '
         'FieldLabel10
         '
@@ -711,17 +711,17 @@ Partial Class MDIParent1
         resources.ApplyResources(Me.FieldLabel11, "FieldLabel11")
         Me.FieldLabel11.Name = "FieldLabel11"
         '
-        'InputBox4
+        'StateDateBox
         '
-        resources.ApplyResources(Me.InputBox4, "InputBox4")
-        Me.InputBox4.Name = "InputBox4"
-        Me.InputBox4.ReadOnly = True
+        resources.ApplyResources(Me.StateDateBox, "StateDateBox")
+        Me.StateDateBox.Name = "StateDateBox"
+        Me.StateDateBox.ReadOnly = True
         '
-        'InputBox5
+        'StateNameBox
         '
-        resources.ApplyResources(Me.InputBox5, "InputBox5")
-        Me.InputBox5.Name = "InputBox5"
-        Me.InputBox5.ReadOnly = True
+        resources.ApplyResources(Me.StateNameBox, "StateNameBox")
+        Me.StateNameBox.Name = "StateNameBox"
+        Me.StateNameBox.ReadOnly = True
         '
         'FieldLabel12
         '
@@ -808,45 +808,45 @@ Partial Class MDIParent1
         '
         'ContentSplitter.Panel1
         '
-        Me.ContentSplitter.Panel1.Controls.Add(Me.RefreshButton)
-        Me.ContentSplitter.Panel1.Controls.Add(Me.PrintButton)
+        Me.ContentSplitter.Panel1.Controls.Add(Me.AddSpareButton)
+        Me.ContentSplitter.Panel1.Controls.Add(Me.RemoveSpareButton)
         '
         'ContentSplitter.Panel2
         '
-        Me.ContentSplitter.Panel2.Controls.Add(Me.MainGrid)
+        Me.ContentSplitter.Panel2.Controls.Add(Me.SparesGrid)
         '
-        'RefreshButton
+        'AddSpareButton
         '
-        Me.RefreshButton.Image = Global.AppAssets.ImageResources.plus_32
-        resources.ApplyResources(Me.RefreshButton, "RefreshButton")
-        Me.RefreshButton.Name = "RefreshButton"
-        Me.RefreshButton.Tag = ""
-        Me.ToolTip1.SetToolTip(Me.RefreshButton, resources.GetString("RefreshButton.ToolTip"))
-        Me.RefreshButton.UseVisualStyleBackColor = True
+        Me.AddSpareButton.Image = Global.AppAssets.ImageResources.plus_32
+        resources.ApplyResources(Me.AddSpareButton, "AddSpareButton")
+        Me.AddSpareButton.Name = "AddSpareButton"
+        Me.AddSpareButton.Tag = ""
+        Me.ToolTip1.SetToolTip(Me.AddSpareButton, resources.GetString("AddSpareButton.ToolTip"))
+        Me.AddSpareButton.UseVisualStyleBackColor = True
         '
-        'PrintButton
+        'RemoveSpareButton
         '
-        Me.PrintButton.Image = Global.AppAssets.ImageResources.delete_32
-        resources.ApplyResources(Me.PrintButton, "PrintButton")
-        Me.PrintButton.Name = "PrintButton"
-        Me.PrintButton.Tag = ""
-        Me.ToolTip1.SetToolTip(Me.PrintButton, resources.GetString("PrintButton.ToolTip"))
-        Me.PrintButton.UseVisualStyleBackColor = True
+        Me.RemoveSpareButton.Image = Global.AppAssets.ImageResources.delete_32
+        resources.ApplyResources(Me.RemoveSpareButton, "RemoveSpareButton")
+        Me.RemoveSpareButton.Name = "RemoveSpareButton"
+        Me.RemoveSpareButton.Tag = ""
+        Me.ToolTip1.SetToolTip(Me.RemoveSpareButton, resources.GetString("RemoveSpareButton.ToolTip"))
+        Me.RemoveSpareButton.UseVisualStyleBackColor = True
         '
-        'MainGrid
+        'SparesGrid
         '
-        Me.MainGrid.AllowUserToAddRows = False
-        Me.MainGrid.AllowUserToDeleteRows = False
-        Me.MainGrid.AllowUserToResizeRows = False
+        Me.SparesGrid.AllowUserToAddRows = False
+        Me.SparesGrid.AllowUserToDeleteRows = False
+        Me.SparesGrid.AllowUserToResizeRows = False
         DataGridViewCellStyle7.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.MainGrid.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle7
-        Me.MainGrid.AutoGenerateColumns = False
-        Me.MainGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
-        resources.ApplyResources(Me.MainGrid, "MainGrid")
-        Me.MainGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ReportColumn1, Me.ReportColumn2, Me.ReportColumn3, Me.ReportColumn4, Me.ReportColumn5, Me.ReportColumn6, Me.ReportColumn7})
-        Me.MainGrid.DataSource = Me.DataTable1BindingSource
-        Me.MainGrid.MultiSelect = False
-        Me.MainGrid.Name = "MainGrid"
+        Me.SparesGrid.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle7
+        Me.SparesGrid.AutoGenerateColumns = False
+        Me.SparesGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        resources.ApplyResources(Me.SparesGrid, "SparesGrid")
+        Me.SparesGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ReportColumn1, Me.ReportColumn2, Me.ReportColumn3, Me.ReportColumn4, Me.ReportColumn5, Me.ReportColumn6, Me.ReportColumn7})
+        Me.SparesGrid.DataSource = Me.DataTable1BindingSource
+        Me.SparesGrid.MultiSelect = False
+        Me.SparesGrid.Name = "SparesGrid"
         '
         'ReportColumn1
         '
@@ -914,56 +914,56 @@ Partial Class MDIParent1
         '
         'TabPage7
         '
-        Me.TabPage7.Controls.Add(Me.PreviewSplitter)
+        Me.TabPage7.Controls.Add(Me.PreventiveSplitter)
         resources.ApplyResources(Me.TabPage7, "TabPage7")
         Me.TabPage7.Name = "TabPage7"
         Me.TabPage7.UseVisualStyleBackColor = True
         '
-        'PreviewSplitter
+        'PreventiveSplitter
         '
-        resources.ApplyResources(Me.PreviewSplitter, "PreviewSplitter")
-        Me.PreviewSplitter.Name = "PreviewSplitter"
+        resources.ApplyResources(Me.PreventiveSplitter, "PreventiveSplitter")
+        Me.PreventiveSplitter.Name = "PreventiveSplitter"
         '
-        'PreviewSplitter.Panel1
+        'PreventiveSplitter.Panel1
         '
-        Me.PreviewSplitter.Panel1.Controls.Add(Me.ResetButton)
-        Me.PreviewSplitter.Panel1.Controls.Add(Me.CloseButton)
+        Me.PreventiveSplitter.Panel1.Controls.Add(Me.RemovePreventiveButton)
+        Me.PreventiveSplitter.Panel1.Controls.Add(Me.AddPreventiveButton)
         '
-        'PreviewSplitter.Panel2
+        'PreventiveSplitter.Panel2
         '
-        Me.PreviewSplitter.Panel2.Controls.Add(Me.SecondaryGrid)
+        Me.PreventiveSplitter.Panel2.Controls.Add(Me.PreventiveGrid)
         '
-        'ResetButton
+        'RemovePreventiveButton
         '
-        Me.ResetButton.Image = Global.AppAssets.ImageResources.delete_32
-        resources.ApplyResources(Me.ResetButton, "ResetButton")
-        Me.ResetButton.Name = "ResetButton"
-        Me.ResetButton.Tag = ""
-        Me.ToolTip1.SetToolTip(Me.ResetButton, resources.GetString("ResetButton.ToolTip"))
-        Me.ResetButton.UseVisualStyleBackColor = True
+        Me.RemovePreventiveButton.Image = Global.AppAssets.ImageResources.delete_32
+        resources.ApplyResources(Me.RemovePreventiveButton, "RemovePreventiveButton")
+        Me.RemovePreventiveButton.Name = "RemovePreventiveButton"
+        Me.RemovePreventiveButton.Tag = ""
+        Me.ToolTip1.SetToolTip(Me.RemovePreventiveButton, resources.GetString("RemovePreventiveButton.ToolTip"))
+        Me.RemovePreventiveButton.UseVisualStyleBackColor = True
         '
-        'CloseButton
+        'AddPreventiveButton
         '
-        Me.CloseButton.BackgroundImage = Global.AppAssets.ImageResources.plus_32
-        resources.ApplyResources(Me.CloseButton, "CloseButton")
-        Me.CloseButton.Name = "CloseButton"
-        Me.CloseButton.UseVisualStyleBackColor = True
+        Me.AddPreventiveButton.BackgroundImage = Global.AppAssets.ImageResources.plus_32
+        resources.ApplyResources(Me.AddPreventiveButton, "AddPreventiveButton")
+        Me.AddPreventiveButton.Name = "AddPreventiveButton"
+        Me.AddPreventiveButton.UseVisualStyleBackColor = True
         '
-        'SecondaryGrid
+        'PreventiveGrid
         '
-        Me.SecondaryGrid.AllowUserToAddRows = False
-        Me.SecondaryGrid.AllowUserToDeleteRows = False
+        Me.PreventiveGrid.AllowUserToAddRows = False
+        Me.PreventiveGrid.AllowUserToDeleteRows = False
         DataGridViewCellStyle2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.SecondaryGrid.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle2
-        Me.SecondaryGrid.AutoGenerateColumns = False
-        Me.SecondaryGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
-        resources.ApplyResources(Me.SecondaryGrid, "SecondaryGrid")
-        Me.SecondaryGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.SecondaryGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ReportColumn8, Me.ReportColumn9, Me.ReportColumn10, Me.ReportColumn11})
-        Me.SecondaryGrid.DataSource = Me.PreviousMaintenanceBindingSource
-        Me.SecondaryGrid.Name = "SecondaryGrid"
-        Me.SecondaryGrid.ReadOnly = True
-        Me.SecondaryGrid.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        Me.PreventiveGrid.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle2
+        Me.PreventiveGrid.AutoGenerateColumns = False
+        Me.PreventiveGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        resources.ApplyResources(Me.PreventiveGrid, "PreventiveGrid")
+        Me.PreventiveGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Me.PreventiveGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ReportColumn8, Me.ReportColumn9, Me.ReportColumn10, Me.ReportColumn11})
+        Me.PreventiveGrid.DataSource = Me.PreventiveMaintenanceBindingSource
+        Me.PreventiveGrid.Name = "PreventiveGrid"
+        Me.PreventiveGrid.ReadOnly = True
+        Me.PreventiveGrid.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
         '
         'ReportColumn8
         '
@@ -995,10 +995,10 @@ Partial Class MDIParent1
         Me.ReportColumn11.Name = "ReportColumn11"
         Me.ReportColumn11.ReadOnly = True
         '
-        'PreviousMaintenanceBindingSource
+        'PreventiveMaintenanceBindingSource
         '
-        Me.PreviousMaintenanceBindingSource.DataMember = "MPrevView"
-        Me.PreviousMaintenanceBindingSource.DataSource = Me.DataSet1
+        Me.PreventiveMaintenanceBindingSource.DataMember = "MPrevView"
+        Me.PreventiveMaintenanceBindingSource.DataSource = Me.DataSet1
         '
         'TabPage6
         '
@@ -1597,25 +1597,25 @@ Partial Class MDIParent1
         Me.SideSplitter.Panel1.ResumeLayout(False)
         Me.SideSplitter.Panel2.ResumeLayout(False)
         Me.SideSplitter.ResumeLayout(False)
-        Me.FilterGroup.ResumeLayout(False)
-        Me.FilterGroup.PerformLayout()
-        CType(Me.SpareBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.OptionsGroup.ResumeLayout(False)
-        Me.OptionsGroup.PerformLayout()
+        Me.MachineDataGroup.ResumeLayout(False)
+        Me.MachineDataGroup.PerformLayout()
+        CType(Me.SupplierBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.MachineStateGroup.ResumeLayout(False)
+        Me.MachineStateGroup.PerformLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MaintenanceExecutionBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage5.ResumeLayout(False)
         Me.ContentSplitter.Panel1.ResumeLayout(False)
         Me.ContentSplitter.Panel2.ResumeLayout(False)
         Me.ContentSplitter.ResumeLayout(False)
-        CType(Me.MainGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SparesGrid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataTable1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage7.ResumeLayout(False)
-        Me.PreviewSplitter.Panel1.ResumeLayout(False)
-        Me.PreviewSplitter.Panel2.ResumeLayout(False)
-        Me.PreviewSplitter.ResumeLayout(False)
-        CType(Me.SecondaryGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PreviousMaintenanceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PreventiveSplitter.Panel1.ResumeLayout(False)
+        Me.PreventiveSplitter.Panel2.ResumeLayout(False)
+        Me.PreventiveSplitter.ResumeLayout(False)
+        CType(Me.PreventiveGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PreventiveMaintenanceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage6.ResumeLayout(False)
         Me.SplitContainer3.Panel1.ResumeLayout(False)
         Me.SplitContainer3.Panel2.ResumeLayout(False)

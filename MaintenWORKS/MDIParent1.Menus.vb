@@ -25,8 +25,8 @@ Partial Public Class MDIParent1
     Friend WithEvents DetailColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MainSplitter As System.Windows.Forms.SplitContainer
     Friend WithEvents SideSplitter As System.Windows.Forms.SplitContainer
-    Friend WithEvents OptionsGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents ConfirmButton As System.Windows.Forms.Button
+    Friend WithEvents MachineStateGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents MachineStatesButton As System.Windows.Forms.Button
     Friend WithEvents FieldLabel1 As System.Windows.Forms.Label
     Friend WithEvents FieldLabel2 As System.Windows.Forms.Label
     Friend WithEvents FieldLabel3 As System.Windows.Forms.Label
@@ -34,47 +34,47 @@ Partial Public Class MDIParent1
     Friend WithEvents FieldLabel5 As System.Windows.Forms.Label
     Friend WithEvents FieldLabel6 As System.Windows.Forms.Label
     Friend WithEvents FieldLabel7 As System.Windows.Forms.Label
-    Friend WithEvents InputBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents StateNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents FieldLabel8 As System.Windows.Forms.Label
-    Friend WithEvents OptionCheck1 As System.Windows.Forms.CheckBox
+    Friend WithEvents SundayCheck As System.Windows.Forms.CheckBox
     Friend WithEvents InputBox2 As System.Windows.Forms.TextBox
     Friend WithEvents InputBox3 As System.Windows.Forms.TextBox
     Friend WithEvents FieldLabel9 As System.Windows.Forms.Label
-    Friend WithEvents OptionCheck2 As System.Windows.Forms.CheckBox
-    Friend WithEvents OptionCheck3 As System.Windows.Forms.CheckBox
-    Friend WithEvents OptionCheck4 As System.Windows.Forms.CheckBox
-    Friend WithEvents OptionCheck5 As System.Windows.Forms.CheckBox
-    Friend WithEvents OptionCheck6 As System.Windows.Forms.CheckBox
-    Friend WithEvents OptionCheck7 As System.Windows.Forms.CheckBox
+    Friend WithEvents SaturdayCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents FridayCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents ThursdayCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents WednesdayCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents TuesdayCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents MondayCheck As System.Windows.Forms.CheckBox
     Friend WithEvents FieldLabel10 As System.Windows.Forms.Label
     Friend WithEvents FieldLabel11 As System.Windows.Forms.Label
-    Friend WithEvents InputBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents StateDateBox As System.Windows.Forms.TextBox
+    Friend WithEvents StateNameBox As System.Windows.Forms.TextBox
     Friend WithEvents FieldLabel12 As System.Windows.Forms.Label
     Friend WithEvents DetailColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MenuItem110 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem22 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem32 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem42 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FilterGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents MachineDataGroup As System.Windows.Forms.GroupBox
     Friend WithEvents InputBox6 As System.Windows.Forms.TextBox
     Friend WithEvents InputBox7 As System.Windows.Forms.TextBox
     Friend WithEvents FieldLabel13 As System.Windows.Forms.Label
     Friend WithEvents InputBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyPressButton1 As TBoxButton.TBoxButton
+    Friend WithEvents ManufacturerBox As TBoxButton.TBoxButton
     Friend WithEvents FilterBox As TBoxButton.TBoxButton
     Friend WithEvents FieldLabel14 As System.Windows.Forms.Label
     Friend WithEvents FieldLabel15 As System.Windows.Forms.Label
     Friend WithEvents MenuItem52 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContentSplitter As System.Windows.Forms.SplitContainer
-    Friend WithEvents RefreshButton As System.Windows.Forms.Button
-    Friend WithEvents PrintButton As System.Windows.Forms.Button
-    Friend WithEvents MainGrid As System.Windows.Forms.DataGridView
-    Friend WithEvents PreviewSplitter As System.Windows.Forms.SplitContainer
-    Friend WithEvents ResetButton As System.Windows.Forms.Button
-    Friend WithEvents CloseButton As System.Windows.Forms.Button
-    Friend WithEvents SecondaryGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents AddSpareButton As System.Windows.Forms.Button
+    Friend WithEvents RemoveSpareButton As System.Windows.Forms.Button
+    Friend WithEvents SparesGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents PreventiveSplitter As System.Windows.Forms.SplitContainer
+    Friend WithEvents RemovePreventiveButton As System.Windows.Forms.Button
+    Friend WithEvents AddPreventiveButton As System.Windows.Forms.Button
+    Friend WithEvents PreventiveGrid As System.Windows.Forms.DataGridView
     Friend WithEvents ReportColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ReportColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ReportColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn

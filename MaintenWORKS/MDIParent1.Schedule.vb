@@ -98,12 +98,12 @@ Partial Public Class MDIParent1
             MachineBindingSource.Filter = "mac_id=" & mac.IdMac & " AND mac_stab=" & AppDatabase.PlantNum
             MaintenanceExecutionBindingSource.Filter = "IdMac=" & mac.IdMac.ToString
             DataTable1BindingSource.Filter = "ricmac_mac_id=" & MachineCodeBox.Text
-            PreviousMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
+            PreventiveMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
             ' An empty filter box leaves the spare parts filter as it was.
-            If FilterBox.Text <> "" Then SpareBindingSource.Filter = "IdTipoOrdine=" & FilterBox.Text
+            If FilterBox.Text <> "" Then SupplierBindingSource.Filter = "IdTipoOrdine=" & FilterBox.Text
 
 
-            FieldLabel14.Text = AppDatabase.DescCostruttore(KeyPressButton1.Text)
+            FieldLabel14.Text = AppDatabase.DescCostruttore(ManufacturerBox.Text)
 
             LastMacStateUpdate()
 
@@ -131,30 +131,29 @@ Partial Public Class MDIParent1
             ' A state of 0 means stopped, so no work days are loaded and every day box is
             ' cleared.
             If State <> 0 Then
-                InputBox5.Text = Resources.GetValue(ResourceName.WORKSTATE)
-                InputBox4.Text = data.ToShortDateString
-                InputBox1.Text = State.ToString
+                StateNameBox.Text = Resources.GetValue(ResourceName.WORKSTATE)
+                StateDateBox.Text = data.ToShortDateString
+                StateNumberBox.Text = State.ToString
                 LoadWorkDays(Snum, WDays)
-                ' The boxes run against the week: OptionCheck7 is Monday, down to OptionCheck2
-                ' for Saturday, and OptionCheck1 is Sunday, WDays(0).
-                OptionCheck7.Checked = WDays(1)
-                OptionCheck6.Checked = WDays(2)
-                OptionCheck5.Checked = WDays(3)
-                OptionCheck4.Checked = WDays(4)
-                OptionCheck3.Checked = WDays(5)
-                OptionCheck2.Checked = WDays(6)
-                OptionCheck1.Checked = WDays(0)
+                ' WDays is indexed by DayOfWeek, with Sunday at 0.
+                MondayCheck.Checked = WDays(1)
+                TuesdayCheck.Checked = WDays(2)
+                WednesdayCheck.Checked = WDays(3)
+                ThursdayCheck.Checked = WDays(4)
+                FridayCheck.Checked = WDays(5)
+                SaturdayCheck.Checked = WDays(6)
+                SundayCheck.Checked = WDays(0)
             Else
-                InputBox5.Text = Resources.GetValue(ResourceName.STOPSTATE)
-                InputBox4.Text = data.ToShortDateString
-                InputBox1.Text = State.ToString
-                OptionCheck7.Checked = False
-                OptionCheck6.Checked = False
-                OptionCheck5.Checked = False
-                OptionCheck4.Checked = False
-                OptionCheck3.Checked = False
-                OptionCheck2.Checked = False
-                OptionCheck1.Checked = False
+                StateNameBox.Text = Resources.GetValue(ResourceName.STOPSTATE)
+                StateDateBox.Text = data.ToShortDateString
+                StateNumberBox.Text = State.ToString
+                MondayCheck.Checked = False
+                TuesdayCheck.Checked = False
+                WednesdayCheck.Checked = False
+                ThursdayCheck.Checked = False
+                FridayCheck.Checked = False
+                SaturdayCheck.Checked = False
+                SundayCheck.Checked = False
 
             End If
         End With
@@ -198,7 +197,7 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Private Sub AddPreventiveFromZoom(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub AddPreventiveFromZoom(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddPreventiveButton.Click
         Dim cmd As New SqlCeCommand
         Dim ris As DialogResult
         Dim NewChild As New Zoom
@@ -221,8 +220,8 @@ Partial Public Class MDIParent1
                 cmd.CommandText = AppDatabase.StrSQL
                 Dim RetRow As Integer = cmd.ExecuteNonQuery()
                 PreventiveViewTableAdapter.Fill(DataSet1.MPrevView)
-                PreviousMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
-                SecondaryGrid.Refresh()
+                PreventiveMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
+                PreventiveGrid.Refresh()
                 AggScadenziario()
             End If
         End If
@@ -236,7 +235,7 @@ Partial Public Class MDIParent1
         If AppDatabase.FlagMPrevAddMod Then
             AppDatabase.FlagMPrevAddMod = False
             Dim retrows As Integer = PreventiveViewTableAdapter.Fill(DataSet1.MPrevView)
-            SecondaryGrid.Refresh()
+            PreventiveGrid.Refresh()
             AggScadenziario()
         End If
     End Sub
@@ -255,10 +254,10 @@ Partial Public Class MDIParent1
         f.Dispose()
     End Sub
 
-    Private Sub OpenPreventiveEditor(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SecondaryGrid.MouseDoubleClick
+    Private Sub OpenPreventiveEditor(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PreventiveGrid.MouseDoubleClick
 
         Dim f As New frmPreventive
-        Dim Rowin As Integer = SecondaryGrid.Rows(SecondaryGrid.CurrentRow.Index).Cells(0).Value
+        Dim Rowin As Integer = PreventiveGrid.Rows(PreventiveGrid.CurrentRow.Index).Cells(0).Value
         Dim ris As DialogResult
         With f
             .OpenMPrevView.Filter = "Id_MPrev=" & Rowin.ToString
@@ -268,8 +267,8 @@ Partial Public Class MDIParent1
         ' The plan view reloads only on Yes, but the schedule is rebuilt whatever the answer.
         If ris = vbYes Then
             Dim retrows As Integer = PreventiveViewTableAdapter.Fill(DataSet1.MPrevView)
-            PreviousMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
-            SecondaryGrid.Refresh()
+            PreventiveMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
+            PreventiveGrid.Refresh()
         End If
         AggScadenziario()
         f.Dispose()

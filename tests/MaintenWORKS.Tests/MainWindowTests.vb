@@ -196,7 +196,7 @@ Public Class MainWindowTests
                                      End Sub)
         Dim handler = GetType(MDIParent1).GetMethod("AddSpareToMachine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         ' The grid's refill after the insert runs the hidden DataTable1 SQL and fails there.
-        Assert.Catch(Sub() handler.Invoke(w, New Object() {w.RefreshButton, EventArgs.Empty}))
+        Assert.Catch(Sub() handler.Invoke(w, New Object() {w.AddSpareButton, EventArgs.Empty}))
         ZoomTests.Check()
         Assert.That(Count("SELECT COUNT(*) FROM PartList WHERE IDSPARELIST = 1 AND IdList = 5 AND IdMacchina = 10"), [Is].EqualTo(1))
     End Sub
@@ -207,7 +207,7 @@ Public Class MainWindowTests
         Dim w = OpenPlant()
         Errors.Clear()
         Dim raise = GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        raise.Invoke(w.MainGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        raise.Invoke(w.SparesGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
         Assert.That(Application.OpenForms.OfType(Of frmRicambi), [Is].Empty)
         Assert.That(Errors, [Is].Empty)
     End Sub

@@ -54,7 +54,7 @@ Public Class PreventiveTests
 
     ''' <summary>Double-clicks the plans grid on the plan with the given id.</summary>
     Private Shared Sub OpenPlan(ByVal main As MDIParent1, ByVal id As Integer)
-        Dim grid = CType(Ctl(main, "SecondaryGrid"), DataGridView)
+        Dim grid = CType(Ctl(main, "PreventiveGrid"), DataGridView)
         ' The grid reads its cells once it has a window, as on the screen.
         Dim h = grid.Handle
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
