@@ -206,7 +206,7 @@ Partial Public Class MDIParent1
         f.Dispose()
     End Sub
 
-    Private Sub SparesCellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub SparesCellBeginEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
 
         ' Only column 4 is meant to be editable.
         If e.ColumnIndex = 4 Then
@@ -253,7 +253,7 @@ Partial Public Class MDIParent1
         End If
     End Sub
 
-    Private Sub MainTabSelecting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles MainTabs.Selected
+    Private Sub MainTabSelected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles MainTabs.Selected
         ' Tab 2 is the machine page, where the spare part filter applies.
         If e.TabPageIndex = 2 Then
 
@@ -545,7 +545,7 @@ Partial Public Class MDIParent1
 #End Region
 
 #Region "Ricambi"
-    Private Sub SparesGridMouseDown(sender As Object, e As MouseEventArgs) Handles SparesGrid.MouseDoubleClick
+    Private Sub SparesGridDoubleClick(sender As Object, e As MouseEventArgs) Handles SparesGrid.MouseDoubleClick
         ' An empty grid has no current row to read.
         If SparesGrid.CurrentRow Is Nothing Then Exit Sub
         Dim frmRic As New frmRicambi

@@ -228,14 +228,14 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Private Sub ToggleOptionsPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
+    Private Sub ToggleToolbar(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
         ' The toolbar's visibility follows MenuItem17's Checked state at the time of the click.
         ToolStrip1.Visible = MenuItem17.Checked
 
     End Sub
 
 
-    Private Sub ToggleFilterPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
+    Private Sub ToggleStatusBar(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
         ' The status bar's visibility follows MenuItem18's Checked state at the time of the click.
         StatusStrip1.Visible = MenuItem18.Checked
     End Sub
