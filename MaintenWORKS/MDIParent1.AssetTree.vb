@@ -46,7 +46,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub AddMachine(sender As System.Object, e As System.EventArgs) Handles MenuItem21.Click
-        Dim intVarResult As Integer
+        Dim intNewMacID As Integer
         Dim VarResult As System.Windows.Forms.DialogResult
         Dim SelNode1, MacAddNode As System.Windows.Forms.TreeNode
         Dim TVAddMac As System.Windows.Forms.TreeView
@@ -55,12 +55,12 @@ Partial Public Class MDIParent1
 
             SelNode1 = .GetNodeAt(AppDatabase.NodeX, AppDatabase.NodeY)
 
-            intVarResult = AppDatabase.New_Mac()
+            intNewMacID = AppDatabase.New_Mac()
 
             AssetTree.SelectedNode = SelNode1
-            SelNode1.Nodes.Add(CStr(intVarResult), Resources.GetValue(ResourceName.ASSET) & "_" & intVarResult, 4)
+            SelNode1.Nodes.Add(CStr(intNewMacID), Resources.GetValue(ResourceName.ASSET) & "_" & intNewMacID, 4)
 
-            SelNode1.LastNode.Tag = New Macchine(Resources.GetValue(ResourceName.ASSET) & "_" & intVarResult, intVarResult)
+            SelNode1.LastNode.Tag = New Macchine(Resources.GetValue(ResourceName.ASSET) & "_" & intNewMacID, intNewMacID)
             SelNode1.Expand()
 
             ' Image indexes follow the ImageList order built in MainForm_Load: 2 is the machine
@@ -85,7 +85,7 @@ Partial Public Class MDIParent1
             ' Insert writes straight to the database. Update then pushes pending dataset edits,
             ' and Fill reloads MACCHINE so the new row exists before AggiornaDatiMacchina binds to
             ' it.
-            Me.MachineTableAdapter.Insert(intVarResult, SelNode1.LastNode.Text, AppDatabase.PlantNum, RepResult.IdRep, 0, "", 0, "", "", 1, 0)
+            Me.MachineTableAdapter.Insert(intNewMacID, SelNode1.LastNode.Text, AppDatabase.PlantNum, RepResult.IdRep, 0, "", 0, "", "", 1, 0)
             Dim intUpdateMac2 As Integer = Me.MachineTableAdapter.Update(Me.DataSet1.MACCHINE)
             Me.MachineTableAdapter.Fill(Me.DataSet1.MACCHINE)
 
@@ -137,15 +137,15 @@ Partial Public Class MDIParent1
         Call AggScadenziario()
 
         'DEFINISCE ICONE ALBERO TV PLANT
-        Dim intAfm As Short
+        Dim intLastSep As Short
         Dim Tvimage As New System.Windows.Forms.ImageList
         Dim SP As String
 
         ' Worked example: StartupPath "C:\App\bin" has its last separator at index 6, so
         ' Mid(ExecutablePath, 1, 6) gives "C:\App", the parent folder with no trailing separator.
-        intAfm = Application.StartupPath.LastIndexOf(IO.Path.DirectorySeparatorChar)
+        intLastSep = Application.StartupPath.LastIndexOf(IO.Path.DirectorySeparatorChar)
 
-        SP = Mid(Application.ExecutablePath, 1, intAfm)
+        SP = Mid(Application.ExecutablePath, 1, intLastSep)
 
         'Definisco l'elenco icone
         Tvimage.Images.Add(AppAssets.ImageResources.factory_16) '0
@@ -616,7 +616,7 @@ Partial Public Class MDIParent1
     Private Sub RemoveSpareFromMachine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSpareButton.Click
 
         Dim MyCdCe As New SqlServerCe.SqlCeCommand
-        Dim RowCount As Integer
+        Dim IDRic As Integer
         Dim RowAffected As Integer
 
 
@@ -625,9 +625,9 @@ Partial Public Class MDIParent1
             Exit Sub
         End If
 
-        RowCount = CInt(SparesGrid.CurrentRow.Cells(0).Value)
+        IDRic = CInt(SparesGrid.CurrentRow.Cells(0).Value)
 
-        AppDatabase.StrSQL = "DELETE FROM PartList WHERE PartList.IdList = " & RowCount & " AND PartList.IdMacchina = " & CInt(MachineCodeBox.Text)
+        AppDatabase.StrSQL = "DELETE FROM PartList WHERE PartList.IdList = " & IDRic & " AND PartList.IdMacchina = " & CInt(MachineCodeBox.Text)
 
         MyCdCe.Connection = AppDatabase.Cnn
         MyCdCe.CommandText = AppDatabase.StrSQL

@@ -104,7 +104,7 @@ Partial Public Class MDIParent1
         Dim dbfrom, CopyTo, value As String
         Dim risp, counter, Programma As Integer
 
-        Dim DatiCosto As SqlCeDataReader
+        Dim DatiNumPlant As SqlCeDataReader
 
         risp = MsgBox(Resources.GetValue(ResourceName.NEWPLANTQ), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
 
@@ -116,16 +116,16 @@ Partial Public Class MDIParent1
 
         Query.CommandText = StringTable.GetString(53816)
 
-        DatiCosto = Query.ExecuteReader
+        DatiNumPlant = Query.ExecuteReader
 
-        If DatiCosto.Read AndAlso Not IsDBNull(DatiCosto.Item(0)) Then
+        If DatiNumPlant.Read AndAlso Not IsDBNull(DatiNumPlant.Item(0)) Then
             ' One more than the first column of the first row read, e.g. 7 gives plant 8; no row
             ' or a NULL there gives 1.
-            counter = DatiCosto.Item(0) + 1
+            counter = DatiNumPlant.Item(0) + 1
         Else
             counter = 1
         End If
-        DatiCosto.Close()
+        DatiNumPlant.Close()
 
         ' InputBox returns an empty string on Cancel: then, as for an empty name, nothing is
         ' created.

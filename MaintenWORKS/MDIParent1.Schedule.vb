@@ -281,9 +281,9 @@ Partial Public Class MDIParent1
         Dim cmdMac As SqlCeCommand = New SqlCeCommand
         Dim DataScad As String = ""
         Dim cmdLastState As New SqlCeCommand
-        Dim DataFine As DateTime
-        Dim MinLastState As Integer
-        Dim drMac As SqlCeDataReader, drPrev As SqlCeDataReader, drLastState As SqlCeDataReader
+        Dim DataUltimoStato As DateTime
+        Dim LastDailyHours As Integer
+        Dim drPlans As SqlCeDataReader, drMachines As SqlCeDataReader, drLastState As SqlCeDataReader
 
         Dim Tabella As New DataTable
 
@@ -303,20 +303,20 @@ Partial Public Class MDIParent1
                             " FROM MACCHINE WHERE mac_stab=" & AppDatabase.PlantNum.ToString
             cmd.Connection = AppDatabase.Cnn
             cmd.CommandText = AppDatabase.StrSQL
-            drPrev = cmd.ExecuteReader
-            Dim idMac As Integer, idPrev As Integer, MaxDaysMac As Integer
-            While drPrev.Read
+            drMachines = cmd.ExecuteReader
+            Dim idMac As Integer, idPrev As Integer, HoursDoneMac As Integer
+            While drMachines.Read
 
-                idMac = drPrev(0)
+                idMac = drMachines(0)
                 AppDatabase.StrSQL = "SELECT MPREVTABLE.Id_MPrev, Titolo, Intervallo" & _
                     " FROM MPREVMAC, MPREVTABLE WHERE MPREVMAC.Id_MPrev=MPREVTABLE.Id_MPrev AND IdMac=" & idMac.ToString
 
                 cmdMac.Connection = AppDatabase.Cnn
                 cmdMac.CommandText = AppDatabase.StrSQL
-                drMac = cmdMac.ExecuteReader()
-                While drMac.Read
+                drPlans = cmdMac.ExecuteReader()
+                While drPlans.Read
 
-                    idPrev = drMac(0)
+                    idPrev = drPlans(0)
 
                     'leggere ultima data impostata sul registro macchina
                     AppDatabase.StrSQL = "SELECT TOP 1 DataInizio, DataFine, AssetState.Codice FROM MANUTMACCHINA, assetstate WHERE" &
@@ -330,25 +330,25 @@ Partial Public Class MDIParent1
                     ' cleared for every machine and plan pair.
                     DataScad = ""
                     If drLastState.Read AndAlso Not DBNull.Value.Equals(drLastState(0)) Then
-                        DataFine = drLastState(0)
+                        DataUltimoStato = drLastState(0)
 
                     Else
                         ' Without a dated log entry the count runs from 1 January 1900, which
                         ' takes in every entry on record.
-                        DataFine = #1/1/1900#
+                        DataUltimoStato = #1/1/1900#
 
                     End If
                     drLastState.Close()
 
                     ' A plan without an interval gets no due date.
-                    If Not IsDBNull(drMac(2)) Then
-                        MaxDaysMac = MacWorkHours2(DataFine, idMac, drMac(2), DataScad)
+                    If Not IsDBNull(drPlans(2)) Then
+                        HoursDoneMac = MacWorkHours2(DataUltimoStato, idMac, drPlans(2), DataScad)
                         ' With fewer hours worked than the interval, the date lies ahead and
                         ' is projected from the current state's daily hours. It is given only
                         ' when that state is working (1) with hours above 0.
-                        If MaxDaysMac < drMac(2) Then
-                            If LastMacFuncState(MinLastState, idMac, 0, #1/1/1900#) = 1 And MinLastState > 0 Then
-                                DataScad = FutureDateCompute(MinLastState, MaxDaysMac, drMac(2))
+                        If HoursDoneMac < drPlans(2) Then
+                            If LastMacFuncState(LastDailyHours, idMac, 0, #1/1/1900#) = 1 And LastDailyHours > 0 Then
+                                DataScad = FutureDateCompute(LastDailyHours, HoursDoneMac, drPlans(2))
                             Else
                                 DataScad = ""
                             End If
@@ -360,16 +360,16 @@ Partial Public Class MDIParent1
                     End If
 
                     If DataScad = "" Then
-                        Tabella.Rows.Add(idMac, drPrev(1).ToString, idPrev, drMac(1).ToString, DBNull.Value, drMac(2), MaxDaysMac)
+                        Tabella.Rows.Add(idMac, drMachines(1).ToString, idPrev, drPlans(1).ToString, DBNull.Value, drPlans(2), HoursDoneMac)
                     Else
 
-                        Tabella.Rows.Add(idMac, drPrev(1).ToString, idPrev, drMac(1).ToString, DataScad, drMac(2), MaxDaysMac)
+                        Tabella.Rows.Add(idMac, drMachines(1).ToString, idPrev, drPlans(1).ToString, DataScad, drPlans(2), HoursDoneMac)
                     End If
 
                 End While
-                drMac.Close()
+                drPlans.Close()
             End While
-            drPrev.Close()
+            drMachines.Close()
             Dim dv As New DataView(Tabella)
             ' Only jobs with a due date are listed, earliest first.
             dv.RowFilter = Resources.GetValue(ResourceName.DATALIMITE) & " is not null"
@@ -392,10 +392,10 @@ Partial Public Class MDIParent1
         Dim drMacState As SqlCeDataReader
         Dim DataLast, DataNow As Date
         Dim StartOK As Boolean, WDays(6) As Boolean
-        Dim HourToCountProductive As Double = 0, HourDown As Integer
+        Dim HourToCountProductive As Double = 0, OpenStops As Integer
         Dim WHours As Integer, Snum As Integer, Scode As Integer
         StartOK = False
-        HourDown = 0
+        OpenStops = 0
 
 
         AppDatabase.StrSQL = "SELECT AssetState.Codice, ManutMacchina.DataInizio, ManutMacchina.IdMacStatus," & _
@@ -433,10 +433,10 @@ Partial Public Class MDIParent1
                     ' when every 3 has been matched by a 4, with the days and hours set before
                     ' the stop.
                     If drMacState(2) = 3 Then
-                        HourDown += 1
+                        OpenStops += 1
                     ElseIf drMacState(2) = 4 Then
-                        HourDown -= 1
-                        If HourDown = 0 Then StartOK = True
+                        OpenStops -= 1
+                        If OpenStops = 0 Then StartOK = True
                     Else
                         ' Any other non-producing state clears hours and days, so a later
                         ' resume counts nothing until a producing state arrives.
@@ -483,13 +483,13 @@ Partial Public Class MDIParent1
 
         ' The query starts from midnight of the start day, so entries made earlier that day
         ' are read too.
-        Dim DataAttuale As New Date(DataIniziale.Year, DataIniziale.Month, DataIniziale.Day)
+        Dim GiornoIniziale As New Date(DataIniziale.Year, DataIniziale.Month, DataIniziale.Day)
 
         Try
             AppDatabase.StrSQL = "SELECT AssetState.Codice, ManutMacchina.DataInizio, ManutMacchina.IdMacStatus," & _
              " AssetState.ProdUscita FROM ManutMacchina, AssetState WHERE" & _
              " ManutMacchina.PlantNum=AssetState.PlantNum AND ManutMacchina.IdMacStatus=AssetState.Id AND" & _
-             " IdMac=" & MacID & " AND DataInizio>=#" & DataAttuale & "# ORDER BY ID_MANUTMAC ASC"
+             " IdMac=" & MacID & " AND DataInizio>=#" & GiornoIniziale & "# ORDER BY ID_MANUTMAC ASC"
 
             cmdMacState.CommandText = AppDatabase.StrSQL
             cmdMacState.Connection = AppDatabase.Cnn

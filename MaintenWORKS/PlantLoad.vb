@@ -143,8 +143,8 @@ Public Class PlantLoad
     ''' </summary>
     Private Sub BtnPlantNEW_Click(sender As Object, e As EventArgs) Handles NewButton.Click
         Dim CmdLc As New SqlCeCommand
-        Dim sourceDB As String, SnewPlantSQL As Object, NewPlantSQL As Integer
-        Dim outFile As String, NewDB As Boolean = False
+        Dim sourceDB As String, MaxPoint As Object, NewPlantNum As Integer
+        Dim outFile As String, KeepOldDB As Boolean = False
         Dim DBNuovo As String, NewPlantName As String
 
         Dim result = MsgBox(Resources.GetValue(ResourceName.NEWPLANTQ), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
@@ -155,11 +155,11 @@ Public Class PlantLoad
 
 
         CmdLc.CommandText = "select MAX(point) from Plant"
-        SnewPlantSQL = CmdLc.ExecuteScalar
-        If IsDBNull(SnewPlantSQL) Then
-            NewPlantSQL = 1
+        MaxPoint = CmdLc.ExecuteScalar
+        If IsDBNull(MaxPoint) Then
+            NewPlantNum = 1
         Else
-            NewPlantSQL = CInt(SnewPlantSQL) + 1
+            NewPlantNum = CInt(MaxPoint) + 1
 
         End If
 
@@ -176,26 +176,26 @@ Public Class PlantLoad
         End If
 
         sourceDB = GetAppPath() & "\maint_DB_1000.sdf"
-        DBNuovo = GetAppPath() & "\maint_DB_" & NewPlantSQL.ToString & ".sdf"
+        DBNuovo = GetAppPath() & "\maint_DB_" & NewPlantNum.ToString & ".sdf"
 
 
-        ' Yes keeps the existing file and only updates its name (NewDB True). No moves it to
+        ' Yes keeps the existing file and only updates its name (KeepOldDB True). No moves it to
         ' .sdf_redeleted and puts a template copy in its place.
         If File.Exists(DBNuovo) Then
 
-            result = MsgBox(Resources.GetValue(ResourceName.MSGDBEXISTS) & "maint_DB_" & NewPlantSQL.ToString & _
+            result = MsgBox(Resources.GetValue(ResourceName.MSGDBEXISTS) & "maint_DB_" & NewPlantNum.ToString & _
                             ".sdf, deve essere cancallato prima di poter creare un nuovo archivio" & vbCrLf & Resources.GetValue(ResourceName.MSGQDBCONNECT), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
             If result = MsgBoxResult.Yes Then
                 Dim reply As MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.MSGDBCONNOK), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
-                NewDB = True
+                KeepOldDB = True
             Else
-                Dim reply As MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.MSGDBEXREN) & "maint_DB_" & NewPlantSQL.ToString & ".sdf_redeleted", MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
-                outFile = GetAppPath() & "\maint_DB_" & NewPlantSQL.ToString & ".sdf_redeleted"
+                Dim reply As MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.MSGDBEXREN) & "maint_DB_" & NewPlantNum.ToString & ".sdf_redeleted", MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
+                outFile = GetAppPath() & "\maint_DB_" & NewPlantNum.ToString & ".sdf_redeleted"
 
                 ' An existing backup is never overwritten. Creation stops here, before any file or
                 ' row has changed.
                 If File.Exists(outFile) Then
-                    Dim responser As MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.BACKUPFILE) & "maint_DB_" & NewPlantSQL.ToString & _
+                    Dim responser As MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.BACKUPFILE) & "maint_DB_" & NewPlantNum.ToString & _
                                                            ".sdf_redeleted " & Resources.GetValue(ResourceName.EXISTS) & vbCrLf & _
                                                            Resources.GetValue(ResourceName.MOVEORDELETE) & vbCrLf & Resources.GetValue(ResourceName.REPEATDBCREATE), MsgBoxStyle.Critical, Resources.GetValue(ResourceName.ERRORE))
 
@@ -215,7 +215,7 @@ Public Class PlantLoad
         End If
 
 
-        CmdLc.CommandText = "INSERT INTO Plant(point, name) VALUES(" & NewPlantSQL.ToString & ", @name)"
+        CmdLc.CommandText = "INSERT INTO Plant(point, name) VALUES(" & NewPlantNum.ToString & ", @name)"
         CmdLc.Parameters.AddWithValue("@name", NewPlantName)
         CmdLc.ExecuteNonQuery()
 
@@ -232,20 +232,20 @@ Public Class PlantLoad
         CnMain.Close()
 
         ' From here Cnn points at the new plant's own file, not the main database.
-        Dim plantConnect As Boolean = PlantDbconnect(NewPlantSQL)
+        Dim plantConnect As Boolean = PlantDbconnect(NewPlantNum)
 
 
         CmdLc.Connection = Cnn
 
         ' Both commands reuse the @name parameter added earlier, because CmdLc keeps its
         ' Parameters. A kept file is updated by Id instead of inserted.
-        If NewDB = False Then
+        If KeepOldDB = False Then
 
-            CmdLc.CommandText = "INSERT INTO Plant(id, name) VALUES(" & NewPlantSQL & ", @name)"
+            CmdLc.CommandText = "INSERT INTO Plant(id, name) VALUES(" & NewPlantNum & ", @name)"
 
             Dim CrPlantID As Integer = CmdLc.ExecuteNonQuery()
         Else
-            CmdLc.CommandText = "Update Plant set name = @name WHERE Id = " & NewPlantSQL.ToString & ""
+            CmdLc.CommandText = "Update Plant set name = @name WHERE Id = " & NewPlantNum.ToString & ""
 
             Dim CrPlantID As Integer = CmdLc.ExecuteNonQuery()
         End If
