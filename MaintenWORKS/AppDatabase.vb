@@ -25,7 +25,6 @@ Public Module AppDatabase
     ''' the folder without it, so callers append "\Data\..." themselves.
     ''' </summary>
     Public Function GetAppPath() As String
-        Dim CorrectPath As String
         Dim charPath As Integer
         Dim CurPath As String
         CurPath = System.Reflection.Assembly.GetExecutingAssembly.Location
@@ -33,8 +32,7 @@ Public Module AppDatabase
         While Not (CurPath.Substring(charPath, 1) = IO.Path.DirectorySeparatorChar)
             charPath -= 1
         End While
-        CorrectPath = CurPath.Substring(0, charPath)
-        Return CorrectPath
+        Return CurPath.Substring(0, charPath)
     End Function
 
     Public Function New_Mac() As Integer
@@ -212,8 +210,7 @@ Public Module AppDatabase
         Dim adp As New SqlCeDataAdapter
         Dim rcv As New DialogResult
         PercorsoSdf = GetAppPath() & "\Data\Manutenzione.sdf"
-        Dim MAInCnnString As String = "Data Source=" & PercorsoSdf & ""
-        CnMain = New SqlCeConnection(MAInCnnString)
+        CnMain = New SqlCeConnection("Data Source=" & PercorsoSdf & "")
         Try
             CnMain.Open()
         Catch ex As Exception

@@ -22,7 +22,7 @@ Partial Public Class MDIParent1
         Dim nodoselezionato As System.Windows.Forms.TreeNode = AssetTree.GetNodeAt(AppDatabase.NodeX, AppDatabase.NodeY)
 
         If IsNothing(nodoselezionato) Then
-            Dim i As Microsoft.VisualBasic.MsgBoxResult = CType(MsgBox(Resources.GetValue(ResourceName.MSGSELASSET), MsgBoxStyle.Information, Resources.GetValue(ResourceName.ERRORE)), MsgBoxResult)
+            Dim i As Microsoft.VisualBasic.MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.MSGSELASSET), MsgBoxStyle.Information, Resources.GetValue(ResourceName.ERRORE))
             Exit Sub
         End If
 

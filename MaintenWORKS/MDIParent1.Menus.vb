@@ -172,7 +172,6 @@ Partial Public Class MDIParent1
     Private Sub OpenPlant(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click, ToolButton5.Click
 
         Dim g As PlantLoad
-        Dim tmp As DialogResult
 
         If x = False Then Exit Sub
 
@@ -192,9 +191,7 @@ Partial Public Class MDIParent1
 
         ' This window stays hidden while PlantLoad is open; OK closes it, any other result shows
         ' it again.
-        tmp = g.ShowDialog
-
-        If tmp = DialogResult.OK Then
+        If g.ShowDialog = DialogResult.OK Then
             Close()
 
         Else : Me.Visible = True

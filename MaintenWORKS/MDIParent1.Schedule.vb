@@ -162,7 +162,6 @@ Partial Public Class MDIParent1
 
         Dim cmd As New SqlCeCommand
         Dim dr As SqlCeDataReader
-        Dim dataok As Boolean
         Dim i As Integer
 
         AppDatabase.StrSQL = "SELECT Monday, Tuesday, Wednesday, Thursday, Friday, Saturday, Sunday " & _
@@ -170,8 +169,7 @@ Partial Public Class MDIParent1
         cmd.Connection = AppDatabase.Cnn
         cmd.CommandText = AppDatabase.StrSQL
         dr = cmd.ExecuteReader
-        dataok = dr.Read
-        If Not dataok Then
+        If Not dr.Read Then
             Dim ris As MsgBoxResult = MsgBox(Resources.GetValue(ResourceName.ERRORON) & "'" & _
     "'" & Resources.GetValue(ResourceName.TABLE) & "'STATUSWORKDAYS'" & Resources.GetValue(ResourceName.STATE) & _
     "'" & SNum, vbCritical, Resources.GetValue(ResourceName.ERRORE))

@@ -34,7 +34,7 @@ Public Class PlantLoad
                 Try
                     Reg = New Registration
                 Catch ex As Exception
-                    MessageBox.Show(ex.Message.ToString & vbCrLf & ex.TargetSite.ToString & vbCrLf & Convert.ToString(ex.InnerException) & vbCrLf & ex.GetType.ToString & vbCrLf & ex.Data.ToString, _
+                    MessageBox.Show(ex.Message & vbCrLf & ex.TargetSite.ToString & vbCrLf & Convert.ToString(ex.InnerException) & vbCrLf & ex.GetType.ToString & vbCrLf & ex.Data.ToString, _
                        "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Application.Exit()
                 End Try
@@ -88,7 +88,7 @@ Public Class PlantLoad
 
         Catch ex As Exception
             Dim dr2 As DialogResult
-            dr2 = MessageBox.Show(ex.Message.ToString & vbCrLf & ex.TargetSite.ToString & vbCrLf & Convert.ToString(ex.InnerException) & vbCrLf & ex.GetType.ToString & vbCrLf & ex.Data.ToString, _
+            dr2 = MessageBox.Show(ex.Message & vbCrLf & ex.TargetSite.ToString & vbCrLf & Convert.ToString(ex.InnerException) & vbCrLf & ex.GetType.ToString & vbCrLf & ex.Data.ToString, _
                "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -259,8 +259,7 @@ Public Class PlantLoad
     ''' </summary>
     Private Function PlantDbconnect(PlantN As Integer) As Boolean
         PercorsoSdf = GetAppPath() & "\maint_DB_" & PlantN & ".sdf"
-        Dim ConnString As String = "Data Source=" & PercorsoSdf & ";"
-        Cnn = New SqlCeConnection(ConnString)
+        Cnn = New SqlCeConnection("Data Source=" & PercorsoSdf & ";")
         Try
             Cnn.Open()
         Catch ex As Exception
