@@ -235,7 +235,7 @@ Public Module AppDatabase
         Catch ex As Exception
             ' The message includes the full file path so the user can see which database was
             ' not found.
-            MsgBox(Resources.GetValue(ResourceName.CONNECTERROR) & Chr(10) & Chr(13) & Resources.GetValue(ResourceName.DBPATH) & Chr(10) & Chr(13) & "#" & PercorsoSdf, MsgBoxStyle.Exclamation, Resources.GetValue(ResourceName.ERRORE))
+            MsgBox(Resources.GetValue(ResourceName.CONNECTERROR) & vbLf & vbCr & Resources.GetValue(ResourceName.DBPATH) & vbLf & vbCr & "#" & PercorsoSdf, MsgBoxStyle.Exclamation, Resources.GetValue(ResourceName.ERRORE))
             Return False
         End Try
         Return True

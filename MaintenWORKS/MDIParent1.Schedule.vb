@@ -135,14 +135,13 @@ Partial Public Class MDIParent1
                 StateDateBox.Text = data.ToShortDateString
                 StateNumberBox.Text = State.ToString
                 LoadWorkDays(Snum, WDays)
-                ' WDays is indexed by DayOfWeek, with Sunday at 0.
-                MondayCheck.Checked = WDays(1)
-                TuesdayCheck.Checked = WDays(2)
-                WednesdayCheck.Checked = WDays(3)
-                ThursdayCheck.Checked = WDays(4)
-                FridayCheck.Checked = WDays(5)
-                SaturdayCheck.Checked = WDays(6)
-                SundayCheck.Checked = WDays(0)
+                MondayCheck.Checked = WDays(DayOfWeek.Monday)
+                TuesdayCheck.Checked = WDays(DayOfWeek.Tuesday)
+                WednesdayCheck.Checked = WDays(DayOfWeek.Wednesday)
+                ThursdayCheck.Checked = WDays(DayOfWeek.Thursday)
+                FridayCheck.Checked = WDays(DayOfWeek.Friday)
+                SaturdayCheck.Checked = WDays(DayOfWeek.Saturday)
+                SundayCheck.Checked = WDays(DayOfWeek.Sunday)
             Else
                 StateNameBox.Text = Resources.GetValue(ResourceName.STOPSTATE)
                 StateDateBox.Text = data.ToShortDateString
@@ -188,8 +187,8 @@ Partial Public Class MDIParent1
             ' column lands in WDays(1), which is DayOfWeek.Monday.
             WDays(i + 1) = dr(i)
         Next
-        ' Sunday, the last column, takes index 0.
-        WDays(0) = dr(6)
+        ' Sunday is the last column.
+        WDays(DayOfWeek.Sunday) = dr(6)
         dr.Close()
 
     End Sub
@@ -295,7 +294,7 @@ Partial Public Class MDIParent1
             Dim col6 As DataColumn = Tabella.Columns.Add(Resources.GetValue(ResourceName.WORKHOURS), GetType(Int32))
 
             ' Rows without a due date store DBNull here, and the view below hides them.
-            Tabella.Columns(4).AllowDBNull = True
+            col4.AllowDBNull = True
 
             AppDatabase.StrSQL = "SELECT mac_id, mac_desc" & _
                             " FROM MACCHINE WHERE mac_stab=" & AppDatabase.PlantNum.ToString
