@@ -221,13 +221,13 @@ Partial Public Class MDIParent1
         If FilterBox.Text = "" Then
         Else
             ' CInt throws when the text is not a whole number.
-            Me.SupplierBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
+            Me.SpareBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
         End If
     End Sub
 
     Private Sub FilterBoxKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If e.KeyChar = ChrW(Keys.Enter) Then
-            Me.SupplierBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
+            Me.SpareBindingSource.Filter = "Id Macchina = " + CStr(CInt(FilterBox.Text))
         End If
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class MDIParent1
             If FilterBox.Text = "" Then
                 FieldLabel13.Text = ""
             Else
-                Me.SupplierBindingSource.Filter = "Id Macchina = " + FilterBox.Text
+                Me.SpareBindingSource.Filter = "Id Macchina = " + FilterBox.Text
             End If
 
         End If
@@ -664,7 +664,7 @@ Partial Public Class MDIParent1
     Private Sub FilterBoxTextChanged(sender As Object, e As System.EventArgs)
         ' VB And evaluates both sides. Only a non-empty numeric text changes the filter.
         If Not (FilterBox.Text = "") And IsNumeric(FilterBox.Text) Then
-            Me.SupplierBindingSource.Filter = "Id Macchina = " + FilterBox.Text
+            Me.SpareBindingSource.Filter = "Id Macchina = " + FilterBox.Text
         End If
     End Sub
 

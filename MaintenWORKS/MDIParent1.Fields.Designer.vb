@@ -61,7 +61,7 @@ Partial Class MDIParent1
     Friend WithEvents MachineTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.MACCHINETableAdapter
     Friend WithEvents MachineBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SupplierTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.FornitoriTableAdapter
-    Friend WithEvents SupplierBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SpareBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DataTable1TableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.DataTable1TableAdapter
     Friend WithEvents DataTable1BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents MachineStatesTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.StatiMacchinaTableAdapter

@@ -49,7 +49,7 @@ Partial Class MDIParent1
         Me.InputBox6 = New System.Windows.Forms.TextBox
         Me.InputBox7 = New System.Windows.Forms.TextBox
         Me.FieldLabel13 = New System.Windows.Forms.Label
-        Me.SupplierBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.SpareBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.InputBox8 = New System.Windows.Forms.TextBox
         Me.MachineStateGroup = New System.Windows.Forms.GroupBox
         Me.MachineStatesButton = New System.Windows.Forms.Button
@@ -231,7 +231,7 @@ Partial Class MDIParent1
         Me.SideSplitter.Panel2.SuspendLayout()
         Me.SideSplitter.SuspendLayout()
         Me.MachineDataGroup.SuspendLayout()
-        CType(Me.SupplierBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpareBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MachineStateGroup.SuspendLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MaintenanceExecutionBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -524,14 +524,14 @@ Partial Class MDIParent1
         '
         Me.FieldLabel13.BackColor = System.Drawing.SystemColors.Control
         Me.FieldLabel13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.FieldLabel13.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.SupplierBindingSource, "Descrizione", True))
+        Me.FieldLabel13.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.SpareBindingSource, "Descrizione", True))
         resources.ApplyResources(Me.FieldLabel13, "FieldLabel13")
         Me.FieldLabel13.Name = "FieldLabel13"
         '
-        'SupplierBindingSource
+        'SpareBindingSource
         '
-        Me.SupplierBindingSource.DataMember = "Fornitori"
-        Me.SupplierBindingSource.DataSource = Me.DataSet1
+        Me.SpareBindingSource.DataMember = "Fornitori"
+        Me.SpareBindingSource.DataSource = Me.DataSet1
         '
         'LabelAzienda
         '
@@ -1599,7 +1599,7 @@ Partial Class MDIParent1
         Me.SideSplitter.ResumeLayout(False)
         Me.MachineDataGroup.ResumeLayout(False)
         Me.MachineDataGroup.PerformLayout()
-        CType(Me.SupplierBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpareBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MachineStateGroup.ResumeLayout(False)
         Me.MachineStateGroup.PerformLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()

@@ -100,7 +100,7 @@ Partial Public Class MDIParent1
             DataTable1BindingSource.Filter = "ricmac_mac_id=" & MachineCodeBox.Text
             PreventiveMaintenanceBindingSource.Filter = "manmac_mac_id=" & MachineCodeBox.Text
             ' An empty filter box leaves the spare parts filter as it was.
-            If FilterBox.Text <> "" Then SupplierBindingSource.Filter = "IdTipoOrdine=" & FilterBox.Text
+            If FilterBox.Text <> "" Then SpareBindingSource.Filter = "IdTipoOrdine=" & FilterBox.Text
 
 
             FieldLabel14.Text = AppDatabase.DescCostruttore(ManufacturerBox.Text)
