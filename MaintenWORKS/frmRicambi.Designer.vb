@@ -72,11 +72,11 @@ Partial Class frmRicambi
         Me.FirstTabPage = New System.Windows.Forms.TabPage
         Me.SupplierIdTextBoxButton = New TBoxButton.TBoxButton
         Me.SupplierSpareBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.SpareIdTextBox = New System.Windows.Forms.TextBox
-        Me.SpareDescSecondTextBox = New System.Windows.Forms.TextBox
-        Me.SpareDescTextBox = New System.Windows.Forms.TextBox
-        Me.SpareCodeTextBox = New System.Windows.Forms.TextBox
-        Me.SpareNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.SupplierCodeTextBox = New System.Windows.Forms.TextBox
+        Me.SupplierNameTextBox = New System.Windows.Forms.TextBox
+        Me.SupplierDescTextBox = New System.Windows.Forms.TextBox
+        Me.LinkIdTextBox = New System.Windows.Forms.TextBox
+        Me.SupplierNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.CountLabel = New System.Windows.Forms.ToolStripLabel
         Me.MoveFirstButton = New System.Windows.Forms.ToolStripButton
         Me.MovePreviousButton = New System.Windows.Forms.ToolStripButton
@@ -93,13 +93,13 @@ Partial Class frmRicambi
         Me.SecondTabPage = New System.Windows.Forms.TabPage
         Me.DataTable2GridView = New System.Windows.Forms.DataGridView
         Me.CodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DescColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.SupplierColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ThirdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.FourthColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataTable2BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ThirdTabPage = New System.Windows.Forms.TabPage
         Me.AddDocButton = New System.Windows.Forms.Button
-        Me.SpareGridView = New System.Windows.Forms.DataGridView
+        Me.DocGridView = New System.Windows.Forms.DataGridView
         Me.MovementBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ImageFileDialog = New System.Windows.Forms.OpenFileDialog
         Me.SpareMachineBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -136,13 +136,13 @@ Partial Class frmRicambi
         Me.MainTabControl.SuspendLayout()
         Me.FirstTabPage.SuspendLayout()
         CType(Me.SupplierSpareBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpareNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SpareNavigator.SuspendLayout()
+        CType(Me.SupplierNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SupplierNavigator.SuspendLayout()
         Me.SecondTabPage.SuspendLayout()
         CType(Me.DataTable2GridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataTable2BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ThirdTabPage.SuspendLayout()
-        CType(Me.SpareGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DocGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MovementBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpareMachineBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MachineBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -600,15 +600,15 @@ Partial Class frmRicambi
         Me.FirstTabPage.BackgroundImage = Nothing
         Me.FirstTabPage.Controls.Add(Me.SupplierIdTextBoxButton)
         Me.FirstTabPage.Controls.Add(Label6)
-        Me.FirstTabPage.Controls.Add(Me.SpareIdTextBox)
+        Me.FirstTabPage.Controls.Add(Me.SupplierCodeTextBox)
         Me.FirstTabPage.Controls.Add(Label8)
-        Me.FirstTabPage.Controls.Add(Me.SpareDescSecondTextBox)
+        Me.FirstTabPage.Controls.Add(Me.SupplierNameTextBox)
         Me.FirstTabPage.Controls.Add(Label13)
         Me.FirstTabPage.Controls.Add(Label19)
-        Me.FirstTabPage.Controls.Add(Me.SpareDescTextBox)
+        Me.FirstTabPage.Controls.Add(Me.SupplierDescTextBox)
         Me.FirstTabPage.Controls.Add(Label4)
-        Me.FirstTabPage.Controls.Add(Me.SpareCodeTextBox)
-        Me.FirstTabPage.Controls.Add(Me.SpareNavigator)
+        Me.FirstTabPage.Controls.Add(Me.LinkIdTextBox)
+        Me.FirstTabPage.Controls.Add(Me.SupplierNavigator)
         Me.FirstTabPage.Font = Nothing
         Me.FirstTabPage.Name = "FirstTabPage"
         Me.FirstTabPage.UseVisualStyleBackColor = True
@@ -636,17 +636,17 @@ Partial Class frmRicambi
         Label6.Font = Nothing
         Label6.Name = "Label6"
         '
-        'SpareIdTextBox
+        'SupplierCodeTextBox
         '
-        Me.SpareIdTextBox.AccessibleDescription = Nothing
-        Me.SpareIdTextBox.AccessibleName = Nothing
-        resources.ApplyResources(Me.SpareIdTextBox, "SpareIdTextBox")
-        Me.SpareIdTextBox.BackgroundImage = Nothing
-        Me.SpareIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SupplierSpareBindingSource, "For_cod", True))
-        Me.SpareIdTextBox.Font = Nothing
-        Me.SpareIdTextBox.Name = "SpareIdTextBox"
-        Me.SpareIdTextBox.ReadOnly = True
-        Me.SpareIdTextBox.TabStop = False
+        Me.SupplierCodeTextBox.AccessibleDescription = Nothing
+        Me.SupplierCodeTextBox.AccessibleName = Nothing
+        resources.ApplyResources(Me.SupplierCodeTextBox, "SupplierCodeTextBox")
+        Me.SupplierCodeTextBox.BackgroundImage = Nothing
+        Me.SupplierCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SupplierSpareBindingSource, "For_cod", True))
+        Me.SupplierCodeTextBox.Font = Nothing
+        Me.SupplierCodeTextBox.Name = "SupplierCodeTextBox"
+        Me.SupplierCodeTextBox.ReadOnly = True
+        Me.SupplierCodeTextBox.TabStop = False
         '
         'Label8
         '
@@ -656,16 +656,16 @@ Partial Class frmRicambi
         Label8.Font = Nothing
         Label8.Name = "Label8"
         '
-        'SpareDescSecondTextBox
+        'SupplierNameTextBox
         '
-        Me.SpareDescSecondTextBox.AccessibleDescription = Nothing
-        Me.SpareDescSecondTextBox.AccessibleName = Nothing
-        resources.ApplyResources(Me.SpareDescSecondTextBox, "SpareDescSecondTextBox")
-        Me.SpareDescSecondTextBox.BackgroundImage = Nothing
-        Me.SpareDescSecondTextBox.Font = Nothing
-        Me.SpareDescSecondTextBox.Name = "SpareDescSecondTextBox"
-        Me.SpareDescSecondTextBox.ReadOnly = True
-        Me.SpareDescSecondTextBox.TabStop = False
+        Me.SupplierNameTextBox.AccessibleDescription = Nothing
+        Me.SupplierNameTextBox.AccessibleName = Nothing
+        resources.ApplyResources(Me.SupplierNameTextBox, "SupplierNameTextBox")
+        Me.SupplierNameTextBox.BackgroundImage = Nothing
+        Me.SupplierNameTextBox.Font = Nothing
+        Me.SupplierNameTextBox.Name = "SupplierNameTextBox"
+        Me.SupplierNameTextBox.ReadOnly = True
+        Me.SupplierNameTextBox.TabStop = False
         '
         'Label13
         '
@@ -683,44 +683,44 @@ Partial Class frmRicambi
         Label19.Font = Nothing
         Label19.Name = "Label19"
         '
-        'SpareDescTextBox
+        'SupplierDescTextBox
         '
-        Me.SpareDescTextBox.AccessibleDescription = Nothing
-        Me.SpareDescTextBox.AccessibleName = Nothing
-        resources.ApplyResources(Me.SpareDescTextBox, "SpareDescTextBox")
-        Me.SpareDescTextBox.BackgroundImage = Nothing
-        Me.SpareDescTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SupplierSpareBindingSource, "For_desc", True))
-        Me.SpareDescTextBox.Font = Nothing
-        Me.SpareDescTextBox.Name = "SpareDescTextBox"
+        Me.SupplierDescTextBox.AccessibleDescription = Nothing
+        Me.SupplierDescTextBox.AccessibleName = Nothing
+        resources.ApplyResources(Me.SupplierDescTextBox, "SupplierDescTextBox")
+        Me.SupplierDescTextBox.BackgroundImage = Nothing
+        Me.SupplierDescTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SupplierSpareBindingSource, "For_desc", True))
+        Me.SupplierDescTextBox.Font = Nothing
+        Me.SupplierDescTextBox.Name = "SupplierDescTextBox"
         '
-        'SpareCodeTextBox
+        'LinkIdTextBox
         '
-        Me.SpareCodeTextBox.AccessibleDescription = Nothing
-        Me.SpareCodeTextBox.AccessibleName = Nothing
-        resources.ApplyResources(Me.SpareCodeTextBox, "SpareCodeTextBox")
-        Me.SpareCodeTextBox.BackgroundImage = Nothing
-        Me.SpareCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SupplierSpareBindingSource, "Ricfor_id", True))
-        Me.SpareCodeTextBox.Font = Nothing
-        Me.SpareCodeTextBox.Name = "SpareCodeTextBox"
+        Me.LinkIdTextBox.AccessibleDescription = Nothing
+        Me.LinkIdTextBox.AccessibleName = Nothing
+        resources.ApplyResources(Me.LinkIdTextBox, "LinkIdTextBox")
+        Me.LinkIdTextBox.BackgroundImage = Nothing
+        Me.LinkIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SupplierSpareBindingSource, "Ricfor_id", True))
+        Me.LinkIdTextBox.Font = Nothing
+        Me.LinkIdTextBox.Name = "LinkIdTextBox"
         '
-        'SpareNavigator
+        'SupplierNavigator
         '
-        Me.SpareNavigator.AccessibleDescription = Nothing
-        Me.SpareNavigator.AccessibleName = Nothing
-        Me.SpareNavigator.AddNewItem = Nothing
-        resources.ApplyResources(Me.SpareNavigator, "SpareNavigator")
-        Me.SpareNavigator.BackgroundImage = Nothing
-        Me.SpareNavigator.BindingSource = Me.SupplierSpareBindingSource
-        Me.SpareNavigator.CountItem = Me.CountLabel
-        Me.SpareNavigator.DeleteItem = Nothing
-        Me.SpareNavigator.Font = Nothing
-        Me.SpareNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MoveFirstButton, Me.MovePreviousButton, Me.NavSeparatorThree, Me.PositionTextBox, Me.CountLabel, Me.NavSeparatorFour, Me.MoveNextButton, Me.MoveLastButton, Me.NavSeparatorFive, Me.AddSupplierButton, Me.DeleteItemButton, Me.SaveSupplierButton, Me.UndoSupplierButton})
-        Me.SpareNavigator.MoveFirstItem = Me.MoveFirstButton
-        Me.SpareNavigator.MoveLastItem = Me.MoveLastButton
-        Me.SpareNavigator.MoveNextItem = Me.MoveNextButton
-        Me.SpareNavigator.MovePreviousItem = Me.MovePreviousButton
-        Me.SpareNavigator.Name = "SpareNavigator"
-        Me.SpareNavigator.PositionItem = Me.PositionTextBox
+        Me.SupplierNavigator.AccessibleDescription = Nothing
+        Me.SupplierNavigator.AccessibleName = Nothing
+        Me.SupplierNavigator.AddNewItem = Nothing
+        resources.ApplyResources(Me.SupplierNavigator, "SupplierNavigator")
+        Me.SupplierNavigator.BackgroundImage = Nothing
+        Me.SupplierNavigator.BindingSource = Me.SupplierSpareBindingSource
+        Me.SupplierNavigator.CountItem = Me.CountLabel
+        Me.SupplierNavigator.DeleteItem = Nothing
+        Me.SupplierNavigator.Font = Nothing
+        Me.SupplierNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MoveFirstButton, Me.MovePreviousButton, Me.NavSeparatorThree, Me.PositionTextBox, Me.CountLabel, Me.NavSeparatorFour, Me.MoveNextButton, Me.MoveLastButton, Me.NavSeparatorFive, Me.AddSupplierButton, Me.DeleteItemButton, Me.SaveSupplierButton, Me.UndoSupplierButton})
+        Me.SupplierNavigator.MoveFirstItem = Me.MoveFirstButton
+        Me.SupplierNavigator.MoveLastItem = Me.MoveLastButton
+        Me.SupplierNavigator.MoveNextItem = Me.MoveNextButton
+        Me.SupplierNavigator.MovePreviousItem = Me.MovePreviousButton
+        Me.SupplierNavigator.Name = "SupplierNavigator"
+        Me.SupplierNavigator.PositionItem = Me.PositionTextBox
         '
         'CountLabel
         '
@@ -851,7 +851,7 @@ Partial Class frmRicambi
         Me.DataTable2GridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataTable2GridView.BackgroundImage = Nothing
         Me.DataTable2GridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataTable2GridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CodeColumn, Me.DescColumn, Me.ThirdColumn, Me.FourthColumn})
+        Me.DataTable2GridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CodeColumn, Me.SupplierColumn, Me.ThirdColumn, Me.FourthColumn})
         Me.DataTable2GridView.DataSource = Me.DataTable2BindingSource
         Me.DataTable2GridView.Font = Nothing
         Me.DataTable2GridView.Name = "DataTable2GridView"
@@ -863,12 +863,12 @@ Partial Class frmRicambi
         Me.CodeColumn.Name = "CodeColumn"
         Me.CodeColumn.ReadOnly = True
         '
-        'DescColumn
+        'SupplierColumn
         '
-        Me.DescColumn.DataPropertyName = "For_id"
-        resources.ApplyResources(Me.DescColumn, "DescColumn")
-        Me.DescColumn.Name = "DescColumn"
-        Me.DescColumn.ReadOnly = True
+        Me.SupplierColumn.DataPropertyName = "For_id"
+        resources.ApplyResources(Me.SupplierColumn, "SupplierColumn")
+        Me.SupplierColumn.Name = "SupplierColumn"
+        Me.SupplierColumn.ReadOnly = True
         '
         'ThirdColumn
         '
@@ -896,7 +896,7 @@ Partial Class frmRicambi
         resources.ApplyResources(Me.ThirdTabPage, "ThirdTabPage")
         Me.ThirdTabPage.BackgroundImage = Nothing
         Me.ThirdTabPage.Controls.Add(Me.AddDocButton)
-        Me.ThirdTabPage.Controls.Add(Me.SpareGridView)
+        Me.ThirdTabPage.Controls.Add(Me.DocGridView)
         Me.ThirdTabPage.Font = Nothing
         Me.ThirdTabPage.Name = "ThirdTabPage"
         Me.ThirdTabPage.UseVisualStyleBackColor = True
@@ -912,15 +912,15 @@ Partial Class frmRicambi
         Me.AddDocButton.Name = "AddDocButton"
         Me.AddDocButton.UseVisualStyleBackColor = True
         '
-        'SpareGridView
+        'DocGridView
         '
-        Me.SpareGridView.AccessibleDescription = Nothing
-        Me.SpareGridView.AccessibleName = Nothing
-        resources.ApplyResources(Me.SpareGridView, "SpareGridView")
-        Me.SpareGridView.BackgroundImage = Nothing
-        Me.SpareGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SpareGridView.Font = Nothing
-        Me.SpareGridView.Name = "SpareGridView"
+        Me.DocGridView.AccessibleDescription = Nothing
+        Me.DocGridView.AccessibleName = Nothing
+        resources.ApplyResources(Me.DocGridView, "DocGridView")
+        Me.DocGridView.BackgroundImage = Nothing
+        Me.DocGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DocGridView.Font = Nothing
+        Me.DocGridView.Name = "DocGridView"
         '
         'MovementBindingSource
         '
@@ -1019,14 +1019,14 @@ Partial Class frmRicambi
         Me.FirstTabPage.ResumeLayout(False)
         Me.FirstTabPage.PerformLayout()
         CType(Me.SupplierSpareBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpareNavigator, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.SpareNavigator.ResumeLayout(False)
-        Me.SpareNavigator.PerformLayout()
+        CType(Me.SupplierNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SupplierNavigator.ResumeLayout(False)
+        Me.SupplierNavigator.PerformLayout()
         Me.SecondTabPage.ResumeLayout(False)
         CType(Me.DataTable2GridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataTable2BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ThirdTabPage.ResumeLayout(False)
-        CType(Me.SpareGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DocGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MovementBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SpareMachineBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MachineBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1046,7 +1046,7 @@ Partial Class frmRicambi
     Friend WithEvents SpareMachineTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.Ricambi_MacchineTableAdapter
     Friend WithEvents SpareBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SpareMachineBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SpareNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents SupplierNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents AddSupplierButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents CountLabel As System.Windows.Forms.ToolStripLabel
     Friend WithEvents DeleteItemButton As System.Windows.Forms.ToolStripButton
@@ -1061,10 +1061,10 @@ Partial Class frmRicambi
     Friend WithEvents SupplierSpareBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SupplierSpareTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.Fornitori_RicambiTableAdapter
     Friend WithEvents TableAdapterHub As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.TableAdapterManager
-    Friend WithEvents SpareCodeTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SpareDescTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SpareDescSecondTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SpareIdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LinkIdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SupplierDescTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SupplierNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SupplierCodeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents SaveSupplierButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SupplierTableAdapter As MaintenWORKS.MANUTENZIONEDataSet2TableAdapters.FornitoriTableAdapter
     Friend WithEvents SupplierBindingSource As System.Windows.Forms.BindingSource
@@ -1075,7 +1075,7 @@ Partial Class frmRicambi
     Friend WithEvents ThirdTabPage As System.Windows.Forms.TabPage
     Friend WithEvents ImageFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents AddDocButton As System.Windows.Forms.Button
-    Friend WithEvents SpareGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DocGridView As System.Windows.Forms.DataGridView
     Friend WithEvents MainSplitContainer As System.Windows.Forms.SplitContainer
     Friend WithEvents SparePictureBox As System.Windows.Forms.PictureBox
     Friend WithEvents UnitDescTextBox As System.Windows.Forms.TextBox
@@ -1111,7 +1111,7 @@ Partial Class frmRicambi
     Friend WithEvents DeleteImageMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZoomImageMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DescColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SupplierColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ThirdColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents FourthColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

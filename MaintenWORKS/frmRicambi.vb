@@ -188,7 +188,7 @@ Public Class frmRicambi
     Private Sub DeleteItemButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteItemButton.Click
         Dim ris As Integer
 
-        If SpareIdTextBox.Text <> "" Then
+        If SupplierCodeTextBox.Text <> "" Then
             ris = MsgBox(Resources.GetValue(ResourceName.MSGQCONFLINKDEL), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
             If ris = 7 Then Exit Sub
             SupplierSpareBindingSource.RemoveCurrent()
@@ -231,8 +231,8 @@ Public Class frmRicambi
             ctrl.Enabled = True
         Next
 
-        For j = 0 To SpareNavigator.Items.Count - 1
-            SpareNavigator.Items(j).Enabled = True
+        For j = 0 To SupplierNavigator.Items.Count - 1
+            SupplierNavigator.Items(j).Enabled = True
         Next
 
         '******************************************************************************************
@@ -246,9 +246,9 @@ Public Class frmRicambi
         ' 42 as the new For_cod.
         y1 = SupplierSpareTableAdapter.MaxValue()
         If Not y1.HasValue Then
-            SpareIdTextBox.Text = "1"
+            SupplierCodeTextBox.Text = "1"
         Else
-            SpareIdTextBox.Text = 1 + y1  'Calcolo il numero codice fornitore
+            SupplierCodeTextBox.Text = 1 + y1  'Calcolo il numero codice fornitore
         End If
 
         With SupplierSpareBindingSource.Current
@@ -272,7 +272,7 @@ Public Class frmRicambi
 
             If DRes = DialogResult.Yes Then
                 SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
-                SpareDescSecondTextBox.Text = AppDatabase.DescCostruttore(.I.CurrentRow.Cells(0).Value)
+                SupplierNameTextBox.Text = AppDatabase.DescCostruttore(.I.CurrentRow.Cells(0).Value)
 
             End If
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here
@@ -591,7 +591,7 @@ Public Class frmRicambi
         CategLabel.Text = ReturnDesc(CategoryTextBoxButton.Text, "categorie", "Cat_id", "Cat_desc", Stat)
         If Stat = False Then CategLabel.Text = ""
 
-        SpareDescSecondTextBox.Text = AppDatabase.DescCostruttore(SupplierIdTextBoxButton.Text)
+        SupplierNameTextBox.Text = AppDatabase.DescCostruttore(SupplierIdTextBoxButton.Text)
 
         MarcaLabel.Text = ReturnDesc(MarcaTextBoxButton.Text, "Fornitori", "For_id", "For_desc", Stat)
         If Stat = False Then MarcaLabel.Text = ""
@@ -742,7 +742,7 @@ Public Class frmRicambi
             If R = DialogResult.Yes Then
                 SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
 
-                SpareDescSecondTextBox.Text = AppDatabase.DescCostruttore(SupplierIdTextBoxButton.Text)
+                SupplierNameTextBox.Text = AppDatabase.DescCostruttore(SupplierIdTextBoxButton.Text)
 
             End If
             .Close()
@@ -753,7 +753,7 @@ Public Class frmRicambi
 
     ''' <summary>
     ''' The main navigator is always re-enabled. With no links, every control on every tab is
-    ''' disabled, leaving only the Add button. The SpareNavigator sits on the first tab, so it is
+    ''' disabled, leaving only the Add button. The SupplierNavigator sits on the first tab, so it is
     ''' switched back on afterwards.
     ''' </summary>
     Public Sub FornitoreRicambioAbilitaONOFF()
@@ -770,12 +770,12 @@ Public Class frmRicambi
                 Next
             Next
 
-            For y = 0 To SpareNavigator.Items.Count - 1
-                SpareNavigator.Items(y).Enabled = False
+            For y = 0 To SupplierNavigator.Items.Count - 1
+                SupplierNavigator.Items(y).Enabled = False
             Next
 
             Me.AddSupplierButton.Enabled = True
-            Me.SpareNavigator.Enabled = True
+            Me.SupplierNavigator.Enabled = True
 
         Else
             'ABILITAZIONE CONTROLLI DEL RAGGRUPPAMENTO
@@ -785,8 +785,8 @@ Public Class frmRicambi
                 Next
             Next
 
-            For y = 0 To SpareNavigator.Items.Count - 1
-                SpareNavigator.Items(y).Enabled = True
+            For y = 0 To SupplierNavigator.Items.Count - 1
+                SupplierNavigator.Items(y).Enabled = True
             Next
 
 

@@ -112,7 +112,7 @@ Public Class ZoomTests
         Answer(2, "PickButton")
         Lookup(f, "SupplierIdTextBoxButton")
         Assert.That(Ctl(f, "SupplierIdTextBoxButton").Text, [Is].EqualTo("2"))
-        Assert.That(Ctl(f, "SpareDescSecondTextBox").Text, [Is].EqualTo("Beta"))
+        Assert.That(Ctl(f, "SupplierNameTextBox").Text, [Is].EqualTo("Beta"))
         f.Dispose()
     End Sub
 
