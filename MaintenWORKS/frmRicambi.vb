@@ -3,20 +3,20 @@ Imports System.Data.SqlServerCe
 Public Class frmRicambi
 
     ''' <summary>
-    ''' DD becomes True after any save of Ricambi or Ricambi_Macchine. ExitButton turns it into
+    ''' ModSaveFlag becomes True after any save of Ricambi or Ricambi_Macchine. ExitButton turns it into
     ''' DialogResult Yes, otherwise No.
     ''' </summary>
-    Private DD As Boolean = False
+    Private ModSaveFlag As Boolean = False
     ''' <summary>
     ''' MacIDPub is the machine id set by the caller. When it is zero, the spare-machine filter is
     ''' not applied. ConfirmButton links the current spare to this id.
     ''' </summary>
     Public MacIDPub As Integer
     ''' <summary>
-    ''' SelectPos is a Ric_id, used only when the owner form is named "FrmRitorno" and the value is
+    ''' SelectId is a Ric_id, used only when the owner form is named "FrmRitorno" and the value is
     ''' positive.
     ''' </summary>
-    Public SelectPos As Integer
+    Public SelectId As Integer
 
     Public Sub New()
 
@@ -27,7 +27,7 @@ Public Class frmRicambi
     Private Sub SaveSpareButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSpareButton.Click
         'verifica se i dati sono stati modificati
         If CheckSpareChanges() Then
-            DD = True
+            ModSaveFlag = True
             Me.SpareBindingSource.EndEdit()
             Dim ris As Integer = Me.SpareTableAdapter.Update(Me.DataSet.Ricambi)
             MainSplitContainer.Panel2.Enabled = True
@@ -55,10 +55,10 @@ Public Class frmRicambi
 
         If Not Owner Is Nothing Then
             If Owner.Name = "FrmRitorno" Then
-                If SelectPos > 0 Then                 'SELEZIONO IL RIGA SELEZIONATA IN FRM RITORNO
-                    ' Find returns the list index of the row whose Ric_id equals SelectPos, not
+                If SelectId > 0 Then                 'SELEZIONO IL RIGA SELEZIONATA IN FRM RITORNO
+                    ' Find returns the list index of the row whose Ric_id equals SelectId, not
                     ' the id itself.
-                    Dim X As Integer = SpareBindingSource.Find("Ric_id", SelectPos)
+                    Dim X As Integer = SpareBindingSource.Find("Ric_id", SelectId)
                     SpareBindingSource.Position = X
                 End If
             End If
@@ -124,7 +124,7 @@ Public Class frmRicambi
         Ask4SaveRic()
         Ask4saveRicMac()
 
-        If DD Then
+        If ModSaveFlag Then
             DialogResult = System.Windows.Forms.DialogResult.Yes
         Else
             DialogResult = System.Windows.Forms.DialogResult.No
@@ -148,7 +148,7 @@ Public Class frmRicambi
             If Ris = 6 Then
                 Dim ris1 As Integer = SpareTableAdapter.Update(DataSet.Ricambi)
                 MainSplitContainer.Panel2.Enabled = True
-                DD = True
+                ModSaveFlag = True
             Else
                 ' Answering No rejects every pending change in the table, as Ask4SaveRic does.
                 DataSet.Ricambi.RejectChanges()
@@ -211,13 +211,13 @@ Public Class frmRicambi
         End If
 
         Dim j As Integer
-        Dim Y As Boolean = True 'primo flag
+        Dim CanContinue As Boolean = True
 
         'La funzione verifica se le modifiche sono state salvate
         'e se il legame tra Fornitore e ricambio è stato cancellato
-        Check4Suppliers(Y)
+        Check4Suppliers(CanContinue)
 
-        If Y = False Then
+        If CanContinue = False Then
             Exit Sub
         End If
 
@@ -241,14 +241,14 @@ Public Class frmRicambi
 
         SupplierSpareBindingSource.AddNew()
         SupplierIdTextBoxButton.Text = 0
-        Dim y1 As Integer? = 0
+        Dim MaxForCod As Integer? = 0
         ' MaxValue is nullable. An empty table gives 1, otherwise max+1, so a maximum of 41 gives
         ' 42 as the new For_cod.
-        y1 = SupplierSpareTableAdapter.MaxValue()
-        If Not y1.HasValue Then
+        MaxForCod = SupplierSpareTableAdapter.MaxValue()
+        If Not MaxForCod.HasValue Then
             SupplierCodeTextBox.Text = "1"
         Else
-            SupplierCodeTextBox.Text = 1 + y1  'Calcolo il numero codice fornitore
+            SupplierCodeTextBox.Text = 1 + MaxForCod  'Calcolo il numero codice fornitore
         End If
 
         With SupplierSpareBindingSource.Current
@@ -314,7 +314,7 @@ Public Class frmRicambi
 
     End Function
 
-    Private Sub Check4Suppliers(ByRef AChanges As Boolean)
+    Private Sub Check4Suppliers(ByRef CanContinue As Boolean)
         'esegue il controllo sul data grid fornitori collegati allo spare
         If CheckSupplierChanges() Then
             Dim ris = MsgBox(Resources.GetValue(ResourceName.MSGQSAVEMOD), MsgBoxStyle.YesNoCancel, Resources.GetValue(ResourceName.DOMANDA))
@@ -324,7 +324,7 @@ Public Class frmRicambi
                 SavesuppliersLinkMod()
             ElseIf ris = 2 Then
                 MsgBox(Resources.GetValue(ResourceName.MSGDELLINKSPARESUP), MsgBoxStyle.Exclamation, Resources.GetValue(ResourceName.AVVISO))
-                AChanges = False
+                CanContinue = False
             End If
         End If
     End Sub
@@ -427,21 +427,21 @@ Public Class frmRicambi
 
     Public Function RicMacChanges() As Boolean
 
-        Dim XA As Boolean
+        Dim ChangesExist As Boolean
 
         SpareMachineBindingSource.EndEdit()
         If DataSet.Ricambi_Macchine.GetChanges Is Nothing Then
-            XA = False
+            ChangesExist = False
         Else
-            XA = True
+            ChangesExist = True
         End If
 
-        Return XA
+        Return ChangesExist
 
     End Function
 
     ''' <summary>
-    ''' Answering No rejects every pending change in Ricambi. DD is set only when the user saves.
+    ''' Answering No rejects every pending change in Ricambi. ModSaveFlag is set only when the user saves.
     ''' </summary>
     Public Sub Ask4SaveRic()
         If CheckSpareChanges() Then
@@ -449,7 +449,7 @@ Public Class frmRicambi
             If ris1 = 6 Then
                 Me.SpareTableAdapter.Update(DataSet.Ricambi)
                 MsgBox(Resources.GetValue(ResourceName.MSGSAVECHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
-                DD = True
+                ModSaveFlag = True
             Else
                 DataSet.Ricambi.RejectChanges()
                 MsgBox(Resources.GetValue(ResourceName.MSGUNDOCHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
@@ -470,7 +470,7 @@ Public Class frmRicambi
                 Me.SpareMachineTableAdapter.Update(DataSet.Ricambi_Macchine)
 
                 MsgBox(Resources.GetValue(ResourceName.MSGSAVECHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
-                DD = True
+                ModSaveFlag = True
             Else
                 DataSet.Ricambi_Macchine.RejectChanges()
                 MsgBox(Resources.GetValue(ResourceName.MSGUNDOCHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
@@ -520,28 +520,28 @@ Public Class frmRicambi
         Dim cmd As New SqlCeCommand()
         Dim VN As Boolean
         Dim SpareFile As String
-        Dim FN As String
-        Dim FS As String = ""
+        Dim DirN As String
+        Dim FExt As String = ""
 
         AppDatabase.StrSQL = "select Ric_rows from ricambi where ric_id = @id"
 
         cmd.Connection = AppDatabase.Cnn
         cmd.CommandText = AppDatabase.StrSQL
         cmd.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
-        FS = Convert.ToString(cmd.ExecuteScalar)
+        FExt = Convert.ToString(cmd.ExecuteScalar)
         ' The previous spare's picture is released, so a spare without one shows none and the
         ' file it came from is no longer locked.
         If SparePictureBox.Image IsNot Nothing Then SparePictureBox.Image.Dispose()
         SparePictureBox.Image = Nothing
         ' A null Ric_rows reads as "", and in VB comparing a String with Nothing is a string
         ' comparison, so a null and an empty Ric_rows both skip loading.
-        If FS <> Nothing Then 'C'è immagine collegata
-            FN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
-            SpareFile = "spare_" + SpareIdBox.Text + "_" + FS
+        If FExt <> Nothing Then 'C'è immagine collegata
+            DirN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
+            SpareFile = "spare_" + SpareIdBox.Text + "_" + FExt
 
-            VN = System.IO.File.Exists(FN + "\" + SpareFile)
+            VN = System.IO.File.Exists(DirN + "\" + SpareFile)
             If VN = True Then
-                SparePictureBox.Image = Image.FromFile(FN + "\" + SpareFile)
+                SparePictureBox.Image = Image.FromFile(DirN + "\" + SpareFile)
 
             End If
         End If
@@ -554,7 +554,7 @@ Public Class frmRicambi
     ''' as a parameter. stat is assigned only when Val is not empty. An empty Val returns "" and
     ''' leaves stat as the caller passed it.
     ''' </summary>
-    Private Function ReturnDesc(ByVal Val As String, ByVal DB As String, ByVal C As String, ByVal res As String, ByRef stat As Boolean) As String
+    Private Function ReturnDesc(ByVal Val As String, ByVal Bindtable As String, ByVal FieldID As String, ByVal FieldDesc As String, ByRef stat As Boolean) As String
         Dim Rs As String
         Dim cmd As New SqlCeCommand()
         Dim Rdr As SqlCeDataReader
@@ -562,7 +562,7 @@ Public Class frmRicambi
         If Val = "" Then
             Rs = ""
         Else
-            AppDatabase.StrSQL = "select " + res + " from " + DB + " where " + C + " = @val"
+            AppDatabase.StrSQL = "select " + FieldDesc + " from " + Bindtable + " where " + FieldID + " = @val"
             cmd.CommandText = AppDatabase.StrSQL
             cmd.Connection = AppDatabase.Cnn
             cmd.Parameters.AddWithValue("@val", Val)
@@ -627,10 +627,10 @@ Public Class frmRicambi
     End Sub
 
     Private Sub UnitTextBoxButton_TastoPremuto() Handles UnitTextBoxButton.TastoPremuto
-        Dim zcateg As Zoom = New Zoom()
+        Dim ZMarche As Zoom = New Zoom()
         Dim rr As DialogResult
 
-        With zcateg
+        With ZMarche
             .TopLevel = True
             .Bindtable = "Marche"
             .FieldID = "mark_id"
@@ -890,27 +890,27 @@ Public Class frmRicambi
     End Sub
 
     Private Sub ZoomImageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomImageMenuItem.Click
-        Dim fconn As New SqlCeCommand
+        Dim cmd As New SqlCeCommand
         Dim Ris As Boolean
         Dim SpareFile As String
-        Dim FN As String
-        Dim FS As String = ""
+        Dim DirN As String
+        Dim FExt As String = ""
 
 
         AppDatabase.StrSQL = "select Ric_rows from ricambi where ric_id = @id"
 
-        fconn.Connection = AppDatabase.Cnn
-        fconn.CommandText = AppDatabase.StrSQL
-        fconn.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
-        FS = Convert.ToString(fconn.ExecuteScalar)
-        If FS <> Nothing Then 'C'è immagine collegata
-            FN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
-            SpareFile = "spare_" + SpareIdBox.Text + "_" + FS
+        cmd.Connection = AppDatabase.Cnn
+        cmd.CommandText = AppDatabase.StrSQL
+        cmd.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
+        FExt = Convert.ToString(cmd.ExecuteScalar)
+        If FExt <> Nothing Then 'C'è immagine collegata
+            DirN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
+            SpareFile = "spare_" + SpareIdBox.Text + "_" + FExt
 
-            Ris = System.IO.File.Exists(FN + "\" + SpareFile)
+            Ris = System.IO.File.Exists(DirN + "\" + SpareFile)
             If Ris = True Then
                 ' Opens the file with the program the shell associates with it.
-                Dim PRX As Process = Process.Start(FN + "\" + SpareFile)
+                Dim PRX As Process = Process.Start(DirN + "\" + SpareFile)
 
             End If
         End If
