@@ -29,7 +29,7 @@ Public Class frmRicambi
         If CheckSpareChanges() Then
             ModSaveFlag = True
             Me.SpareBindingSource.EndEdit()
-            Dim ris As Integer = Me.SpareTableAdapter.Update(Me.DataSet.Ricambi)
+            Me.SpareTableAdapter.Update(Me.DataSet.Ricambi)
             MainSplitContainer.Panel2.Enabled = True
             MsgBox(Resources.GetValue(ResourceName.MSGSAVECHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
         End If
@@ -58,8 +58,7 @@ Public Class frmRicambi
                 If SelectId > 0 Then                 'SELEZIONO IL RIGA SELEZIONATA IN FRM RITORNO
                     ' Find returns the list index of the row whose Ric_id equals SelectId, not
                     ' the id itself.
-                    Dim X As Integer = SpareBindingSource.Find("Ric_id", SelectId)
-                    SpareBindingSource.Position = X
+                    SpareBindingSource.Position = SpareBindingSource.Find("Ric_id", SelectId)
                 End If
             End If
         End If
@@ -102,7 +101,7 @@ Public Class frmRicambi
         DialogResult = System.Windows.Forms.DialogResult.Yes
         MainTabControl.SelectTab(1)
 
-        Dim NewRec = SpareMachineBindingSource.AddNew()
+        SpareMachineBindingSource.AddNew()
         ' The columns are set by position and follow the column order of Ricambi_Macchine: 0 new
         ' link id, 1 spare id, 2 machine id, 4 plant number.
         With SpareMachineBindingSource.Current
@@ -146,7 +145,7 @@ Public Class frmRicambi
 
             ' 6 is the MsgBox Yes result, and 7 is No.
             If Ris = 6 Then
-                Dim ris1 As Integer = SpareTableAdapter.Update(DataSet.Ricambi)
+                SpareTableAdapter.Update(DataSet.Ricambi)
                 MainSplitContainer.Panel2.Enabled = True
                 ModSaveFlag = True
             Else
@@ -156,7 +155,7 @@ Public Class frmRicambi
         End If
 
 
-        Dim NewRec = SpareBindingSource.AddNew()
+        SpareBindingSource.AddNew()
 
         ' The id comes from AppDatabase.New_Ric and is written into the bound box. Its TextChanged
         ' event then refilters the tabs for the new id. For example, id 57 gives the description
@@ -168,9 +167,7 @@ Public Class frmRicambi
     End Sub
 
     Private Sub DataTable2GridView_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataTable2GridView.DefaultValuesNeeded
-        Dim MyRow = e.Row
-        MyRow.Cells(0).Value = AppDatabase.New_Mov()
-        MyRow = Nothing
+        e.Row.Cells(0).Value = AppDatabase.New_Mov()
 
     End Sub
 
@@ -192,7 +189,7 @@ Public Class frmRicambi
             ris = MsgBox(Resources.GetValue(ResourceName.MSGQCONFLINKDEL), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
             If ris = 7 Then Exit Sub
             SupplierSpareBindingSource.RemoveCurrent()
-            Dim ris1 As Integer = SupplierSpareTableAdapter.Update(DataSet.Fornitori_Ricambi)
+            SupplierSpareTableAdapter.Update(DataSet.Fornitori_Ricambi)
         End If
 
         FornitoreRicambioAbilitaONOFF()
@@ -204,9 +201,7 @@ Public Class frmRicambi
         ' A supplier link refers to the spare by Ric_id, so the spare must be saved before a link
         ' can be added.
         If CheckSpareChanges() Then
-            Dim sMessage As String
-            sMessage = Resources.GetValue(ResourceName.MSGSAVESPBEFSUP)
-            MsgBox(sMessage, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Resources.GetValue(ResourceName.AVVISO))
+            MsgBox(Resources.GetValue(ResourceName.MSGSAVESPBEFSUP), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Resources.GetValue(ResourceName.AVVISO))
             Exit Sub
         End If
 
@@ -266,11 +261,7 @@ Public Class frmRicambi
             .FieldDesc = "For_desc"
             .EditForm = "frmFornitori"
 
-            Dim DRes As DialogResult
-
-            DRes = .ShowDialog()
-
-            If DRes = DialogResult.Yes Then
+            If .ShowDialog() = DialogResult.Yes Then
                 SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
                 SupplierNameTextBox.Text = AppDatabase.DescCostruttore(.I.CurrentRow.Cells(0).Value)
 
@@ -339,7 +330,7 @@ Public Class frmRicambi
         End If
 
         Me.SupplierSpareBindingSource.EndEdit()
-        Dim ris1 As Integer = SupplierSpareTableAdapter.Update(DataSet.Fornitori_Ricambi)
+        SupplierSpareTableAdapter.Update(DataSet.Fornitori_Ricambi)
         Me.MainNavigator.Enabled = True
 
         Me.AddSupplierButton.Enabled = True
@@ -518,7 +509,6 @@ Public Class frmRicambi
     Public Sub MainImageSet()
 
         Dim cmd As New SqlCeCommand()
-        Dim VN As Boolean
         Dim SpareFile As String
         Dim DirN As String
         Dim FExt As String = ""
@@ -539,8 +529,7 @@ Public Class frmRicambi
             DirN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
             SpareFile = "spare_" + SpareIdBox.Text + "_" + FExt
 
-            VN = System.IO.File.Exists(DirN + "\" + SpareFile)
-            If VN = True Then
+            If System.IO.File.Exists(DirN + "\" + SpareFile) Then
                 SparePictureBox.Image = Image.FromFile(DirN + "\" + SpareFile)
 
             End If
@@ -598,16 +587,12 @@ Public Class frmRicambi
     End Sub
 
     Private Sub AddDocButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddDocButton.Click
-        Dim MsgS As String
-
-        MsgS = Resources.GetValue(ResourceName.SYSINADVERTENZACARDSPARE)
-        MsgBox(MsgS, MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
+        MsgBox(Resources.GetValue(ResourceName.SYSINADVERTENZACARDSPARE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
 
     End Sub
 
     Private Sub SupplierIdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim ZCostr As New Zoom
-        Dim R As DialogResult
 
         With ZCostr
             .Bindtable = "Fornitori"
@@ -615,9 +600,7 @@ Public Class frmRicambi
             .FieldDesc = "For_desc"
             .EditForm = "frmFornitori"
 
-            R = .ShowDialog
-
-            If R = DialogResult.Yes Then
+            If .ShowDialog() = DialogResult.Yes Then
                 SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
             End If
             .Close()
@@ -628,7 +611,6 @@ Public Class frmRicambi
 
     Private Sub UnitTextBoxButton_TastoPremuto() Handles UnitTextBoxButton.TastoPremuto
         Dim ZMarche As Zoom = New Zoom()
-        Dim rr As DialogResult
 
         With ZMarche
             .TopLevel = True
@@ -636,9 +618,7 @@ Public Class frmRicambi
             .FieldID = "mark_id"
             .FieldDesc = "mark_desc"
             .EditForm = "FrmMarche"
-            rr = .ShowDialog
-
-            If rr = DialogResult.Yes Then
+            If .ShowDialog() = DialogResult.Yes Then
                 UnitTextBoxButton.Text = .I.CurrentRow.Cells(0).Value.ToString
                 UnitDescTextBox.Text = .I.CurrentRow.Cells(1).Value.ToString
 
@@ -668,7 +648,6 @@ Public Class frmRicambi
 
     Private Sub CategoryTextBoxButton_TastoPremuto() Handles CategoryTextBoxButton.TastoPremuto
         Dim Zcatsp As New Zoom
-        Dim R As DialogResult
 
         With Zcatsp
 
@@ -677,9 +656,7 @@ Public Class frmRicambi
             .FieldDesc = "Cat_desc"
             .EditForm = "FrmMarche"
 
-            R = .ShowDialog
-
-            If R = DialogResult.Yes Then
+            If .ShowDialog() = DialogResult.Yes Then
                 CategoryTextBoxButton.Text = .I.CurrentRow.Cells(0).Value.ToString
 
                 Call AggDesc()
@@ -705,7 +682,6 @@ Public Class frmRicambi
 
     Private Sub MarcaTextBoxButton_TastoPremuto() Handles MarcaTextBoxButton.TastoPremuto
         Dim ZCostr As New Zoom
-        Dim R As DialogResult
 
         With ZCostr
             .Bindtable = "Fornitori"
@@ -713,9 +689,7 @@ Public Class frmRicambi
             .FieldDesc = "For_desc"
             .EditForm = "frmFornitori"
 
-            R = .ShowDialog
-
-            If R = DialogResult.Yes Then
+            If .ShowDialog() = DialogResult.Yes Then
                 MarcaTextBoxButton.Text = .I.CurrentRow.Cells(0).Value.ToString
 
                 MarcaLabel.Text = AppDatabase.DescCostruttore(MarcaTextBoxButton.Text)
@@ -729,7 +703,6 @@ Public Class frmRicambi
 
     Private Sub SupplierIdTextBoxButton_TastoPremuto() Handles SupplierIdTextBoxButton.TastoPremuto
         Dim ZCostr As New Zoom
-        Dim R As DialogResult
 
         With ZCostr
             .Bindtable = "Fornitori"
@@ -737,9 +710,7 @@ Public Class frmRicambi
             .FieldDesc = "For_desc"
             .EditForm = "frmFornitori"
 
-            R = .ShowDialog
-
-            If R = DialogResult.Yes Then
+            If .ShowDialog() = DialogResult.Yes Then
                 SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
 
                 SupplierNameTextBox.Text = AppDatabase.DescCostruttore(SupplierIdTextBoxButton.Text)
@@ -823,7 +794,7 @@ Public Class frmRicambi
             DirN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
 
             If Not System.IO.Directory.Exists(DirN) Then
-                Dim DI As System.IO.DirectoryInfo = System.IO.Directory.CreateDirectory(DirN)
+                System.IO.Directory.CreateDirectory(DirN)
             End If
 
             'SalvaFile
@@ -872,7 +843,7 @@ Public Class frmRicambi
                     FConncmd.Parameters.Clear()
                     FConncmd.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
                     FConncmd.Parameters.AddWithValue("@ext", sp(1).ToLower())
-                    Dim NumRec As Integer = FConncmd.ExecuteNonQuery
+                    FConncmd.ExecuteNonQuery()
                 Else
                     'C'e un immagine collegata a codice quindi
                     'si effettua l'aggiornamento del record sul Databases
@@ -882,7 +853,7 @@ Public Class frmRicambi
                     FConncmd.Parameters.Clear()
                     FConncmd.Parameters.AddWithValue("@ext", sp(1).ToLower)
                     FConncmd.Parameters.AddWithValue("@id", CInt(SpareIdBox.Text))
-                    Dim NumR As Integer = FConncmd.ExecuteNonQuery
+                    FConncmd.ExecuteNonQuery()
                 End If
 
             End If
@@ -891,7 +862,6 @@ Public Class frmRicambi
 
     Private Sub ZoomImageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomImageMenuItem.Click
         Dim cmd As New SqlCeCommand
-        Dim Ris As Boolean
         Dim SpareFile As String
         Dim DirN As String
         Dim FExt As String = ""
@@ -907,10 +877,9 @@ Public Class frmRicambi
             DirN = Application.StartupPath + "\retail\Ricambi_Picture\" + AppDatabase.PlantNum.ToString + "\" + SpareIdBox.Text
             SpareFile = "spare_" + SpareIdBox.Text + "_" + FExt
 
-            Ris = System.IO.File.Exists(DirN + "\" + SpareFile)
-            If Ris = True Then
+            If System.IO.File.Exists(DirN + "\" + SpareFile) Then
                 ' Opens the file with the program the shell associates with it.
-                Dim PRX As Process = Process.Start(DirN + "\" + SpareFile)
+                Process.Start(DirN + "\" + SpareFile)
 
             End If
         End If
