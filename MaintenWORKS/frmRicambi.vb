@@ -143,8 +143,7 @@ Public Class frmRicambi
         If CheckSpareChanges() Then
             Ris = MsgBox(Resources.GetValue(ResourceName.MSGQSAVEMOD), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
 
-            ' 6 is the MsgBox Yes result, and 7 is No.
-            If Ris = 6 Then
+            If Ris = MsgBoxResult.Yes Then
                 SpareTableAdapter.Update(DataSet.Ricambi)
                 MainSplitContainer.Panel2.Enabled = True
                 ModSaveFlag = True
@@ -187,7 +186,7 @@ Public Class frmRicambi
 
         If SupplierCodeTextBox.Text <> "" Then
             ris = MsgBox(Resources.GetValue(ResourceName.MSGQCONFLINKDEL), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
-            If ris = 7 Then Exit Sub
+            If ris = MsgBoxResult.No Then Exit Sub
             SupplierSpareBindingSource.RemoveCurrent()
             SupplierSpareTableAdapter.Update(DataSet.Fornitori_Ricambi)
         End If
@@ -279,7 +278,7 @@ Public Class frmRicambi
         Me.SupplierSpareBindingSource.EndEdit()
         If CheckSupplierChanges() Then
             Dim ris = MsgBox(Resources.GetValue(ResourceName.MSGUNDOCHANGE), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
-            If ris = 6 Then
+            If ris = MsgBoxResult.Yes Then
                 DataSet.Fornitori_Ricambi.RejectChanges()
                 MsgBox(Resources.GetValue(ResourceName.MSGUNDOCHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
             End If
@@ -309,11 +308,10 @@ Public Class frmRicambi
         'esegue il controllo sul data grid fornitori collegati allo spare
         If CheckSupplierChanges() Then
             Dim ris = MsgBox(Resources.GetValue(ResourceName.MSGQSAVEMOD), MsgBoxStyle.YesNoCancel, Resources.GetValue(ResourceName.DOMANDA))
-            ' 6 is Yes and 2 is Cancel. Answering No leaves the changes pending and lets the
-            ' caller continue.
-            If ris = 6 Then
+            ' Answering No leaves the changes pending and lets the caller continue.
+            If ris = MsgBoxResult.Yes Then
                 SavesuppliersLinkMod()
-            ElseIf ris = 2 Then
+            ElseIf ris = MsgBoxResult.Cancel Then
                 MsgBox(Resources.GetValue(ResourceName.MSGDELLINKSPARESUP), MsgBoxStyle.Exclamation, Resources.GetValue(ResourceName.AVVISO))
                 CanContinue = False
             End If
@@ -352,7 +350,7 @@ Public Class frmRicambi
 
         If SpareIdBox.Text <> "" Then
             ris = MsgBox(Resources.GetValue(ResourceName.MSGQCONFIRMDEL), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
-            If ris = 7 Then Exit Sub
+            If ris = MsgBoxResult.No Then Exit Sub
             ' The spare's supplier links are deleted in the database first, then the spare row is
             ' removed and saved.
             SupplierSpareTableAdapter.Supplier4SpareDelete(SpareIdBox.Text)
@@ -388,7 +386,7 @@ Public Class frmRicambi
         If CheckSpareChanges() Then
             Dim ris = MsgBox(Resources.GetValue(ResourceName.MSGQUNDOCHANGES), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
 
-            If ris = 6 Then
+            If ris = MsgBoxResult.Yes Then
                 DataSet.Ricambi.RejectChanges()
                 MsgBox(Resources.GetValue(ResourceName.MSGUNDOCHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
             End If
@@ -437,7 +435,7 @@ Public Class frmRicambi
     Public Sub Ask4SaveRic()
         If CheckSpareChanges() Then
             Dim ris1 = MsgBox(Resources.GetValue(ResourceName.MSGQSAVEMOD), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
-            If ris1 = 6 Then
+            If ris1 = MsgBoxResult.Yes Then
                 Me.SpareTableAdapter.Update(DataSet.Ricambi)
                 MsgBox(Resources.GetValue(ResourceName.MSGSAVECHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
                 ModSaveFlag = True
@@ -457,7 +455,7 @@ Public Class frmRicambi
         If RicMacChanges() Then
             Dim ris1 = MsgBox(Resources.GetValue(ResourceName.LINKASSETSPARE) + vbCrLf + Resources.GetValue(ResourceName.MSGQSAVEMOD), MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
 
-            If ris1 = 6 Then
+            If ris1 = MsgBoxResult.Yes Then
                 Me.SpareMachineTableAdapter.Update(DataSet.Ricambi_Macchine)
 
                 MsgBox(Resources.GetValue(ResourceName.MSGSAVECHANGE), MsgBoxStyle.Information, Resources.GetValue(ResourceName.AVVISO))
@@ -638,8 +636,7 @@ Public Class frmRicambi
     Private Sub CategoryTextBoxButton_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CategoryTextBoxButton.KeyPress
         'Con il tasto Invio si aggiorna la descrizione della categoria
         Select Case e.KeyChar()
-            ' ChrW(13) is the Enter key.
-            Case Is = ChrW(13)
+            Case Is = ControlChars.Cr
                 CategLabel.Text = AppDatabase.DescCategoria(CategoryTextBoxButton.Text)
 
 
@@ -674,7 +671,7 @@ Public Class frmRicambi
         'Con il tasto Invio si aggiorna la descrizione del costruttore
         Select Case e.KeyChar()
 
-            Case Is = ChrW(13)
+            Case Is = ControlChars.Cr
                 MarcaLabel.Text = AppDatabase.DescCostruttore(MarcaTextBoxButton.Text)
 
         End Select
@@ -812,7 +809,7 @@ Public Class frmRicambi
                 Dim z1 As Integer
 
                 z1 = MsgBox(Resources.GetValue(ResourceName.MSGQCHNGEXIMG), MsgBoxStyle.Information + MsgBoxStyle.YesNo, Resources.GetValue(ResourceName.DOMANDA))
-                If z1 = 7 Then
+                If z1 = MsgBoxResult.No Then
                     ris = False
                 Else
                     ' Image.FromFile keeps the file it loaded locked until the image is disposed,
