@@ -4,16 +4,16 @@ Public Class frmFornitori
     Public Inserimento As Boolean
     Dim FlagIns As Boolean
     Dim FlagModUpdate As Boolean = False
-    Public SelectPos As Integer
+    Public SelectId As Integer
     Private Sub frmFornitori_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TableAdapter.Fill(Me.DataSet.Fornitori)
         Inserimento = False
         If Not Me.Owner Is Nothing Then
             If Me.Owner.Name = "frmTabForn" Then
-                If SelectPos > 0 Then
-                    ' SelectPos holds a For_Id value, not a row index; Find turns it into a
+                If SelectId > 0 Then
+                    ' SelectId holds a For_Id value, not a row index; Find turns it into a
                     ' position, so the table must be filled first.
-                    Dim Aposition As Integer = Me.RecordSource.Find("For_Id", SelectPos)
+                    Dim Aposition As Integer = Me.RecordSource.Find("For_Id", SelectId)
                     Me.RecordSource.Position = Aposition
                 End If
             End If
