@@ -13,8 +13,7 @@ Public Class frmFornitori
                 If SelectId > 0 Then
                     ' SelectId holds a For_Id value, not a row index; Find turns it into a
                     ' position, so the table must be filled first.
-                    Dim Aposition As Integer = Me.RecordSource.Find("For_Id", SelectId)
-                    Me.RecordSource.Position = Aposition
+                    Me.RecordSource.Position = Me.RecordSource.Find("For_Id", SelectId)
                 End If
             End If
         End If
@@ -22,7 +21,7 @@ Public Class frmFornitori
 
     ' Add a new record
     Private Sub AddNewButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewButton.Click
-        Dim AChoise As Boolean = CheckSaveORQuit()
+        CheckSaveORQuit()
         Inserimento = True
         AddNewButton.Enabled = False
         ' Under Mono AddNew leaves the position on the old row, so it is moved to the new one.
@@ -52,7 +51,7 @@ Public Class frmFornitori
         ' see the current edit. Under Mono EndEdit writes no box into the row, validation does.
         Me.ValidateChildren()
         Me.RecordSource.EndEdit()
-        Dim Aret As Integer = Me.TableAdapter.Update(Me.DataSet.Fornitori)
+        Me.TableAdapter.Update(Me.DataSet.Fornitori)
         FlagModUpdate = True
     End Sub
 
@@ -65,11 +64,9 @@ Public Class frmFornitori
             MovePreviousButton.Enabled = True
             MoveFirstButton.Enabled = True
         Catch ex As Exception
-            ' Contains gives a Boolean, and converting True to Integer yields -1, so the message
-            ' on the description shows when the error text names For_desc, in whatever case; any
-            ' other failure shows its own text.
-            Dim Aapp As Integer = ex.Message.ToLower.Contains("for_desc") ' Description duplicated
-            If Aapp = -1 Then
+            ' The message on the description shows when the error text names For_desc, in
+            ' whatever case; any other failure shows its own text.
+            If ex.Message.ToLower.Contains("for_desc") Then ' Description duplicated
                 MsgBox(Resources.GetValue(ResourceName.MSGINSDESCSUPP), MsgBoxStyle.Critical, Resources.GetValue(ResourceName.AVVISO))
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, Resources.GetValue(ResourceName.ERRORE))
@@ -80,17 +77,17 @@ Public Class frmFornitori
 
     ' Move to First record
     Private Sub MoveFirstButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveFirstButton.Click
-        Dim AChoise As Boolean = CheckSaveORQuit()
+        CheckSaveORQuit()
 	End Sub
 
     ' Move previous record
     Private Sub MovePreviousButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MovePreviousButton.Click
-        Dim AChoise As Boolean = CheckSaveORQuit()
+        CheckSaveORQuit()
 	End Sub
 
     ' Move next record
     Private Sub MoveNextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveNextButton.Click
-        Dim AChoise As Boolean = CheckSaveORQuit()
+        CheckSaveORQuit()
 	End Sub
 
     ' Move last record
@@ -146,7 +143,7 @@ Public Class frmFornitori
 
     Private Sub WebTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebTextBox.DoubleClick
         If Not WebTextBox.Text = "" Then
-            Dim Prc As Process = Process.Start(Me.WebTextBox.Text)
+            Process.Start(Me.WebTextBox.Text)
         End If
     End Sub
 
