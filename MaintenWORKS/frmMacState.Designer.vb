@@ -115,14 +115,14 @@ Partial Class frmMacState
         Me.ConfirmButton.Name = "Button3"
         Me.ConfirmButton.UseVisualStyleBackColor = True
         '
-        'SaveBtn
+        'DeleteRowButton
         '
         Me.DeleteRowButton.AccessibleDescription = Nothing
         Me.DeleteRowButton.AccessibleName = Nothing
-        resources.ApplyResources(Me.DeleteRowButton, "SaveBtn")
+        resources.ApplyResources(Me.DeleteRowButton, "DeleteRowButton")
         Me.DeleteRowButton.BackgroundImage = Nothing
         Me.DeleteRowButton.Font = Nothing
-        Me.DeleteRowButton.Name = "SaveBtn"
+        Me.DeleteRowButton.Name = "DeleteRowButton"
         Me.DeleteRowButton.UseVisualStyleBackColor = True
         '
         'Button1
@@ -135,19 +135,19 @@ Partial Class frmMacState
         Me.AddRowButton.Name = "Button1"
         Me.AddRowButton.UseVisualStyleBackColor = True
         '
-        'LB
+        'StatiMacGrid
         '
         Me.StatiMacGrid.AccessibleDescription = Nothing
         Me.StatiMacGrid.AccessibleName = Nothing
         Me.StatiMacGrid.AllowUserToAddRows = False
         Me.StatiMacGrid.AllowUserToDeleteRows = False
-        resources.ApplyResources(Me.StatiMacGrid, "LB")
+        resources.ApplyResources(Me.StatiMacGrid, "StatiMacGrid")
         Me.StatiMacGrid.BackgroundImage = Nothing
         Me.StatiMacGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.StatiMacGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.RowNumberColumn, Me.StateColumn, Me.DateColumn, Me.HourColumn, Me.MondayColumn, Me.TuesdayColumn, Me.WednesdayColumn, Me.ThursdayColumn, Me.FridayColumn, Me.SaturdayColumn, Me.SundayColumn})
         Me.StatiMacGrid.Font = Nothing
         Me.StatiMacGrid.MultiSelect = False
-        Me.StatiMacGrid.Name = "LB"
+        Me.StatiMacGrid.Name = "StatiMacGrid"
         Me.StatiMacGrid.ReadOnly = True
         '
         'MacStatusSource
