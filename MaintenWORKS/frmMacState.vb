@@ -9,7 +9,7 @@ Public Class frmMacState
     Dim SwitchStato As ComboBox
     Dim ComboSelected As Boolean = False
     Dim RowToDelete As Boolean = False
-    Dim RowToSave As Boolean = False
+    Dim RowToDiscard As Boolean = False
 
     Private Sub frmMacState_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MacStatusAdapter.Fill(Me.MaintenanceData.tbl_macstatus)
@@ -25,7 +25,7 @@ Public Class frmMacState
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddRowButton.Click
         Dim MySqlCmda As New SqlServerCe.SqlCeCommand
-        Dim Val, LastRow As Integer
+        Dim MaxOrdine, LastRow As Integer
         Dim IndexRow As Object
         LastRow = 0
 
@@ -37,9 +37,9 @@ Public Class frmMacState
 
         IndexRow = MySqlCmda.ExecuteScalar
         If Not IsDBNull(IndexRow) Then
-            Val = CInt(IndexRow)
+            MaxOrdine = CInt(IndexRow)
         Else
-            Val = 0
+            MaxOrdine = 0
         End If
 
         ' RowCount is read before the add, so it equals the index the new row will get; with 3
@@ -53,7 +53,7 @@ Public Class frmMacState
         StatiMacGrid.ReadOnly = False
         Dim NewRow As Integer = StatiMacGrid.Rows.Add
         StatiMacGrid.CurrentCell = StatiMacGrid.Rows(LastRow).Cells(0)
-        StatiMacGrid.CurrentCell.Value = Val + 1
+        StatiMacGrid.CurrentCell.Value = MaxOrdine + 1
 
 
     End Sub
@@ -72,24 +72,24 @@ Public Class frmMacState
     ''' All checks run, so the error text shown is that of the last failing check.
     ''' </summary>
     Private Sub StatiMacGrid_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
-        Dim DataRow As New DataGridViewRow
+        Dim GridRow As New DataGridViewRow
         Dim MySqlCmda As New SqlServerCe.SqlCeCommand
 
-        DataRow = StatiMacGrid.Rows(e.RowIndex)
-        If DataRow.Cells(1).Value Is Nothing Then
-            DataRow.ErrorText = Resources.GetValue(ResourceName.MSGSTATENOTSEL)
+        GridRow = StatiMacGrid.Rows(e.RowIndex)
+        If GridRow.Cells(1).Value Is Nothing Then
+            GridRow.ErrorText = Resources.GetValue(ResourceName.MSGSTATENOTSEL)
             e.Cancel = True
         End If
-        If DataRow.Cells(2).Value Is Nothing Then
-            DataRow.ErrorText = Resources.GetValue(ResourceName.MSGDATENOTSEL)
+        If GridRow.Cells(2).Value Is Nothing Then
+            GridRow.ErrorText = Resources.GetValue(ResourceName.MSGDATENOTSEL)
             e.Cancel = True
         End If
-        If DataRow.Cells(3).Value Is Nothing Then
-            DataRow.ErrorText = Resources.GetValue(ResourceName.MSGHDNOTSEL)
+        If GridRow.Cells(3).Value Is Nothing Then
+            GridRow.ErrorText = Resources.GetValue(ResourceName.MSGHDNOTSEL)
             e.Cancel = True
         End If
-        If DataRow.Cells(3).Value < 0 Or DataRow.Cells(3).Value > 24 Then
-            DataRow.ErrorText = Resources.GetValue(ResourceName.MSGHDERROR)
+        If GridRow.Cells(3).Value < 0 Or GridRow.Cells(3).Value > 24 Then
+            GridRow.ErrorText = Resources.GetValue(ResourceName.MSGHDERROR)
             e.Cancel = True
         End If
 
@@ -100,11 +100,11 @@ Public Class frmMacState
         ' to remove.
         If StatiMacGrid.IsCurrentRowDirty Then
             ' Valore DialogResult
-            Dim MsgBoxResult As Integer = MsgBox(Resources.GetValue(ResourceName.MSGQSAVEMOD), vbYesNo, Resources.GetValue(ResourceName.DOMANDA))
+            Dim Answer As Integer = MsgBox(Resources.GetValue(ResourceName.MSGQSAVEMOD), vbYesNo, Resources.GetValue(ResourceName.DOMANDA))
             '   Chiudo la riga senza salvare  
             e.Cancel = False
             '   Salvo la riga e chiudo
-            If MsgBoxResult = vbYes Then
+            If Answer = vbYes Then
                 ' MODIFICO LO STATO AVVISA IL PRIMA GRID VIEW
                 AppDatabase.FlagLastStateMod = True
                 ' Richiamo la riga corrente
@@ -154,7 +154,7 @@ Public Class frmMacState
                 StatiMacGrid.ReadOnly = True
                 NewDataRow = Nothing
             Else
-                RowToSave = True
+                RowToDiscard = True
             End If
         End If
     End Sub
@@ -170,30 +170,30 @@ Public Class frmMacState
         ' Runs once per state edit, because the flag is reset at once.
         If ComboSelected Then
             ComboSelected = False
-            Dim DataRow As DataGridViewRow
+            Dim GridRow As DataGridViewRow
             ' Seleziono la riga corrente
-            DataRow = StatiMacGrid.CurrentRow
+            GridRow = StatiMacGrid.CurrentRow
             ' State 2 forces hour 0 and locks the day boxes unticked; any other state unlocks them
             ' and ticks every day.
             If SwitchStato.SelectedValue = 2 Then
-                DataRow.Cells(3).Value = 0
-                DataRow.Cells(3).ReadOnly = True
-                DataRow.Cells(3).Style.BackColor = Color.Red
+                GridRow.Cells(3).Value = 0
+                GridRow.Cells(3).ReadOnly = True
+                GridRow.Cells(3).Style.BackColor = Color.Red
                 For i = 4 To 10
-                    DataRow.Cells(i).Value = False
-                    DataRow.Cells(i).ReadOnly = True
-                    DataRow.Cells(i).Style.BackColor = Color.Red
+                    GridRow.Cells(i).Value = False
+                    GridRow.Cells(i).ReadOnly = True
+                    GridRow.Cells(i).Style.BackColor = Color.Red
                 Next
             Else
                 For i = 3 To 10
-                    DataRow.Cells(i).ReadOnly = False
-                    DataRow.Cells(i).Style.BackColor = Color.Empty
+                    GridRow.Cells(i).ReadOnly = False
+                    GridRow.Cells(i).Style.BackColor = Color.Empty
                     If i > 3 Then
-                        DataRow.Cells(i).Value = True
+                        GridRow.Cells(i).Value = True
                     End If
                 Next
             End If
-            DataRow = Nothing
+            GridRow = Nothing
         End If
     End Sub
 
@@ -240,8 +240,8 @@ Public Class frmMacState
     ''' Removes the last row, which is where the add button always appends the unsaved entry.
     ''' </summary>
     Private Sub StatiMacGrid_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatiMacGrid.SelectionChanged
-        If RowToSave Then
-            RowToSave = False
+        If RowToDiscard Then
+            RowToDiscard = False
             StatiMacGrid.Rows.RemoveAt(StatiMacGrid.Rows.Count - 1)
             StatiMacGrid.ReadOnly = False
         End If
