@@ -51,7 +51,7 @@ Public Class frmMacState
         End If
 
         StatiMacGrid.ReadOnly = False
-        Dim NewRow As Integer = StatiMacGrid.Rows.Add
+        StatiMacGrid.Rows.Add()
         StatiMacGrid.CurrentCell = StatiMacGrid.Rows(LastRow).Cells(0)
         StatiMacGrid.CurrentCell.Value = MaxOrdine + 1
 
@@ -123,7 +123,7 @@ Public Class frmMacState
                 MySqlCmda.Parameters.AddWithValue("@IdStato", NewDataRow.Cells(1).Value)
                 MySqlCmda.Parameters.AddWithValue("@DataStato", NewDataRow.Cells(2).Value)
                 MySqlCmda.Parameters.AddWithValue("@OraStato", NewDataRow.Cells(3).Value)
-                Dim R1 As Integer = MySqlCmda.ExecuteNonQuery
+                MySqlCmda.ExecuteNonQuery()
 
                 ' State 1 also writes a program row keyed by the entry number. Ticked boxes
                 ' convert to -1, so Abs stores 1 and unticked stores 0.
@@ -205,7 +205,6 @@ Public Class frmMacState
     Sub PopolaGriglia()
         Dim MySqlCmd As New SqlServerCe.SqlCeCommand
         Dim MySqlDr As SqlServerCe.SqlCeDataReader
-        Dim NewRow As Integer
         Dim i, k As Integer
 
         AppDatabase.StrSQL = "SELECT StatiMacchina.NumeroOrdine," _
@@ -224,7 +223,7 @@ Public Class frmMacState
         ' ripopolo la griglia con i dati
         k = 0
         While MySqlDr.Read()
-            NewRow = StatiMacGrid.Rows.Add()
+            StatiMacGrid.Rows.Add()
             For i = 0 To 10
                 StatiMacGrid.Rows(k).Cells(i).Value = MySqlDr.Item(i)
             Next
@@ -267,14 +266,14 @@ Public Class frmMacState
             MySqlCmdd.Connection = AppDatabase.Cnn
             MySqlCmdd.Parameters.Clear()
             MySqlCmdd.Parameters.AddWithValue("@NumeroOrdine", StatiMacGrid.CurrentRow.Cells(0).Value)
-            Dim R As Integer = MySqlCmdd.ExecuteNonQuery
+            MySqlCmdd.ExecuteNonQuery()
             If StatiMacGrid.CurrentRow.Cells(1).Value = 1 Then
                 AppDatabase.StrSQL = "DELETE FROM [ProgrammaCicliMacchina] WHERE (IdMacchina=@IdMacchina)"
                 MySqlCmdd.CommandText = AppDatabase.StrSQL
                 MySqlCmdd.Connection = AppDatabase.Cnn
                 MySqlCmdd.Parameters.Clear()
                 MySqlCmdd.Parameters.AddWithValue("@IdMacchina", StatiMacGrid.CurrentRow.Cells(0).Value)
-                Dim R2 As Integer = MySqlCmdd.ExecuteNonQuery
+                MySqlCmdd.ExecuteNonQuery()
             End If
             ' The grid row is removed only after both deletes have run.
             StatiMacGrid.Rows.RemoveAt(StatiMacGrid.CurrentRow.Index)
