@@ -45,10 +45,10 @@ Public Class GenericEdit
         End If
 
     End Sub
-    Private Sub QueryDatabase(ByVal strTableName As String)
+    Private Sub QueryDatabase(ByVal strQuery As String)
         Try
             ' Creo l'Adapter con la connessione e la stringa di comando
-            DBAdapter = New SqlCeDataAdapter(strTableName, Cnn)
+            DBAdapter = New SqlCeDataAdapter(strQuery, Cnn)
             ' Creo il Command Builder
             Dim CmdBuild As New SqlCeCommandBuilder(DBAdapter)
             'Imposto la localizzazione dei dati
