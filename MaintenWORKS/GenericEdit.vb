@@ -54,7 +54,7 @@ Public Class GenericEdit
             'Imposto la localizzazione dei dati
             GenTable.Locale = CultureInfo.InvariantCulture
             ' Eseguo la Query e salvo il risultato nel Dataset
-            Dim Rst As Integer = DBAdapter.Fill(DSTable, "GendTable")
+            DBAdapter.Fill(DSTable, "GendTable")
             ' Assegno al GenTable il displaymember del dataset
             GenTable = DSTable.Tables("GendTable")
             ' Assegno al SourceTable la sorgente dati del GenTable
@@ -62,8 +62,7 @@ Public Class GenericEdit
             'Autoformatto l'ampiezza delle colonne
             GenericDgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCellsExceptHeader)
         Catch myException As SqlCeException
-            Dim msg As System.Windows.Forms.DialogResult
-            msg = MessageBox.Show(GetValue(ResourceName.CONNECTERROR))
+            MessageBox.Show(GetValue(ResourceName.CONNECTERROR))
             Exit Sub
         End Try
     End Sub
@@ -90,7 +89,6 @@ Public Class GenericEdit
     Private Function GetMaxIndex() As Integer
         'Questa routine considera che il primo campo della tabella sia l'ID e lo restituisce
         Dim cmd As New SqlCeCommand
-        Dim StrWrk(100) As String
         StrSQL = "Select top 1 name from syscolumns where id = (select id from sysobjects where name = @TableName)" & _
                 " and Colid = 1"
         cmd.CommandText = StrSQL
@@ -98,7 +96,7 @@ Public Class GenericEdit
         cmd.Parameters.AddWithValue("@TableName", GenBindTable)
 
         Dim reader As SqlCeDataReader = cmd.ExecuteReader
-        Dim Res As Boolean = reader.Read()
+        reader.Read()
 
         Dim PrimaryKey As String = CStr(reader(0))
         reader.Close()
@@ -120,7 +118,6 @@ Public Class GenericEdit
     Private Sub GenericDGV_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles _
         GenericDgv.RowValidating
         Dim response As Integer
-        Dim ret As MsgBoxResult
         SourceTable.EndEdit()
         If Not DSTable.GetChanges Is Nothing And Not InitialFlag Then
             Try
@@ -128,9 +125,9 @@ Public Class GenericEdit
                              vbYesNo, GetValue(ResourceName.DOMANDA))
                 If response = vbYes Then
                     'Update the DataBase
-                    Dim Rst As Integer = DBAdapter.Update(DSTable, "GendTable")
+                    DBAdapter.Update(DSTable, "GendTable")
                     ModSaveFlag = True
-                    ret = MsgBox(GetValue(ResourceName.MSGDBUPDATE), _
+                    MsgBox(GetValue(ResourceName.MSGDBUPDATE), _
                         vbInformation, GetValue(ResourceName.AVVISO))
                 Else
                     ' Declining discards every pending change in the dataset, including an added
@@ -142,7 +139,7 @@ Public Class GenericEdit
             Catch myException As System.Exception
                 ' A failed save keeps focus on the row so it can be completed.
                 e.Cancel = True
-                ret = MsgBox(GetValue(ResourceName.MSGFIELDNOTSET), MsgBoxStyle.Exclamation, GetValue(ResourceName.ERRORE))
+                MsgBox(GetValue(ResourceName.MSGFIELDNOTSET), MsgBoxStyle.Exclamation, GetValue(ResourceName.ERRORE))
                 Exit Sub
             End Try
         End If
