@@ -45,7 +45,7 @@ Partial Class GenericEdit
         '
         'AddButton
         '
-        Me.AddButton.Image = CType(Global.AppAssets.ImageResources.plus_32, System.Drawing.Image)
+        Me.AddButton.Image = Global.AppAssets.ImageResources.plus_32
         Me.AddButton.Location = New System.Drawing.Point(13, 13)
         Me.AddButton.Name = "GenADD"
         Me.AddButton.Size = New System.Drawing.Size(48, 48)
@@ -54,7 +54,7 @@ Partial Class GenericEdit
         '
         'DeleteButton
         '
-        Me.DeleteButton.Image = CType(Global.AppAssets.ImageResources.delete_32, System.Drawing.Image)
+        Me.DeleteButton.Image = Global.AppAssets.ImageResources.delete_32
         Me.DeleteButton.Location = New System.Drawing.Point(67, 13)
         Me.DeleteButton.Name = "Button2"
         Me.DeleteButton.Size = New System.Drawing.Size(48, 48)

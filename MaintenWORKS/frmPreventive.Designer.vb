@@ -67,7 +67,7 @@ Partial Class frmPreventive
         'MovePreviousButton
         '
         Me.MovePreviousButton.Text = "<"
-        Me.MovePreviousButton.Image = CType(Global.AppAssets.ImageResources.left_16, System.Drawing.Image)
+        Me.MovePreviousButton.Image = Global.AppAssets.ImageResources.left_16
         Me.MovePreviousButton.Name = "MovePreviousButton"
         '
         'PositionTextBox
@@ -82,7 +82,7 @@ Partial Class frmPreventive
         'MoveNextButton
         '
         Me.MoveNextButton.Text = ">"
-        Me.MoveNextButton.Image = CType(Global.AppAssets.ImageResources.right_16, System.Drawing.Image)
+        Me.MoveNextButton.Image = Global.AppAssets.ImageResources.right_16
         Me.MoveNextButton.Name = "MoveNextButton"
         '
         'NavigatorSeparator
@@ -91,13 +91,13 @@ Partial Class frmPreventive
         '
         'AddNewButton
         '
-        Me.AddNewButton.Image = CType(Global.AppAssets.ImageResources.plus_32, System.Drawing.Image)
+        Me.AddNewButton.Image = Global.AppAssets.ImageResources.plus_32
         Me.AddNewButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.AddNewButton.Name = "AddNewButton"
         '
         'SaveButton
         '
-        Me.SaveButton.Image = CType(Global.AppAssets.ImageResources.save_32, System.Drawing.Image)
+        Me.SaveButton.Image = Global.AppAssets.ImageResources.save_32
         Me.SaveButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.SaveButton.Name = "SaveButton"
         resources.ApplyResources(Me.SaveButton, "SaveButton")
