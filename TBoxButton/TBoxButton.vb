@@ -39,8 +39,7 @@ Public Class TBoxButton
         p.X = 0
         p.Y = 1
         Me.TBox2.Location = p
-        Dim h As New Font("Arial", 6, FontStyle.Bold)
-        Me.Btn.Font = h
+        Me.Btn.Font = New Font("Arial", 6, FontStyle.Bold)
     End Sub
 
     ''' <summary>
