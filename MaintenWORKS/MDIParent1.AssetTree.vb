@@ -590,14 +590,14 @@ Partial Public Class MDIParent1
             VarResult = .ShowDialog
             If VarResult = System.Windows.Forms.DialogResult.Yes Then
                 ''Aggiungi Ricambio
-                If AppDatabase.CheckMacSpare(CInt(MachineCodeBox.Text), CInt(.I.CurrentRow.Cells(0).Value)) Then
+                If AppDatabase.CheckMacSpare(CInt(MachineCodeBox.Text), CInt(.DG1.CurrentRow.Cells(0).Value)) Then
                     .Close()
                     .Dispose()
                     Exit Sub
                 End If
 
 
-                AppDatabase.StrSQL = "INSERT INTO PartList (IDSPARELIST, IdList, IdMacchina) VALUES (" & AppDatabase.New_SpareList & "," & CInt(.I.CurrentRow.Cells(0).Value) & "," & CInt(MachineCodeBox.Text) & ")"
+                AppDatabase.StrSQL = "INSERT INTO PartList (IDSPARELIST, IdList, IdMacchina) VALUES (" & AppDatabase.New_SpareList & "," & CInt(.DG1.CurrentRow.Cells(0).Value) & "," & CInt(MachineCodeBox.Text) & ")"
                 MyCdCe.Connection = AppDatabase.Cnn
                 MyCdCe.CommandText = AppDatabase.StrSQL
                 RowAff = MyCdCe.ExecuteNonQuery()

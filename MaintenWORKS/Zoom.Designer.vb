@@ -23,29 +23,29 @@ Partial Class Zoom
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Zoom))
-        Me.I = New System.Windows.Forms.DataGridView()
+        Me.DG1 = New System.Windows.Forms.DataGridView()
         Me.PickButton = New System.Windows.Forms.Button()
         Me.EditButton = New System.Windows.Forms.Button()
         Me.ExitButton = New System.Windows.Forms.Button()
-        CType(Me.I, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DG1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'I
+        'DG1
         '
-        Me.I.AllowUserToAddRows = False
-        Me.I.AllowUserToDeleteRows = False
-        Me.I.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.DG1.AllowUserToAddRows = False
+        Me.DG1.AllowUserToDeleteRows = False
+        Me.DG1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.I.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
-        Me.I.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.I.Location = New System.Drawing.Point(12, 12)
-        Me.I.MultiSelect = False
-        Me.I.Name = "I"
-        Me.I.ReadOnly = True
-        Me.I.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.I.Size = New System.Drawing.Size(396, 300)
-        Me.I.TabIndex = 0
+        Me.DG1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.DG1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DG1.Location = New System.Drawing.Point(12, 12)
+        Me.DG1.MultiSelect = False
+        Me.DG1.Name = "DG1"
+        Me.DG1.ReadOnly = True
+        Me.DG1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DG1.Size = New System.Drawing.Size(396, 300)
+        Me.DG1.TabIndex = 0
         '
         'PickButton
         '
@@ -87,17 +87,17 @@ Partial Class Zoom
         Me.Controls.Add(Me.ExitButton)
         Me.Controls.Add(Me.EditButton)
         Me.Controls.Add(Me.PickButton)
-        Me.Controls.Add(Me.I)
+        Me.Controls.Add(Me.DG1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Zoom"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        CType(Me.I, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DG1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents I As System.Windows.Forms.DataGridView
+    Friend WithEvents DG1 As System.Windows.Forms.DataGridView
     Friend WithEvents PickButton As System.Windows.Forms.Button
     Friend WithEvents EditButton As System.Windows.Forms.Button
     Friend WithEvents ExitButton As System.Windows.Forms.Button

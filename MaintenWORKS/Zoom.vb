@@ -13,17 +13,10 @@ Public Class Zoom
     'Creo la DataTable di comodo
     Dim ZoomTable As New DataTable()
 
-    ''' <summary>Some callers read the grid as DG1, the others as I: it is the same grid.</summary>
-    Public ReadOnly Property DG1() As DataGridView
-        Get
-            Return I
-        End Get
-    End Property
-
     Private Sub Zoom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Bindtable
         QueryDatabase()
-        I.Columns(1).HeaderText = GetValue(ResourceName.DESCRIZIONE)
+        DG1.Columns(1).HeaderText = GetValue(ResourceName.DESCRIZIONE)
     End Sub
 
     Private Sub QueryDatabase()
@@ -31,12 +24,12 @@ Public Class Zoom
         Dim DBAdapter As New SqlServerCe.SqlCeDataAdapter("SELECT " & FieldID & ", " & FieldDesc & " FROM " & Bindtable, Cnn)
         ZoomTable.Clear()
         DBAdapter.Fill(ZoomTable)
-        I.DataSource = ZoomTable
+        DG1.DataSource = ZoomTable
     End Sub
 
-    Private Sub PickButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PickButton.Click, I.CellDoubleClick
+    Private Sub PickButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PickButton.Click, DG1.CellDoubleClick
         ' Yes always comes with a current row, which the caller reads.
-        If I.CurrentRow Is Nothing Then Exit Sub
+        If DG1.CurrentRow Is Nothing Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.Yes
     End Sub
 

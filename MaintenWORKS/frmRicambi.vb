@@ -261,8 +261,8 @@ Public Class frmRicambi
             .EditForm = "frmFornitori"
 
             If .ShowDialog() = DialogResult.Yes Then
-                SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
-                SupplierNameTextBox.Text = AppDatabase.DescCostruttore(.I.CurrentRow.Cells(0).Value)
+                SupplierIdTextBoxButton.Text = .DG1.CurrentRow.Cells(0).Value
+                SupplierNameTextBox.Text = AppDatabase.DescCostruttore(.DG1.CurrentRow.Cells(0).Value)
 
             End If
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here
@@ -599,7 +599,7 @@ Public Class frmRicambi
             .EditForm = "frmFornitori"
 
             If .ShowDialog() = DialogResult.Yes Then
-                SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
+                SupplierIdTextBoxButton.Text = .DG1.CurrentRow.Cells(0).Value
             End If
             .Close()
             .Dispose()
@@ -617,8 +617,8 @@ Public Class frmRicambi
             .FieldDesc = "mark_desc"
             .EditForm = "FrmMarche"
             If .ShowDialog() = DialogResult.Yes Then
-                UnitTextBoxButton.Text = .I.CurrentRow.Cells(0).Value.ToString
-                UnitDescTextBox.Text = .I.CurrentRow.Cells(1).Value.ToString
+                UnitTextBoxButton.Text = .DG1.CurrentRow.Cells(0).Value.ToString
+                UnitDescTextBox.Text = .DG1.CurrentRow.Cells(1).Value.ToString
 
             End If
             .Close()
@@ -654,7 +654,7 @@ Public Class frmRicambi
             .EditForm = "FrmMarche"
 
             If .ShowDialog() = DialogResult.Yes Then
-                CategoryTextBoxButton.Text = .I.CurrentRow.Cells(0).Value.ToString
+                CategoryTextBoxButton.Text = .DG1.CurrentRow.Cells(0).Value.ToString
 
                 Call AggDesc()
 
@@ -687,7 +687,7 @@ Public Class frmRicambi
             .EditForm = "frmFornitori"
 
             If .ShowDialog() = DialogResult.Yes Then
-                MarcaTextBoxButton.Text = .I.CurrentRow.Cells(0).Value.ToString
+                MarcaTextBoxButton.Text = .DG1.CurrentRow.Cells(0).Value.ToString
 
                 MarcaLabel.Text = AppDatabase.DescCostruttore(MarcaTextBoxButton.Text)
 
@@ -708,7 +708,7 @@ Public Class frmRicambi
             .EditForm = "frmFornitori"
 
             If .ShowDialog() = DialogResult.Yes Then
-                SupplierIdTextBoxButton.Text = .I.CurrentRow.Cells(0).Value
+                SupplierIdTextBoxButton.Text = .DG1.CurrentRow.Cells(0).Value
 
                 SupplierNameTextBox.Text = AppDatabase.DescCostruttore(SupplierIdTextBoxButton.Text)
 
